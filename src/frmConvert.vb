@@ -59,6 +59,10 @@ Public Class frmConvert
     ''' form is placed at the cursor shifted by mouse_offset, which keeps a constant offset between
     ''' pointer and form.
     ''' </summary>
+    Private Sub frmConvert_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        mouse_offset = New Point(-e.X, -e.Y)
+    End Sub
+
     Private Sub frmConvert_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseMove
         On Error Resume Next
         If e.Button = Windows.Forms.MouseButtons.Left Then

@@ -289,6 +289,8 @@ Partial Public Class frmMain
         Me.OpenMedia = New System.Windows.Forms.OpenFileDialog()
         Me.YT = New System.Windows.Forms.Timer(Me.components)
         Me.r = New System.Windows.Forms.Timer(Me.components)
+        Me.TMR1 = New System.Windows.Forms.Timer(Me.components)
+        Me.g1gPopTmr = New System.Windows.Forms.Timer(Me.components)
         Me.pnlMovies_and_TV.SuspendLayout()
         Me.BGP.SuspendLayout()
         Me.Panel2.SuspendLayout()

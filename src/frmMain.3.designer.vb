@@ -62,4 +62,6 @@ Partial Class frmMain
     Friend WithEvents btnProxFreeYT As System.Windows.Forms.ToolStripButton
     Friend WithEvents bProxFreeGeneral As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents r As System.Windows.Forms.Timer
+    Friend WithEvents TMR1 As System.Windows.Forms.Timer
+    Friend WithEvents g1gPopTmr As System.Windows.Forms.Timer
 End Class

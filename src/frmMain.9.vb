@@ -1,6 +1,10 @@
 Partial Public Class frmMain
     Inherits Form
 
+    Dim part As String
+    Dim G2GVIDS As String
+    Dim bGoBack As Boolean
+
     ''' <summary>
     ''' Returns True when the link has been dealt with here (blocked, or sent to another window or
     ''' program) and False to let the main browser open it. A link on none of the lists returns

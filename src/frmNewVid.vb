@@ -18,7 +18,7 @@ Public Class frmNewVid
         Me.Top = 0
         Me.Left = 0
         CancelRip()
-        sLastPlayNRipCatch = ""
+        sLastRipCatch = ""
         frmMain.btnRip.ForeColor = Color.Yellow
         frmMain.timNewVid.Enabled = True
     End Sub
@@ -55,7 +55,7 @@ Public Class frmNewVid
         ' found again.
         Me.Opacity = 0
         CancelRip()
-        sLastPlayNRipCatch = ""
+        sLastRipCatch = ""
         frmMain.btnRip.ForeColor = Color.Yellow
         frmMain.timNewVid.Enabled = True
     End Sub

@@ -67,6 +67,14 @@ Public Class frmStreamer
         Application.DoEvents()
     End Sub
 
+    Private Sub frmStreamer_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouse_offset = New Point(-e.X, -e.Y)
+    End Sub
+
+    Private Sub MoviePlayerToolbar_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouse_offset = New Point(-e.X - MoviePlayerToolbar.Left, -e.Y - MoviePlayerToolbar.Top)
+    End Sub
+
     Private Sub frmStreamer_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim mp As Point = MousePosition

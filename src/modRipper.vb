@@ -261,7 +261,7 @@ Module ModRipper
                                 ' the list entry added above is cleared and the button returns to
                                 ' Lime.
                                 CancelRip()
-                                sLastPlayNRipCatch = "" '= dont enable playback
+                                sLastRipCatch = "" '= dont enable playback
                                 frmNewVid.NewVidSaveAs.Text = saveAsName
                                 frmMain.pnlVideoStream.Enabled = False
                                 Exit Sub
