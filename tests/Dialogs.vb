@@ -1,6 +1,6 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Answers the modal dialogs that the program opens while a test runs: message boxes and input
