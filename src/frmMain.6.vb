@@ -5,7 +5,7 @@ Imports System.Threading.Thread
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmMain_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         On Error Resume Next
 
@@ -138,7 +138,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         On Error Resume Next
 
@@ -191,7 +191,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         On Error Resume Next
 

@@ -317,7 +317,7 @@ Module ModMain
         If sAction = "Program_was_shutdown_by_user_normally" Then
             sLOGGER = ""
             For iErrCode = 1 To Len(sRunLog)
-                If InStr(" _1234567890ABCDEFGHIJKLMNOPQRSTUVWXYZ:", UCase(Mid(sAction, iErrCode, 1))) = 0 Then
+                If InStr(" _1234567890ABCDEFGHIJKLMNOPQRSTUVWXYZ:", UCase(Mid(sRunLog, iErrCode, 1))) = 0 Then
                     sChar = ""
                 Else
                     sChar = Mid(sRunLog, iErrCode, 1)
@@ -358,7 +358,7 @@ Module ModMain
             sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\Content").GetFiles.ToArray
             If sDirInfo.Length > 0 Then
                 For iLoop = LBound(sDirInfo) To UBound(sDirInfo)
-                    fileName = sDirInfo(iLoop).ToString
+                    fileName = sDirInfo(iLoop).Name
                     My.Computer.FileSystem.CopyFile(sSourceDISKPathname & "\Content\" & fileName, sTargetDiskPathname & "\Content\" & fileName, True)
                 Next
             End If
@@ -366,7 +366,7 @@ Module ModMain
             sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\BackGround").GetFiles.ToArray
             If sDirInfo.Length > 0 Then
                 For iLoop = LBound(sDirInfo) To UBound(sDirInfo)
-                    fileName = sDirInfo(iLoop).ToString
+                    fileName = sDirInfo(iLoop).Name
                     My.Computer.FileSystem.CopyFile(sSourceDISKPathname & "\BackGround\" & fileName, sTargetDiskPathname & "\BackGround\" & fileName, True)
                 Next
             End If
@@ -374,7 +374,7 @@ Module ModMain
             sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\SupportFiles").GetFiles.ToArray
             If sDirInfo.Length > 0 Then
                 For iLoop = LBound(sDirInfo) To UBound(sDirInfo)
-                    fileName = sDirInfo(iLoop).ToString
+                    fileName = sDirInfo(iLoop).Name
                     If fileName = "l" Then GoTo 60
 
 
