@@ -157,7 +157,7 @@ Partial Public Class frmMain
         timNewVid.Enabled = False
         bClosingProgram = True
 
-        Dim objWriter As New System.IO.StreamWriter(DataPath() & "\supportFiles\l")
+        Dim objWriter As New System.IO.StreamWriter(DataPath() & "\SupportFiles\l")
         objWriter.WriteLine(CStr(li))
         objWriter.Dispose()
 

@@ -111,7 +111,7 @@ Partial Public Class frmMain
             If sDirInfo.Length > 0 Then
                 Dim i As Integer, fName As String
                 For i = LBound(sDirInfo) To UBound(sDirInfo)
-                    fName = sDirInfo(i).ToString
+                    fName = sDirInfo(i).Name
                          If fName = "VQ_TVScriptInfo.htm" Or fName = "VQ_MovieScriptInfo.htm" Then
                              ' Keep these files
                          Else

@@ -33,7 +33,10 @@ Public Class frmRegister
 
             ' The message above tells the user the program ends here; the saved key is only
             ' checked after a restart.
-            frmMain.Close()
+            ' The trial prompt leaves the main form disabled, and a disabled form ignores Close on Mono.
+            frmMain.Enabled = True
+            frmMain.Enabled = True
+        frmMain.Close()
 
         End If
     End Sub
@@ -62,6 +65,7 @@ Public Class frmRegister
 
         My.Application.DoEvents()
 
+        frmMain.Enabled = True
         frmMain.Close()
 
     End Sub
@@ -83,6 +87,7 @@ Public Class frmRegister
         My.Application.DoEvents()
 
 
+        frmMain.Enabled = True
         frmMain.Close()
 
     End Sub

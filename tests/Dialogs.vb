@@ -1,6 +1,7 @@
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: ProgramFolder>
 
 ''' <summary>
 ''' Answers the modal dialogs that the program opens while a test runs: message boxes and input
@@ -36,7 +37,38 @@ Public Class Dialogs
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
     End Function
 
+    ''' <summary>Lets the program's events and timers run until the condition holds or the time is up.</summary>
+    Public Shared Function Pump(ByVal seconds As Integer, ByVal condition As Func(Of Boolean)) As Boolean
+        Dim till = Now.AddSeconds(seconds)
+        Do Until condition() Or Now > till
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return condition()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         tmr.Dispose()
+    End Sub
+End Class
+
+''' <summary>The program's default form instances, as its own code reaches them (Forms.frmMain).</summary>
+Friend Module Program
+    Friend ReadOnly Property Forms As braneDor.My.MyProject.MyForms
+        Get
+            Return braneDor.My.MyProject.Forms
+        End Get
+    End Property
+End Module
+
+''' <summary>
+''' The program finds braneDor.exe and its braneDor Utilities through My.Application.Info, which in
+''' the test host names the host's own folder: before each test it names the program's assembly.
+''' </summary>
+Public Class ProgramFolderAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub Before(ByVal methodUnderTest As MethodInfo)
+        GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(braneDor.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(frmMain).Assembly))
     End Sub
 End Class
