@@ -287,7 +287,8 @@ Partial Public Class frmMain
         Try
             OpenMedia.FileName = ""
             OpenMedia.InitialDirectory = DataPath() & "\BackGround"
-            OpenMedia.Filter = "(*.HTM)|*.HTM"
+            ' CreateBackgroundMusicVideo names its pages ".htm": both cases are listed where file names are case-sensitive.
+            OpenMedia.Filter = "(*.HTM)|*.HTM;*.htm"
             If OpenMedia.ShowDialog() = System.Windows.Forms.DialogResult.OK And OpenMedia.FileName <> "" Then
                 OpenMedia.OpenFile()
                 ' The last four characters are taken in upper case. For example, "song.htm"

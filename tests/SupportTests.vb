@@ -53,4 +53,25 @@ Public Class SupportTests
             Assert.Contains("An Error Occurred. Setting MAXSCREEN could not be performed.", d.Texts)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SelectBackgroundMusicListsThePagesInBackGround()
+        Dim page = DataPath() & "/BackGround/Song " & Guid.NewGuid().ToString("N") & ".htm"
+        Directory.CreateDirectory(DataPath() & "/BackGround")
+        File.WriteAllText(page, "<html></html>")
+        Dim listed As Boolean
+        Using d As New Dialogs(DialogResult.OK)
+            d.Choose = Sub(f)
+                           Dim view = Dialogs.Controls(f).OfType(Of ListView)().First()
+                           listed = view.Items.Cast(Of ListViewItem)().Any(Function(i) i.Text = Path.GetFileName(page))
+                           Dialogs.Controls(f).Where(Function(c) c.GetType() Is GetType(ComboBox)).Last().Text = Path.GetFileName(page)
+                           Dialogs.Controls(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                       End Sub
+            braneDor.My.MyProject.Forms.frmMain.SelectBackgroundMusic.PerformClick()
+        End Using
+        Assert.True(listed)
+        Assert.Contains("TURNED ON BACKGROUND MUSIC: ", sRunLog)
+        Assert.Contains(Path.GetFileName(page), sRunLog)
+        File.Delete(page)
+    End Sub
 End Class
