@@ -160,7 +160,7 @@ Public Class frmConvert
             ' Batch mode always starts at index 0. The timer's Static ix walks the rest of the
             ' list.
             If bConvertFolder = True Then
-                sJustFilename = sDirInfo(0).ToString
+                sJustFilename = sDirInfo(0).Name
                 sFileWithPathname = FolderBrowser.SelectedPath & "\" & sJustFilename
                 TS_FILENAME_TO_CONVERT_label.Text = sJustFilename
                 convert()
@@ -279,7 +279,7 @@ Public Class frmConvert
                 If ix < UBound(sDirInfo, 1) Then
                     ix += 1
                     ChDir(DataPath)
-                    sJustFilename = sDirInfo(ix).ToString
+                    sJustFilename = sDirInfo(ix).Name
                     sFileWithPathname = FolderBrowser.SelectedPath & "\" & sJustFilename
                     TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(MinuteCnt / 60).ToString & ":" & (MinuteCnt - Int(MinuteCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix - 1).ToString
                     If Not bUserClickedCancel Then
