@@ -1,0 +1,115 @@
+Imports System.Reflection
+Imports braneDor.ModMain
+Imports braneDor.ModRipper
+
+''' <summary>
+''' Recording from the browser cache, started from the streamer's record status: frmNewVid,
+''' frmMain.timNewVid's search (LoadRecentTemp), frmMain.timRefresh's countdown (updateRip) and
+''' frmSave.SaveVideo. The cache (sTIF) is a folder the test fills. Mono keeps no lock on an open
+''' file, so ClearFLV would delete a cache file named like a video; the test's cache lies under a
+''' folder named "videoplayback" and holds a file without extension, which GetFLV takes for a
+''' YouTube FLV stream (its rules match the whole path) and ClearFLV leaves.
+''' </summary>
+Public Class RecordTests
+    Implements IDisposable
+    Private ReadOnly F As braneDor.My.MyProject.MyForms = braneDor.My.MyProject.Forms
+    Private ReadOnly cacheFile As String
+    Private ReadOnly oldTIF As String = sTIF
+
+    Public Sub New()
+        sTIF = Path.Combine(Path.GetTempPath(), "videoplayback-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(sTIF & "/AB12CD34")
+        cacheFile = sTIF & "/AB12CD34/stream"
+        DefaultStorage = sTIF & "-storage"
+        Directory.CreateDirectory(DefaultStorage)
+        bStartUp = False
+        saveAsName = "clip"
+    End Sub
+
+    Private Shared Sub Tick(ByVal t As Timer)
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The user opens the record status and clicks Start Recording.</summary>
+    Private Sub StartRecording()
+        F.frmStreamer.Show()
+        F.frmStreamer.lblRecStatus.PerformClick()
+        Assert.True(F.frmStreamer.btnStartRecording.Available)
+        F.frmStreamer.btnStartRecording.PerformClick()
+        Assert.Equal(Color.Yellow, F.frmMain.btnRip.ForeColor)
+        Assert.True(F.frmMain.timNewVid.Enabled)
+    End Sub
+
+    ''' <summary>The search finds the stream, frmNewVid asks for a name, Yes records it.</summary>
+    Private Sub FindStream(ByVal name As String)
+        File.WriteAllBytes(cacheFile, New Byte(599999) {})
+        StartRecording()
+        Tick(F.frmMain.timNewVid)
+        Assert.Equal(1.0, F.frmNewVid.Opacity)
+        Assert.Equal(".FLV Active Video Stream was Detected", F.frmNewVid.lblAction.Text)
+        F.frmNewVid.NewVidSaveAs.Text = name
+        F.frmNewVid.btnYes.PerformClick()
+        ' The hand-off's CancelRip deleted the cache file, which IE would hold locked while it
+        ' streams; here the stream is written again.
+        Assert.False(File.Exists(cacheFile))
+        File.WriteAllBytes(cacheFile, New Byte(599999) {})
+        Tick(F.frmMain.timNewVid)
+        Assert.Equal(Color.Crimson, F.frmMain.btnRip.ForeColor)
+        Assert.Equal(cacheFile.Replace("/AB12CD34/", "\AB12CD34\"), F.frmMain.lvwCapture.Items(0).SubItems(6).Text)
+        Assert.False(F.frmMain.timNewVid.Enabled)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        F.frmMain.timRefresh.Enabled = False
+        F.frmStreamer.Close()
+        F.fTip.Close()
+        Directory.Delete(sTIF, True)
+        Directory.Delete(DefaultStorage, True)
+        sTIF = oldTIF
+    End Sub
+
+    <Fact>
+    Public Sub AStreamFoundInTheCacheIsSavedIntoDefaultStorageUnderTheStreamersName()
+        FindStream("My Clip")
+        ' The stream stops growing: the countdown runs out and frmSave copies the cache file.
+        Dim saved = DefaultStorage & "/My Clip.FLV"
+        Dim deadline = Now.AddSeconds(20)
+        While Not File.Exists(saved) And Now < deadline
+            Tick(F.frmMain.timRefresh)
+        End While
+        While Not sRunLog.Contains("VIDEO SAVED TO --> '" & DefaultStorage & "\My Clip.FLV'") And Now < deadline
+            Application.DoEvents()
+        End While
+        Assert.Equal(600000, New FileInfo(saved).Length)
+        Assert.Equal(Color.Lime, F.frmMain.btnRip.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub CancellingARecordingClearsTheRowDeletesTheCacheFileAndTurnsTheButtonLime()
+        FindStream("Cancelled")
+        Using d As New Dialogs(DialogResult.Yes)
+            F.frmStreamer.lblRecStatus.PerformClick()
+            Assert.Contains(d.Texts, Function(t) t.StartsWith("WARNING: This action WILL CANCEL YOUR RECORDING"))
+        End Using
+        Assert.Equal(0, F.frmMain.lvwCapture.Items.Count)
+        Assert.False(File.Exists(cacheFile))
+        Assert.Equal(Color.Lime, F.frmMain.btnRip.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub AfterFourTriesWithoutAStreamTheStreamerSaysStreamNotFound()
+        ' Smaller than the 500,000 bytes a YouTube FLV stream must exceed.
+        File.WriteAllBytes(cacheFile, New Byte(999) {})
+        StartRecording()
+        For i = 1 To 3
+            Tick(F.frmMain.timNewVid)
+            Assert.StartsWith("LOOKING FOR RECORDABLE STREAM: Re-Start Recording if necessary - " & i, F.frmStreamer.lblRecStatus.Text)
+            Assert.True(F.frmMain.timNewVid.Enabled)
+        Next
+        Tick(F.frmMain.timNewVid)
+        Assert.StartsWith("STREAM NOT FOUND", F.frmStreamer.lblRecStatus.Text)
+        Assert.Equal(Color.Lime, F.frmMain.btnRip.ForeColor)
+        Assert.False(F.frmMain.timNewVid.Enabled)
+        Assert.Equal(0, F.frmMain.lvwCapture.Items.Count)
+    End Sub
+End Class
