@@ -52,6 +52,7 @@ Public Class DownloadTests
                 Catch
                 End Try
             End Sub)
+        Dim oldStorage = DefaultStorage
         DefaultStorage = Path.Combine(Path.GetTempPath(), "storage-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(DefaultStorage)
         saveAsName = " Red Clip "
@@ -71,6 +72,7 @@ Public Class DownloadTests
             server.Close()
             RTmp4DownloadLink = "NOT FOUND"
             Directory.Delete(DefaultStorage, True)
+            DefaultStorage = oldStorage
         End Try
     End Sub
 End Class

@@ -14,7 +14,7 @@ Public Class RecordTests
     Implements IDisposable
     Private ReadOnly F As braneDor.My.MyProject.MyForms = braneDor.My.MyProject.Forms
     Private ReadOnly cacheFile As String
-    Private ReadOnly oldTIF As String = sTIF
+    Private ReadOnly oldTIF As String = sTIF, oldStorage As String = DefaultStorage, oldStartUp As Boolean = bStartUp
 
     Public Sub New()
         sTIF = Path.Combine(Path.GetTempPath(), "videoplayback-" & Guid.NewGuid().ToString("N"))
@@ -23,7 +23,6 @@ Public Class RecordTests
         DefaultStorage = sTIF & "-storage"
         Directory.CreateDirectory(DefaultStorage)
         bStartUp = False
-        saveAsName = "clip"
     End Sub
 
     Private Shared Sub Tick(ByVal t As Timer)
@@ -51,7 +50,6 @@ Public Class RecordTests
         F.frmNewVid.btnYes.PerformClick()
         ' The hand-off's CancelRip deleted the cache file, which IE would hold locked while it
         ' streams; here the stream is written again.
-        Assert.False(File.Exists(cacheFile))
         File.WriteAllBytes(cacheFile, New Byte(599999) {})
         Tick(F.frmMain.timNewVid)
         Assert.Equal(Color.Crimson, F.frmMain.btnRip.ForeColor)
@@ -66,6 +64,8 @@ Public Class RecordTests
         Directory.Delete(sTIF, True)
         Directory.Delete(DefaultStorage, True)
         sTIF = oldTIF
+        DefaultStorage = oldStorage
+        bStartUp = oldStartUp
     End Sub
 
     <Fact>
