@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-<Assembly: ProgramFolder>
+<Assembly: Program>
 
 ''' <summary>
 ''' Answers the modal dialogs that the program opens while a test runs: message boxes and input
@@ -62,13 +62,29 @@ Friend Module Program
 End Module
 
 ''' <summary>
-''' The program finds braneDor.exe and its braneDor Utilities through My.Application.Info, which in
-''' the test host names the host's own folder: before each test it names the program's assembly.
+''' Around each test: the program finds braneDor.exe and its braneDor Utilities through
+''' My.Application.Info, which in the test host names the host's own folder, so before the test it
+''' names the program's assembly; after the test the program's windows are closed (answering what
+''' they ask), so that no form or timer of one test runs into the next.
 ''' </summary>
-Public Class ProgramFolderAttribute
+Public Class ProgramAttribute
     Inherits Xunit.Sdk.BeforeAfterTestAttribute
 
     Public Overrides Sub Before(ByVal methodUnderTest As MethodInfo)
         GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(braneDor.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(frmMain).Assembly))
+    End Sub
+
+    Public Overrides Sub After(ByVal methodUnderTest As MethodInfo)
+        Using d As New Dialogs(DialogResult.Yes)
+            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Assembly Is GetType(frmMain).Assembly).ToList()
+                Try
+                    f.Enabled = True
+                Catch ex As NullReferenceException
+                    ' Mono's WebBrowser, with no engine, throws when its form is enabled again.
+                End Try
+                f.Close()
+            Next
+        End Using
+        braneDor.ModMain.bClosingProgram = False
     End Sub
 End Class

@@ -53,10 +53,6 @@ Public Class StartTests
         Assert.True(Forms.frmGoogleSearch.Visible)
         Assert.Contains("Trial of braneDor Desktop has ended", Forms.fTip.Msg.Text)
         Assert.True(File.Exists(DataPath() & "/SupportFiles/STOPPED.htm"))
-        Forms.frmGoogleSearch.Close()
-        Forms.frmMain.Enabled = True
-        Forms.frmMain.Close()
-        bClosingProgram = False
     End Sub
 
     <Fact>
