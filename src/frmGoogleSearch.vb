@@ -351,6 +351,10 @@ Public Class frmGoogleSearch
         End With
     End Sub
 
+    Private Sub btnGOOGLE_RETRY_Click(sender As Object, e As EventArgs) Handles btnGOOGLE_RETRY.Click
+        SearchByParamType("GOOGLE", Replace(txtGOOGLE_LINK_STRING.Text, " ", "+"))
+    End Sub
+
     Private Sub btnRefreshGOOGLE_Movies_Click(sender As Object, e As EventArgs) Handles btnRefreshGOOGLE_Movies.Click
         On Error Resume Next
         brwGoogleMovies.Refresh()

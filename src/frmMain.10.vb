@@ -5,7 +5,7 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub brwMain_Navigated(sender As Object, e As WebBrowserNavigatedEventArgs)
+    Private Sub brwMain_Navigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles brwMain.Navigated
         Try
             frmResponse.Close()
             btnRefresh.Image = My.Resources.Button_Reload
@@ -87,7 +87,7 @@ Partial Public Class frmMain
     ''' The button's ForeColor holds the recording state. Lime starts a search, yellow cancels a
     ''' search in progress, and crimson asks before cancelling a running recording.
     ''' </summary>
-    Private Sub btnRip_Click(sender As Object, e As EventArgs)
+    Private Sub btnRip_Click(sender As Object, e As EventArgs) Handles btnRip.Click
         Try
             If btnRip.ForeColor = Color.Lime Then
                 My.Application.DoEvents()
@@ -266,7 +266,7 @@ Partial Public Class frmMain
             .Style &= ";scrollbar-arrow-color: white;scrollbar-base-color: black;"
         End With
     End Sub
-    Private Sub brwWootly_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs)
+    Private Sub brwWootly_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles brwWootly.DocumentCompleted
 
         theBrowser = brwMain
         With Me.brwWootly.Document.Body
@@ -274,7 +274,7 @@ Partial Public Class frmMain
         End With
 
     End Sub
-    Private Sub brwMain_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs)
+    Private Sub brwMain_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles brwMain.DocumentCompleted
         On Error Resume Next
 
         If frmResponse.Visible Then
@@ -370,7 +370,7 @@ Partial Public Class frmMain
             frmPlayer.Show()
         End If
     End Sub
-    Private Sub lblRecStatus_Click(sender As Object, e As EventArgs)
+    Private Sub lblRecStatus_Click(sender As Object, e As EventArgs) Handles lblRecStatus.Click
 
         On Error Resume Next
         ' Clicking the status cancels the recording and closes the save window.
@@ -410,7 +410,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btnMoviesAndTV_Click(sender As Object, e As EventArgs)
+    Private Sub btnMoviesAndTV_Click(sender As Object, e As EventArgs) Handles btnMoviesAndTV.Click
         eval("Selected Movies And TV - Pre-selected movies")
         ShowMoviesAndTV()
 

@@ -218,17 +218,17 @@ Partial Public Class frmMain
         brwOnlineSearch.Refresh()
     End Sub
 
-    Private Sub btnForwardFilmSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnForwardFilmSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardFilmSearch.Click
         On Error Resume Next
         If brwFilmSearch.CanGoForward Then brwFilmSearch.GoForward()
     End Sub
 
-    Private Sub btnBackFilmSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnBackFilmSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBackFilmSearch.Click
         On Error Resume Next
         If brwFilmSearch.CanGoBack Then brwFilmSearch.GoBack()
     End Sub
 
-    Private Sub btnRefreshFilmSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnRefreshFilmSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshFilmSearch.Click
         On Error Resume Next
         brwFilmSearch.Refresh()
     End Sub
@@ -260,7 +260,7 @@ Partial Public Class frmMain
         pnlLevidiaSearch.Visible = False : pnlStageVUSearch.Visible = False
         pnlPutlockerBZSearch.Visible = False
     End Sub
-    Private Sub btnShowVeeHD_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnShowVeeHD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowVeeHD.Click
         On Error Resume Next
         eval("btnShowVeeHD_Click")
         HideSearchPanels()
@@ -268,14 +268,14 @@ Partial Public Class frmMain
         theBrowserTOZOOM = brwVeeHDSearch
     End Sub
 
-    Private Sub btnShowStageVU_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnShowStageVU_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowStageVU.Click
         On Error Resume Next
         eval("btnShowStageVU_Click")
         HideSearchPanels()
         pnlStageVUSearch.Visible = True : pnlStageVUSearch.Dock = DockStyle.Fill
         theBrowserTOZOOM = brwStageVUSearch
     End Sub
-    Private Sub btnShowLevidia_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnShowLevidia_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowLevidia.Click
         On Error Resume Next
         eval("btnShowLevidia_Click")
         HideSearchPanels()
@@ -283,7 +283,7 @@ Partial Public Class frmMain
         theBrowserTOZOOM = brwLevidiaSearch
     End Sub
 
-    Private Sub btnShowVIOOZ_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnShowVIOOZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowVIOOZ.Click
         On Error Resume Next
         eval("btnShowVIOOZ_Click")
         HideSearchPanels()
@@ -295,7 +295,7 @@ Partial Public Class frmMain
     ''' Shows pnlCrackleSearch and points zoom at brwOnlineSearch, the search that has no site
     ''' filter.
     ''' </summary>
-    Private Sub btnShowAll_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnShowAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowAll.Click
         On Error Resume Next
         eval("btnShowAll")
         HideSearchPanels()
@@ -457,15 +457,15 @@ Partial Public Class frmMain
         brwLevidiaSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:levidia.ch")
     End Sub
 
-    Private Sub btnGotoVeeHD_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnGotoVeeHD_Click(sender As System.Object, e As System.EventArgs) Handles btnGotoVeeHD.Click
         brwVeeHDSearch.Navigate("http://veehd.com/search?q=" & cboSearch.Text)
     End Sub
 
-    Private Sub btnRefreshVeeHDSiteSearch_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnRefreshVeeHDSiteSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnRefreshVeeHDSiteSearch.Click
         brwVeeHDSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:veehd.com")
     End Sub
 
-    Private Sub btnShowFeedback_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnShowFeedback_Click(sender As System.Object, e As System.EventArgs) Handles btnShowFeedback.Click
         On Error Resume Next
 
         frmFeedback.Show()
@@ -479,7 +479,7 @@ Partial Public Class frmMain
         frmNOTES.Show()
     End Sub
 
-    Private Sub btnVeeHDSite_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnVeeHDSite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnVeeHDSite.Click
         On Error Resume Next
 
         eval("Selected VeeHD Site BOTH DivX/Flash Bluray tag")
@@ -490,7 +490,7 @@ Partial Public Class frmMain
         ShowSelectedVideo()
     End Sub
 
-    Private Sub btnStageVUSite_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnStageVUSite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStageVUSite.Click
         On Error Resume Next
 
         eval("Selected StageVU Site Main Menu Option")
@@ -499,7 +499,7 @@ Partial Public Class frmMain
         ShowSelectedVideo()
     End Sub
 
-    Private Sub btnLevidiaSite_Click(ByVal sendr As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLevidiaSite_Click(ByVal sendr As System.Object, ByVal e As System.EventArgs) Handles btnLevidiaSite.Click
         On Error Resume Next
 
         eval("Selected Levidia MAIN")
@@ -508,7 +508,7 @@ Partial Public Class frmMain
         ShowSelectedVideo()
     End Sub
 
-    Private Sub btnVioozSite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnVioozSite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVioozSite.Click
         On Error Resume Next
 
         eval("Selected Viooz HD Site")
@@ -561,7 +561,7 @@ Partial Public Class frmMain
         oWriteHTML.WriteLine(sBodySTART & sData & sBodyEND) : oWriteHTML.Dispose()
     End Sub
 
-    Private Sub btnAddSiteLink_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnAddSiteLink_Click(sender As System.Object, e As System.EventArgs) Handles btnAddSiteLink.Click
         On Error Resume Next
         ' Saves whatever browser is the current zoom target, using its title and address.
         Call AddSiteLink(theBrowserTOZOOM.DocumentTitle, theBrowserTOZOOM.Url.ToString)

@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 Partial Public Class frmMain
     Inherits Form
 
-    Private Sub btnShowSiteLinks_Click(sender As Object, e As EventArgs)
+    Private Sub btnShowSiteLinks_Click(sender As Object, e As EventArgs) Handles btnShowSiteLinks.Click
         On Error Resume Next
 
         eval("My Links List viewed")
@@ -25,7 +25,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnClearSiteLinks_Click(sender As Object, e As EventArgs)
+    Private Sub btnClearSiteLinks_Click(sender As Object, e As EventArgs) Handles btnClearSiteLinks.Click
         On Error Resume Next
         If My.Computer.FileSystem.FileExists(DataPath() & "\SITEQueue.htm") = True Then
             Dim res As Integer
@@ -128,7 +128,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnWikiHelpVid_Click(sender As Object, e As EventArgs)
+    Private Sub btnWikiHelpVid_Click(sender As Object, e As EventArgs) Handles btnWikiHelpVid.Click
         On Error Resume Next
         theBrowser = brwFilmSearch
         HideSearchPanels()
@@ -137,11 +137,11 @@ Partial Public Class frmMain
         brwFilmSearch.Navigate("http://www.vidpages.example/WikiSearchandPlayHelp.html")
     End Sub
 
-    Private Sub btnShowSupportedSites_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub btnShowSupportedSites_MouseDown(sender As Object, e As MouseEventArgs) Handles btnShowSupportedSites.MouseDown
         If frmNOTES.Visible Then frmNOTES.Close()
     End Sub
 
-    Private Sub VHD_FILM_TAG_DIVX_Click(sender As Object, e As EventArgs)
+    Private Sub VHD_FILM_TAG_DIVX_Click(sender As Object, e As EventArgs) Handles VHD_FILM_TAG_DIVX.Click
         eval("Selected VHD DIVX film tag")
         brwMain.Navigate("http://veehd.com/search?tag=film&player=divx&t=pop")
         ' sLastSelected records the same URL that was just navigated to.
@@ -149,52 +149,52 @@ Partial Public Class frmMain
         ShowSelectedVideo()
     End Sub
 
-    Private Sub VHD_FILM_TAG_FLASH_Click(sender As Object, e As EventArgs)
+    Private Sub VHD_FILM_TAG_FLASH_Click(sender As Object, e As EventArgs) Handles VHD_FILM_TAG_FLASH.Click
         eval("Selected VHD Flash film tag")
         brwMain.Navigate("http://veehd.com/search?tag=film&player=flash&t=pop")
         sLastSelected = "http://veehd.com/search?tag=film&player=flash&t=pop"
         ShowSelectedVideo()
     End Sub
 
-    Private Sub LEVIDIA_WOOTLY_Click(sender As Object, e As EventArgs)
+    Private Sub LEVIDIA_WOOTLY_Click(sender As Object, e As EventArgs) Handles LEVIDIA_WOOTLY.Click
         eval("Selected Levidia WOOTLY")
         brwMain.Navigate("http://www.levidia.ch/video-hosts.php?h=65")
         sLastSelected = "http://www.levidia.ch/video-hosts.php?h=65"
         ShowSelectedVideo()
     End Sub
 
-    Private Sub LEVIDIA_STAGEVU_Click(sender As Object, e As EventArgs)
+    Private Sub LEVIDIA_STAGEVU_Click(sender As Object, e As EventArgs) Handles LEVIDIA_STAGEVU.Click
         eval("Selected Levidia STAGEVU")
         brwMain.Navigate("http://www.levidia.ch/video-hosts.php?h=21")
         sLastSelected = "http://www.levidia.ch/video-hosts.php?h=21"
         ShowSelectedVideo()
     End Sub
 
-    Private Sub btnShowSupportedSites_Click(sender As Object, e As EventArgs)
+    Private Sub btnShowSupportedSites_Click(sender As Object, e As EventArgs) Handles btnShowSupportedSites.Click
         On Error Resume Next
         fTip.Hide()
     End Sub
 
-    Private Sub DIVXPLAYER_Click(sender As Object, e As EventArgs)
+    Private Sub DIVXPLAYER_Click(sender As Object, e As EventArgs) Handles DIVXPLAYER.Click
         MsgBox("An external browser should open at divx.com when you click OK. IF you do NOT have the latest version of DivX installed I recommend this download and install.  It loads the movies MUCH faster. Close braneDor Desktop to install.  You may have to re-start your computer after installing it.")
         Process.Start("http://www.divx.com")
         eval("Selected DIVX PLAYER DOWNLOAD LINK")
         My.Application.DoEvents()
     End Sub
 
-    Private Sub MALWAREBYTES_Click(sender As Object, e As EventArgs)
+    Private Sub MALWAREBYTES_Click(sender As Object, e As EventArgs) Handles MALWAREBYTES.Click
         MsgBox("An external browser should open at malwarebytes.org when you click OK.  Try the FREE trial for internet protection.  I get NO kickback for this from Malwarebytes.  I DO like the product for REAL TIME protection while on the NET.  I use it to screen out the sites for MALWARE ads when testing sites.  I select the braneDor Desktop supported sites based on their malware report card :) It is a great product if you are on the net a lot like me :)" & vbCrLf & vbCrLf & "NOTE: braneDor Desktop's AD IGNORE is modeled after MALWAREBYTE's real time internet protection. MALWAREBYTES does block access to veehd.com. braneDor Desktop's AD IGNORE does not.")
         Process.Start("http://www.malwarebytes.org/")
         My.Application.DoEvents()
         eval("Selected MALWAREBYTES Link")
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         On Error Resume Next
         btnShowSupportedSites.ShowDropDown()
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
         On Error Resume Next
         btnShowSupportedSites.ShowDropDown()
     End Sub
@@ -244,7 +244,7 @@ Partial Public Class frmMain
         On Error Resume Next
         ' The match is case-insensitive. GoBack acts on theBrowser, which is the control last
         ' assigned by one of the handlers, not necessarily this one.
-        If InStr(1, UCase(e.Url.ToString()), UCase("about.blank")) > 0 Then theBrowser.GoBack()
+        If InStr(1, UCase(e.Url.ToString()), UCase("about:blank")) > 0 Then theBrowser.GoBack()
 
     End Sub
 
@@ -373,7 +373,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub ZOOMSLIDE_Scroll(sender As Object, e As EventArgs)
+    Private Sub ZOOMSLIDE_Scroll(sender As Object, e As EventArgs) Handles ZOOMSLIDE.Scroll
 
         SetScroll()
     End Sub
@@ -424,7 +424,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub CATCH_A_MOVIE_Click(sender As Object, e As EventArgs)
+    Private Sub CATCH_A_MOVIE_Click(sender As Object, e As EventArgs) Handles CATCH_A_MOVIE.Click
         ShowCatchAMovie()
     End Sub
 

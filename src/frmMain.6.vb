@@ -268,7 +268,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub brwMain_CanGoBackChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub brwMain_CanGoBackChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles brwMain.CanGoBackChanged
         Try
             btnBack.Enabled = brwMain.CanGoBack
         Catch ex As Exception
@@ -276,7 +276,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub brwMain_CanGoForwardChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub brwMain_CanGoForwardChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles brwMain.CanGoForwardChanged
         Try
             btnForward.Enabled = brwMain.CanGoForward
         Catch ex As Exception

@@ -329,12 +329,12 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub WTLeft_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WTLeft_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WTLeft.MouseEnter
         bScroll = True
         doScroll("LEFT", brwWootly)
     End Sub
 
-    Private Sub WTLeft_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WTLeft_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WTLeft.MouseLeave
         bScroll = False
     End Sub
 
@@ -346,7 +346,7 @@ Partial Public Class frmMain
         bScroll = False
     End Sub
 
-    Private Sub WTLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WTLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WTLeft.Click
         brwWootly.Document.Window.ScrollTo(0, 0)
     End Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub brwMain_Navigating(sender As Object, e As System.Windows.Forms.WebBrowserNavigatingEventArgs)
+    Private Sub brwMain_Navigating(sender As Object, e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles brwMain.Navigating
         ' Any error makes execution continue at the next line, so a failed step leaves e.Cancel as
         ' it was set so far.
         On Error Resume Next
@@ -45,7 +45,7 @@ Partial Public Class frmMain
                                 ' the IMDB page.
                                 e.Cancel = True
                                 Select Case IMDB_SelectSite.Text
-                                    Case "VIOOZ.CO"
+                                    Case "viooz.ac"
                                         brwMain.Navigate("http://viooz.co/search?q=" & tSearch & "&s=t")
                                     Case "VEEHD.COM"
                                         brwMain.Navigate("http://veehd.com/search?q=" & Replace(tSearch, " ", "+"))
