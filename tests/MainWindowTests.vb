@@ -1,0 +1,157 @@
+Imports braneDor.ModMain
+
+''' <summary>
+''' The main window's own handlers, called on the default instance without showing it (showing it
+''' runs the start-up and the refused trial).
+''' </summary>
+Public Class MainWindowTests
+    Private ReadOnly F As braneDor.My.MyProject.MyForms = braneDor.My.MyProject.Forms
+
+    <Fact>
+    Public Sub ShowMainYouTubeAndMoviesAndTVSwitchThePanels()
+        With F.frmMain
+            .YOUTUBE.PerformClick()
+            Assert.Equal(DockStyle.Fill, .pnlYouTube.Dock)
+            Assert.Same(.brwYouTube, theBrowserTOZOOM)
+            ' The panes' Url stays Nothing without an HTML engine, so the STOPPED.htm check after
+            ' the switch throws; the program's UnhandledException handler logs it.
+            Record.Exception(New Action(Sub() .btnMoviesAndTV.PerformClick()))
+            Assert.Equal(DockStyle.Fill, .pnlMovies_and_TV.Dock)
+            Assert.Equal(DockStyle.None, .pnlYouTube.Dock)
+            .BACKTOSUPPORT.PerformClick()
+            Assert.Equal(DockStyle.Fill, .pnlVideoStream.Dock)
+            Assert.Equal(DockStyle.None, .pnlMovies_and_TV.Dock)
+            Assert.Equal("braneDor Desktop - MAIN + Content Search + Options", .Text)
+        End With
+        F.frmGoogleSearch.Close()
+        F.fTip.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningASiteLogsItsEvalLine()
+        F.frmMain.btnVioozSite.PerformClick()
+        Assert.EndsWith(" - Selected Viooz HD Site" & vbCrLf, sRunLog)
+        Assert.Equal("http://viooz.ac/movies/", sLastSelected)
+        Assert.Equal(DockStyle.Fill, F.frmMain.pnlVideoStream.Dock)
+    End Sub
+
+    <Fact>
+    Public Sub PreNavBlocksAndCountsAdsAndRoutesYouTubeAndStreamingHosts()
+        With F.frmMain
+            bUserSiteEntered = False
+            BLOCKEDCNT = 0
+            Assert.True(.PreNav("http://ads.example.com/banner"))
+            Assert.True(.PreNav("http://syndication.EXOCLICK.com/x"))
+            Assert.Equal(2, BLOCKEDCNT)
+
+            Assert.True(.PreNav("https://www.youtube.com/watch?v=abc"))
+            Assert.Equal(DockStyle.Fill, .pnlYouTube.Dock)
+            ' An embedded player is not routed: it loads in its page.
+            Assert.False(.PreNav("https://www.youtube.com/embed/abc"))
+
+            ' Drive links (frmGoogleDrive) and external sites (the system browser) are routed only
+            ' while brwMain shows a page; with no HTML engine its Url stays Nothing, so they are not,
+            ' and the streamer's path, testing that Url after it opens the streamer, shows a box.
+            Using d As New Dialogs()
+                .PreNav("http://stagevu.com/video/abc")
+            End Using
+            Assert.True(F.frmStreamer.Visible)
+            Assert.Equal("CLICK HERE TO ATTEMPT TO RECORD AN ACTIVE VIDEO STREAM", F.frmStreamer.lblRecStatus.Text)
+            F.frmStreamer.Close()
+
+            ' Links on none of the lists open in the main browser unless the user entered the site.
+            Assert.False(.PreNav("http://unlisted.example/page"))
+        End With
+        F.fTip.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MyLinksAreAddedShownAndCleared()
+        Directory.CreateDirectory(DataPath())
+        For Each q In Directory.GetFiles(DataPath(), "SITEQueue.*")
+            File.Delete(q)
+        Next
+        Using d As New Dialogs()
+            AddSiteLink("A Film", "http://veehd.com/video/1")
+            F.frmMain.AddCatchAMovie("", "http://stagevu.com/video/2")
+        End Using
+        Dim htm = File.ReadAllText(DataPath() & "\SITEQueue.htm")
+        Assert.StartsWith("<html>", htm)
+        Assert.Contains("<a href=""http://veehd.com/video/1""><h4><font color=""white"">A Film</font></h4></a>", htm)
+        Assert.Contains("<a href=""http://stagevu.com/video/2""><h4><font color=""white"">My Movie - UNTITLED</font></h4></a></font></body></html>", htm)
+        Assert.DoesNotContain("<html>", File.ReadAllText(DataPath() & "\SITEQueue.txt"))
+
+        F.frmMain.btnShowSiteLinks.PerformClick()
+        Assert.True(F.frmMyLinks.Visible)
+        F.frmMyLinks.Close()
+
+        Using d As New Dialogs(DialogResult.Yes)
+            F.frmMain.btnClearSiteLinks.PerformClick()
+            Assert.False(File.Exists(DataPath() & "\SITEQueue.htm"))
+            Assert.False(File.Exists(DataPath() & "\SITEQueue.txt"))
+            F.frmMain.btnShowSiteLinks.PerformClick()
+            Assert.Equal("You have not added any links to the My Links watch list to show.", d.Texts.Last())
+        End Using
+        Assert.False(F.frmMyLinks.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TheZoomSliderSetsItsLabel()
+        With F.frmMain
+            Dim texts As New List(Of String)
+            AddHandler .lblZoom.TextChanged, Sub() texts.Add(.lblZoom.Text)
+            .ZOOMSLIDE.Value = 150
+            GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(.ZOOMSLIDE, {EventArgs.Empty})
+            ' The zoom itself (ExecWB on the ActiveX browser) has no browser here, so the label goes
+            ' on to say ERROR.
+            Assert.Equal({"150%", "ERROR"}, texts)
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub AppTipsToggle()
+        bAppTips = True
+        Using d As New Dialogs()
+            F.frmMain.btnAppTips.PerformClick()
+            Assert.False(bAppTips)
+            Assert.Equal("APP TIPS are OFF", F.frmMain.btnAppTips.Text)
+            F.frmMain.btnAppTips.PerformClick()
+            Assert.True(bAppTips)
+            Assert.Equal("APP TIPS are ON", F.frmMain.btnAppTips.Text)
+            Assert.StartsWith("APP TIPS are now OFF", d.Texts(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FeedbackTextReachesTheRunLog()
+        F.frmMain.btnShowFeedback.PerformClick()
+        Assert.True(F.frmFeedback.Visible)
+        F.frmFeedback.txtFeedBack.Text = "Works well"
+        F.frmFeedback.btnSubmitFeedback.PerformClick()
+        Assert.EndsWith(" - FEEDBACK: Works well" & vbCrLf, sRunLog)
+        Assert.False(F.frmFeedback.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ClearingTheCacheAsksFirst()
+        Using d As New Dialogs(DialogResult.No)
+            F.frmMain.CLEARCACHE.PerformClick()
+            Assert.StartsWith("If the recording process has been working for you", d.Texts.Single())
+        End Using
+        Assert.DoesNotContain("CLEARTHECACHE performed", "" & sRunLog)
+    End Sub
+
+    <Fact>
+    Public Sub GoogleRetrySearchesTheSiteAgainWithTheEditedText()
+        GOOGLE_ParmType = "Actor"
+        With F.frmGoogleSearch
+            .cmbSelectSupportedSite.Text = "viooz.ac"
+            .txtGOOGLE_LINK_STRING.Text = "Tom Hanks"
+            .btnGOOGLE_RETRY.Visible = True
+            .btnGOOGLE_RETRY.PerformClick()
+            Assert.EndsWith(" - GOOGLE Search: viooz.ac : Actor" & vbCrLf, sRunLog)
+        End With
+        F.frmGoogleSearch.Close()
+        GOOGLE_ParmType = "NOTSET"
+    End Sub
+End Class
