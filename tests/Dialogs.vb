@@ -6,7 +6,8 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the modal dialogs that the program opens while a test runs: message boxes and input
 ''' boxes get Answer and their text goes into Texts; the framework's own dialogs (folder and file
-''' pickers) run Choose first, then get Answer. The program's own forms are left to the test.
+''' pickers) run Choose first (which may wait, with Pump, for what the dialog shows), then get
+''' Answer. The program's own forms are left to the test.
 ''' </summary>
 Public Class Dialogs
     Implements IDisposable
@@ -23,6 +24,7 @@ Public Class Dialogs
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        tmr.Stop()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal Or f.GetType().Assembly Is GetType(frmMain).Assembly Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -31,6 +33,7 @@ Public Class Dialogs
             Dim button = Controls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = Answer)
             If button IsNot Nothing Then button.PerformClick() Else f.DialogResult = Answer
         Next
+        tmr.Start()
     End Sub
 
     Public Shared Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
@@ -64,25 +67,33 @@ End Module
 ''' <summary>
 ''' Around each test: the program finds braneDor.exe and its braneDor Utilities through
 ''' My.Application.Info, which in the test host names the host's own folder, so before the test it
-''' names the program's assembly; after the test the program's windows are closed (answering what
-''' they ask), so that no form or timer of one test runs into the next.
+''' names the program's assembly, and the start-up that the main window's first activation runs
+''' counts as done (the start's own test runs it); after the test the program's windows are closed
+''' (answering what they ask) and their timers stopped, which closing alone leaves running, so that
+''' no form or timer of one test runs into the next.
 ''' </summary>
 Public Class ProgramAttribute
     Inherits Xunit.Sdk.BeforeAfterTestAttribute
 
     Public Overrides Sub Before(ByVal methodUnderTest As MethodInfo)
         GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(braneDor.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(frmMain).Assembly))
+        braneDor.ModMain.bStartUp = False
     End Sub
 
     Public Overrides Sub After(ByVal methodUnderTest As MethodInfo)
         Using d As New Dialogs(DialogResult.Yes)
-            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Assembly Is GetType(frmMain).Assembly).ToList()
+            Dim made = Forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance).Select(Function(x) TryCast(x.GetValue(Forms), Form))
+            For Each f In Application.OpenForms.Cast(Of Form)().Concat(made).Where(Function(x) x IsNot Nothing AndAlso x.GetType().Assembly Is GetType(frmMain).Assembly).Distinct().ToList()
+                For Each t In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(Timer))
+                    CType(t.GetValue(f), Timer).Enabled = False
+                Next
                 Try
                     f.Enabled = True
                 Catch ex As NullReferenceException
                     ' Mono's WebBrowser, with no engine, throws when its form is enabled again.
                 End Try
-                f.Close()
+                If Not f.IsDisposed Then f.Close()
+                If Not f.IsDisposed Then f.Dispose()
             Next
         End Using
         braneDor.ModMain.bClosingProgram = False

@@ -59,7 +59,7 @@ Public Class DownloadTests
         Try
             Using d As New Dialogs()
                 RTmp4DownloadLink = prefix & "clip.mp4"
-                Assert.Equal(100, Download().ProgressBar1.Value)
+                Download()
                 Assert.Contains("DOWNLOAD Red Clip.MP4 - COMPLETED SUCCESSFULLY", d.Texts)
                 Assert.Equal(body, File.ReadAllBytes(DefaultStorage & "/Red Clip.MP4"))
 

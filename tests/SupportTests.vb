@@ -63,7 +63,7 @@ Public Class SupportTests
         Using d As New Dialogs(DialogResult.OK)
             d.Choose = Sub(f)
                            Dim view = Dialogs.Controls(f).OfType(Of ListView)().First()
-                           listed = view.Items.Cast(Of ListViewItem)().Any(Function(i) i.Text = Path.GetFileName(page))
+                           listed = Dialogs.Pump(5, Function() view.Items.Cast(Of ListViewItem)().Any(Function(i) i.Text = Path.GetFileName(page)))
                            Dialogs.Controls(f).Where(Function(c) c.GetType() Is GetType(ComboBox)).Last().Text = Path.GetFileName(page)
                            Dialogs.Controls(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                        End Sub
