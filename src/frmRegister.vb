@@ -35,8 +35,7 @@ Public Class frmRegister
             ' checked after a restart.
             ' The trial prompt leaves the main form disabled, and a disabled form ignores Close on Mono.
             frmMain.Enabled = True
-            frmMain.Enabled = True
-        frmMain.Close()
+            frmMain.Close()
 
         End If
     End Sub
