@@ -4,7 +4,6 @@ Imports braneDor.ModMain
 ''' Catch A Movie (frmCatch), opened from the streamer's Options menu behind the trial gate.
 ''' </summary>
 Public Class CatchAMovieTests
-    Private ReadOnly F As braneDor.My.MyProject.MyForms = braneDor.My.MyProject.Forms
 
     <Fact>
     Public Sub GoPlaysThePastedLinkInTheMainBrowserAndSaveKeepsItInMyLinks()
@@ -13,29 +12,29 @@ Public Class CatchAMovieTests
             If File.Exists(DataPath() & name) Then Kill(DataPath() & name)
         Next
         Dim link = "http://videosites.example/movie.htm?a=1&b=2"
-        F.frmStreamer.Show()
-        F.frmStreamer.CATCH_A_MOVIE.PerformClick()
-        Assert.True(F.frmCatch.Visible)
-        F.frmMain.WindowState = FormWindowState.Minimized
-        F.frmMain.btnRip.ForeColor = Color.Yellow
-        F.frmCatch.cmbUrl.Text = link
-        F.frmCatch.GO.PerformClick()
+        Forms.frmStreamer.Show()
+        Forms.frmStreamer.CATCH_A_MOVIE.PerformClick()
+        Assert.True(Forms.frmCatch.Visible)
+        Forms.frmMain.WindowState = FormWindowState.Minimized
+        Forms.frmMain.btnRip.ForeColor = Color.Yellow
+        Forms.frmCatch.cmbUrl.Text = link
+        Forms.frmCatch.GO.PerformClick()
         ' The search for a stream is cancelled and the main window comes back with the link.
-        Assert.Equal(Color.Lime, F.frmMain.btnRip.ForeColor)
-        Assert.Equal(FormWindowState.Normal, F.frmMain.WindowState)
-        Assert.Same(F.frmMain.brwMain, theBrowser)
+        Assert.Equal(Color.Lime, Forms.frmMain.btnRip.ForeColor)
+        Assert.Equal(FormWindowState.Normal, Forms.frmMain.WindowState)
+        Assert.Same(Forms.frmMain.brwMain, theBrowser)
         Assert.Contains("CAM Played " & link, sRunLog)
 
-        Assert.True(F.frmCatch.PlayLater.Available)
-        F.frmCatch.PlayLater.PerformClick()
-        F.frmCatch.cmbSave.Text = "Movie <1>"
-        F.frmCatch.SAVE.PerformClick()
+        Assert.True(Forms.frmCatch.PlayLater.Available)
+        Forms.frmCatch.PlayLater.PerformClick()
+        Forms.frmCatch.cmbSave.Text = "Movie <1>"
+        Forms.frmCatch.SAVE.PerformClick()
         Dim entry = "<a href=""http://videosites.example/movie.htm?a=1&amp;b=2""><h4><font color=""white"">Movie &lt;1&gt;</font></h4></a>"
         Assert.Equal(entry, File.ReadAllText(DataPath() & "\SITEQueue.txt").TrimEnd())
         Assert.Contains("<body bgColor=""black""><font color=""white"">" & entry & "</font></body></html>", File.ReadAllText(DataPath() & "\SITEQueue.htm"))
-        Assert.True(F.frmCatch.GO.Available And Not F.frmCatch.SAVE.Available)
-        F.frmCatch.Close()
-        F.frmStreamer.Close()
-        F.fTip.Close()
+        Assert.True(Forms.frmCatch.GO.Available And Not Forms.frmCatch.SAVE.Available)
+        Forms.frmCatch.Close()
+        Forms.frmStreamer.Close()
+        Forms.fTip.Close()
     End Sub
 End Class

@@ -7,7 +7,6 @@ Imports braneDor.ModRipper
 ''' small file that the test serves on a free loopback port.
 ''' </summary>
 Public Class DownloadTests
-    Private ReadOnly F As braneDor.My.MyProject.MyForms = braneDor.My.MyProject.Forms
 
     Private Shared Function FreePort() As Integer
         Dim l As New Sockets.TcpListener(IPAddress.Loopback, 0)
@@ -18,7 +17,7 @@ Public Class DownloadTests
 
     ''' <summary>Opens the downloader and waits until it has closed itself.</summary>
     Private Function Download() As frmDownloader
-        Download = F.frmDownloader
+        Download = Forms.frmDownloader
         Download.Show()
         Dim deadline = Now.AddSeconds(20)
         While Application.OpenForms.OfType(Of frmDownloader)().Any() And Now < deadline

@@ -5,11 +5,10 @@ Imports braneDor.ModMain
 ''' runs the start-up and the refused trial).
 ''' </summary>
 Public Class MainWindowTests
-    Private ReadOnly F As braneDor.My.MyProject.MyForms = braneDor.My.MyProject.Forms
 
     <Fact>
     Public Sub ShowMainYouTubeAndMoviesAndTVSwitchThePanels()
-        With F.frmMain
+        With Forms.frmMain
             .YOUTUBE.PerformClick()
             Assert.Equal(DockStyle.Fill, .pnlYouTube.Dock)
             Assert.Same(.brwYouTube, theBrowserTOZOOM)
@@ -23,21 +22,21 @@ Public Class MainWindowTests
             Assert.Equal(DockStyle.None, .pnlMovies_and_TV.Dock)
             Assert.Equal("braneDor Desktop - MAIN + Content Search + Options", .Text)
         End With
-        F.frmGoogleSearch.Close()
-        F.fTip.Close()
+        Forms.frmGoogleSearch.Close()
+        Forms.fTip.Close()
     End Sub
 
     <Fact>
     Public Sub OpeningASiteLogsItsEvalLine()
-        F.frmMain.btnVioozSite.PerformClick()
+        Forms.frmMain.btnVioozSite.PerformClick()
         Assert.EndsWith(" - Selected Viooz HD Site" & vbCrLf, sRunLog)
         Assert.Equal("http://viooz.ac/movies/", sLastSelected)
-        Assert.Equal(DockStyle.Fill, F.frmMain.pnlVideoStream.Dock)
+        Assert.Equal(DockStyle.Fill, Forms.frmMain.pnlVideoStream.Dock)
     End Sub
 
     <Fact>
     Public Sub PreNavBlocksAndCountsAdsAndRoutesYouTubeAndStreamingHosts()
-        With F.frmMain
+        With Forms.frmMain
             bUserSiteEntered = False
             BLOCKEDCNT = 0
             Assert.True(.PreNav("http://ads.example.com/banner"))
@@ -55,14 +54,14 @@ Public Class MainWindowTests
             Using d As New Dialogs()
                 .PreNav("http://stagevu.com/video/abc")
             End Using
-            Assert.True(F.frmStreamer.Visible)
-            Assert.Equal("CLICK HERE TO ATTEMPT TO RECORD AN ACTIVE VIDEO STREAM", F.frmStreamer.lblRecStatus.Text)
-            F.frmStreamer.Close()
+            Assert.True(Forms.frmStreamer.Visible)
+            Assert.Equal("CLICK HERE TO ATTEMPT TO RECORD AN ACTIVE VIDEO STREAM", Forms.frmStreamer.lblRecStatus.Text)
+            Forms.frmStreamer.Close()
 
             ' Links on none of the lists open in the main browser unless the user entered the site.
             Assert.False(.PreNav("http://unlisted.example/page"))
         End With
-        F.fTip.Close()
+        Forms.fTip.Close()
     End Sub
 
     <Fact>
@@ -73,7 +72,7 @@ Public Class MainWindowTests
         Next
         Using d As New Dialogs()
             AddSiteLink("A Film", "http://veehd.com/video/1")
-            F.frmMain.AddCatchAMovie("", "http://stagevu.com/video/2")
+            Forms.frmMain.AddCatchAMovie("", "http://stagevu.com/video/2")
         End Using
         Dim htm = File.ReadAllText(DataPath() & "\SITEQueue.htm")
         Assert.StartsWith("<html>", htm)
@@ -81,23 +80,23 @@ Public Class MainWindowTests
         Assert.Contains("<a href=""http://stagevu.com/video/2""><h4><font color=""white"">My Movie - UNTITLED</font></h4></a></font></body></html>", htm)
         Assert.DoesNotContain("<html>", File.ReadAllText(DataPath() & "\SITEQueue.txt"))
 
-        F.frmMain.btnShowSiteLinks.PerformClick()
-        Assert.True(F.frmMyLinks.Visible)
-        F.frmMyLinks.Close()
+        Forms.frmMain.btnShowSiteLinks.PerformClick()
+        Assert.True(Forms.frmMyLinks.Visible)
+        Forms.frmMyLinks.Close()
 
         Using d As New Dialogs(DialogResult.Yes)
-            F.frmMain.btnClearSiteLinks.PerformClick()
+            Forms.frmMain.btnClearSiteLinks.PerformClick()
             Assert.False(File.Exists(DataPath() & "\SITEQueue.htm"))
             Assert.False(File.Exists(DataPath() & "\SITEQueue.txt"))
-            F.frmMain.btnShowSiteLinks.PerformClick()
+            Forms.frmMain.btnShowSiteLinks.PerformClick()
             Assert.Equal("You have not added any links to the My Links watch list to show.", d.Texts.Last())
         End Using
-        Assert.False(F.frmMyLinks.Visible)
+        Assert.False(Forms.frmMyLinks.Visible)
     End Sub
 
     <Fact>
     Public Sub TheZoomSliderSetsItsLabel()
-        With F.frmMain
+        With Forms.frmMain
             Dim texts As New List(Of String)
             AddHandler .lblZoom.TextChanged, Sub() texts.Add(.lblZoom.Text)
             .ZOOMSLIDE.Value = 150
@@ -112,30 +111,30 @@ Public Class MainWindowTests
     Public Sub AppTipsToggle()
         bAppTips = True
         Using d As New Dialogs()
-            F.frmMain.btnAppTips.PerformClick()
+            Forms.frmMain.btnAppTips.PerformClick()
             Assert.False(bAppTips)
-            Assert.Equal("APP TIPS are OFF", F.frmMain.btnAppTips.Text)
-            F.frmMain.btnAppTips.PerformClick()
+            Assert.Equal("APP TIPS are OFF", Forms.frmMain.btnAppTips.Text)
+            Forms.frmMain.btnAppTips.PerformClick()
             Assert.True(bAppTips)
-            Assert.Equal("APP TIPS are ON", F.frmMain.btnAppTips.Text)
+            Assert.Equal("APP TIPS are ON", Forms.frmMain.btnAppTips.Text)
             Assert.StartsWith("APP TIPS are now OFF", d.Texts(0))
         End Using
     End Sub
 
     <Fact>
     Public Sub FeedbackTextReachesTheRunLog()
-        F.frmMain.btnShowFeedback.PerformClick()
-        Assert.True(F.frmFeedback.Visible)
-        F.frmFeedback.txtFeedBack.Text = "Works well"
-        F.frmFeedback.btnSubmitFeedback.PerformClick()
+        Forms.frmMain.btnShowFeedback.PerformClick()
+        Assert.True(Forms.frmFeedback.Visible)
+        Forms.frmFeedback.txtFeedBack.Text = "Works well"
+        Forms.frmFeedback.btnSubmitFeedback.PerformClick()
         Assert.EndsWith(" - FEEDBACK: Works well" & vbCrLf, sRunLog)
-        Assert.False(F.frmFeedback.Visible)
+        Assert.False(Forms.frmFeedback.Visible)
     End Sub
 
     <Fact>
     Public Sub ClearingTheCacheAsksFirst()
         Using d As New Dialogs(DialogResult.No)
-            F.frmMain.CLEARCACHE.PerformClick()
+            Forms.frmMain.CLEARCACHE.PerformClick()
             Assert.StartsWith("If the recording process has been working for you", d.Texts.Single())
         End Using
         Assert.DoesNotContain("CLEARTHECACHE performed", "" & sRunLog)
@@ -144,14 +143,14 @@ Public Class MainWindowTests
     <Fact>
     Public Sub GoogleRetrySearchesTheSiteAgainWithTheEditedText()
         GOOGLE_ParmType = "Actor"
-        With F.frmGoogleSearch
+        With Forms.frmGoogleSearch
             .cmbSelectSupportedSite.Text = "viooz.ac"
             .txtGOOGLE_LINK_STRING.Text = "Tom Hanks"
             .btnGOOGLE_RETRY.Visible = True
             .btnGOOGLE_RETRY.PerformClick()
             Assert.EndsWith(" - GOOGLE Search: viooz.ac : Actor" & vbCrLf, sRunLog)
         End With
-        F.frmGoogleSearch.Close()
+        Forms.frmGoogleSearch.Close()
         GOOGLE_ParmType = "NOTSET"
     End Sub
 End Class

@@ -12,7 +12,6 @@ Imports braneDor.ModRipper
 ''' </summary>
 Public Class RecordTests
     Implements IDisposable
-    Private ReadOnly F As braneDor.My.MyProject.MyForms = braneDor.My.MyProject.Forms
     Private ReadOnly cacheFile As String
     Private ReadOnly oldTIF As String = sTIF, oldStorage As String = DefaultStorage, oldStartUp As Boolean = bStartUp
 
@@ -31,36 +30,36 @@ Public Class RecordTests
 
     ''' <summary>The user opens the record status and clicks Start Recording.</summary>
     Private Sub StartRecording()
-        F.frmStreamer.Show()
-        F.frmStreamer.lblRecStatus.PerformClick()
-        Assert.True(F.frmStreamer.btnStartRecording.Available)
-        F.frmStreamer.btnStartRecording.PerformClick()
-        Assert.Equal(Color.Yellow, F.frmMain.btnRip.ForeColor)
-        Assert.True(F.frmMain.timNewVid.Enabled)
+        Forms.frmStreamer.Show()
+        Forms.frmStreamer.lblRecStatus.PerformClick()
+        Assert.True(Forms.frmStreamer.btnStartRecording.Available)
+        Forms.frmStreamer.btnStartRecording.PerformClick()
+        Assert.Equal(Color.Yellow, Forms.frmMain.btnRip.ForeColor)
+        Assert.True(Forms.frmMain.timNewVid.Enabled)
     End Sub
 
     ''' <summary>The search finds the stream, frmNewVid asks for a name, Yes records it.</summary>
     Private Sub FindStream(ByVal name As String)
         File.WriteAllBytes(cacheFile, New Byte(599999) {})
         StartRecording()
-        Tick(F.frmMain.timNewVid)
-        Assert.Equal(1.0, F.frmNewVid.Opacity)
-        Assert.Equal(".FLV Active Video Stream was Detected", F.frmNewVid.lblAction.Text)
-        F.frmNewVid.NewVidSaveAs.Text = name
-        F.frmNewVid.btnYes.PerformClick()
+        Tick(Forms.frmMain.timNewVid)
+        Assert.Equal(1.0, Forms.frmNewVid.Opacity)
+        Assert.Equal(".FLV Active Video Stream was Detected", Forms.frmNewVid.lblAction.Text)
+        Forms.frmNewVid.NewVidSaveAs.Text = name
+        Forms.frmNewVid.btnYes.PerformClick()
         ' The hand-off's CancelRip deleted the cache file, which IE would hold locked while it
         ' streams; here the stream is written again.
         File.WriteAllBytes(cacheFile, New Byte(599999) {})
-        Tick(F.frmMain.timNewVid)
-        Assert.Equal(Color.Crimson, F.frmMain.btnRip.ForeColor)
-        Assert.Equal(cacheFile.Replace("/AB12CD34/", "\AB12CD34\"), F.frmMain.lvwCapture.Items(0).SubItems(6).Text)
-        Assert.False(F.frmMain.timNewVid.Enabled)
+        Tick(Forms.frmMain.timNewVid)
+        Assert.Equal(Color.Crimson, Forms.frmMain.btnRip.ForeColor)
+        Assert.Equal(cacheFile.Replace("/AB12CD34/", "\AB12CD34\"), Forms.frmMain.lvwCapture.Items(0).SubItems(6).Text)
+        Assert.False(Forms.frmMain.timNewVid.Enabled)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        F.frmMain.timRefresh.Enabled = False
-        F.frmStreamer.Close()
-        F.fTip.Close()
+        Forms.frmMain.timRefresh.Enabled = False
+        Forms.frmStreamer.Close()
+        Forms.fTip.Close()
         Directory.Delete(sTIF, True)
         Directory.Delete(DefaultStorage, True)
         sTIF = oldTIF
@@ -75,25 +74,25 @@ Public Class RecordTests
         Dim saved = DefaultStorage & "/My Clip.FLV"
         Dim deadline = Now.AddSeconds(20)
         While Not File.Exists(saved) And Now < deadline
-            Tick(F.frmMain.timRefresh)
+            Tick(Forms.frmMain.timRefresh)
         End While
         While Not sRunLog.Contains("VIDEO SAVED TO --> '" & DefaultStorage & "\My Clip.FLV'") And Now < deadline
             Application.DoEvents()
         End While
         Assert.Equal(600000, New FileInfo(saved).Length)
-        Assert.Equal(Color.Lime, F.frmMain.btnRip.ForeColor)
+        Assert.Equal(Color.Lime, Forms.frmMain.btnRip.ForeColor)
     End Sub
 
     <Fact>
     Public Sub CancellingARecordingClearsTheRowDeletesTheCacheFileAndTurnsTheButtonLime()
         FindStream("Cancelled")
         Using d As New Dialogs(DialogResult.Yes)
-            F.frmStreamer.lblRecStatus.PerformClick()
+            Forms.frmStreamer.lblRecStatus.PerformClick()
             Assert.Contains(d.Texts, Function(t) t.StartsWith("WARNING: This action WILL CANCEL YOUR RECORDING"))
         End Using
-        Assert.Equal(0, F.frmMain.lvwCapture.Items.Count)
+        Assert.Equal(0, Forms.frmMain.lvwCapture.Items.Count)
         Assert.False(File.Exists(cacheFile))
-        Assert.Equal(Color.Lime, F.frmMain.btnRip.ForeColor)
+        Assert.Equal(Color.Lime, Forms.frmMain.btnRip.ForeColor)
     End Sub
 
     <Fact>
@@ -102,14 +101,14 @@ Public Class RecordTests
         File.WriteAllBytes(cacheFile, New Byte(999) {})
         StartRecording()
         For i = 1 To 3
-            Tick(F.frmMain.timNewVid)
-            Assert.StartsWith("LOOKING FOR RECORDABLE STREAM: Re-Start Recording if necessary - " & i, F.frmStreamer.lblRecStatus.Text)
-            Assert.True(F.frmMain.timNewVid.Enabled)
+            Tick(Forms.frmMain.timNewVid)
+            Assert.StartsWith("LOOKING FOR RECORDABLE STREAM: Re-Start Recording if necessary - " & i, Forms.frmStreamer.lblRecStatus.Text)
+            Assert.True(Forms.frmMain.timNewVid.Enabled)
         Next
-        Tick(F.frmMain.timNewVid)
-        Assert.StartsWith("STREAM NOT FOUND", F.frmStreamer.lblRecStatus.Text)
-        Assert.Equal(Color.Lime, F.frmMain.btnRip.ForeColor)
-        Assert.False(F.frmMain.timNewVid.Enabled)
-        Assert.Equal(0, F.frmMain.lvwCapture.Items.Count)
+        Tick(Forms.frmMain.timNewVid)
+        Assert.StartsWith("STREAM NOT FOUND", Forms.frmStreamer.lblRecStatus.Text)
+        Assert.Equal(Color.Lime, Forms.frmMain.btnRip.ForeColor)
+        Assert.False(Forms.frmMain.timNewVid.Enabled)
+        Assert.Equal(0, Forms.frmMain.lvwCapture.Items.Count)
     End Sub
 End Class

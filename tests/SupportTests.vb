@@ -11,7 +11,7 @@ Public Class SupportTests
         SupportFilesInDataPath()
         Dim clip = Path.Combine(Path.GetTempPath(), "R&B clip " & Guid.NewGuid().ToString("N") & ".mp4")
         File.WriteAllBytes(clip, New Byte(99) {})
-        Dim player = braneDor.My.MyProject.Forms.frmPlayer
+        Dim player = Forms.frmPlayer
         Using d As New Dialogs(DialogResult.OK)
             d.Choose = Sub(f)
                            ' Mono's file dialog: the file name box follows the file type box; Open reads it.
@@ -31,7 +31,7 @@ Public Class SupportTests
     <Fact>
     Public Sub FullScreenAndBackRunDcExe()
         SupportFilesInDataPath()
-        Dim main = braneDor.My.MyProject.Forms.frmMain
+        Dim main = Forms.frmMain
         Using d As New Dialogs(DialogResult.OK)
             main.MAXSCREEN.PerformClick()
             Assert.True(bMAXEDSCREEN)
@@ -67,7 +67,7 @@ Public Class SupportTests
                            Dialogs.Controls(f).Where(Function(c) c.GetType() Is GetType(ComboBox)).Last().Text = Path.GetFileName(page)
                            Dialogs.Controls(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                        End Sub
-            braneDor.My.MyProject.Forms.frmMain.SelectBackgroundMusic.PerformClick()
+            Forms.frmMain.SelectBackgroundMusic.PerformClick()
         End Using
         Assert.True(listed)
         Assert.Contains("TURNED ON BACKGROUND MUSIC: ", sRunLog)
