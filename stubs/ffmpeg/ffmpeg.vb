@@ -1,10 +1,11 @@
-' Stands in for ffmpeg.exe, the converter that frmConvert runs from SupportFiles: it hands the conversion on to Debian's ffmpeg (/usr/bin/ffmpeg, 5.1), turning the old options of the presets in frmConvert.GetFFMpegParams into what that ffmpeg takes, and ends when it has ended.
+' Stands in for ffmpeg.exe, the converter that frmConvert runs from SupportFiles: it hands the conversion on to Debian's ffmpeg (/usr/bin/ffmpeg, 5.1), turning the old options of the presets in frmConvert.GetFFMpegParams into what that ffmpeg takes, and ends when it has ended, or when Cancel has ended it (see below).
 Module FFmpeg
 
     Function Main(ByVal args() As String) As Integer
         ' -nostdin: started hidden, as on Windows, it has no console to read keys from.
         Dim opts As New Collections.Generic.List(Of String) From {"-nostdin"}
         Dim alpha As String = "0"
+        Dim input As String = ""
         Dim i As Integer = 0
         Do While i < args.Length
             Dim a As String = args(i)
@@ -31,6 +32,9 @@ Module FFmpeg
                     Else
                         opts.Add("1")
                     End If
+                Case "-i"
+                    input = IO.Path.GetFullPath(v)
+                    opts.Add(a) : opts.Add(v) : i += 1
                 Case "-mv0"
                     opts.Add("-mpv_flags") : opts.Add("+mv0")
                 Case "-aic"
@@ -62,7 +66,13 @@ Module FFmpeg
         ff.StartInfo.Arguments = """" & String.Join(""" """, opts) & """"
         ff.StartInfo.UseShellExecute = False
         ff.Start()
-        ff.WaitForExit()
+        ' Cancel: frmConvert.FFMPEG_CLEANUP kills only a process named ffmpeg whose main module is
+        ' FFMPEG.EXE and whose window title is "", which on Mono neither this stand-in nor Debian's
+        ' ffmpeg is. Right after its kill loop it deletes the working input file given with -i, so
+        ' that is where Cancel reaches this stand-in: once the file is gone, the conversion is ended.
+        Do Until ff.WaitForExit(250)
+            If Not IO.File.Exists(input) Then ff.Kill() : ff.WaitForExit() : Exit Do
+        Loop
         Return ff.ExitCode
     End Function
 
