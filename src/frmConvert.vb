@@ -79,7 +79,7 @@ Public Class frmConvert
             OpenMedia.InitialDirectory = DefaultStorage
             OpenMedia.Filter = "*.*|*.*"
             If OpenMedia.ShowDialog() = Windows.Forms.DialogResult.OK And OpenMedia.FileName <> "" Then
-                OpenMedia.OpenFile()
+                OpenMedia.OpenFile().Close()
                 sJustFilename = Path.GetFileName(OpenMedia.FileName)
                 sFileWithPathname = OpenMedia.FileName
                 TS_FILENAME_TO_CONVERT_label.Text = sJustFilename
@@ -141,6 +141,8 @@ Public Class frmConvert
                 Exit Sub
             End If
 
+            ' Clears any cancel left over from an earlier run, before a cancel of this run can come.
+            bUserClickedCancel = False
             btnConvertSingle.Enabled = False
             btnConvertBatch.Enabled = False
             TS_SELECT_FILE_TO_CONVERT_button.Visible = False
@@ -168,9 +170,6 @@ Public Class frmConvert
                 convert()
             End If
         End If
-        ' Clears any cancel left over from an earlier run. It runs after convert() returns, while
-        ' the conversion itself goes on under the timer.
-        bUserClickedCancel = False
     End Sub
 
 #End Region
@@ -271,9 +270,11 @@ Public Class frmConvert
                     frmMain.WindowState = FormWindowState.Normal
                     Me.Close()
                 End If
-                ' Must come after the copy above, because cleanup deletes the working output file.
-                FFMPEG_CLEANUP()
             End If
+            ' Must come after the copy above, because cleanup deletes the working output file, and
+            ' before a batch moves on to the next file's name.
+            FFMPEG_CLEANUP()
+            If IsDisposed Then Exit Sub
 
             If bConvertFolder Then
                 If ix < UBound(sDirInfo, 1) Then
@@ -281,7 +282,7 @@ Public Class frmConvert
                     ChDir(DataPath)
                     sJustFilename = sDirInfo(ix).Name
                     sFileWithPathname = FolderBrowser.SelectedPath & "\" & sJustFilename
-                    TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(MinuteCnt / 60).ToString & ":" & (MinuteCnt - Int(MinuteCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix - 1).ToString
+                    TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(MinuteCnt / 60).ToString & ":" & (MinuteCnt - Int(MinuteCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix).ToString
                     If Not bUserClickedCancel Then
                         convert()
                     Else
@@ -490,7 +491,7 @@ Public Class frmConvert
                 sConvertParams = "-f dvd -vcodec mpeg2video -r 29.97 -s 352x480 -aspect 4:3 -b 4000kb -mbd rd -trellis -mv0 -cmp 2 -subcmp 2 -acodec mp2 -ab 192kb -ar 48000 -ac 2"
             Case "DVD PAL (MPG)"
                 sConvertExt = "mpg"
-                sConvertParams = "-f dvd -target ntsc-dvd -r 29.97 -s 720x480 -aspect 4:3 -b 8000kb -mbd rd -trellis -mv0 -cmp 0 -subcmp 2"
+                sConvertParams = "-f dvd -target pal-dvd -r 25 -s 720x576 -aspect 4:3 -b 8000kb -mbd rd -trellis -mv0 -cmp 0 -subcmp 2"
             Case "VCD (MPG)"
                 sConvertExt = "mpg"
                 sConvertParams = "-f vcd -target ntsc-vcd -mbd rd -trellis -mv0 -cmp 0 -subcmp 2"
