@@ -135,13 +135,13 @@ Partial Public Class frmMain
             With lvwCapture.Items(0)
 
                 If My.Computer.FileSystem.FileExists(.SubItems(6).Text) Then
-                    .SubItems(4).Text = Format(FileLen(.SubItems(6).Text), "###,###,###") ' File size in bytes
+                    .SubItems(4).Text = Format(FileLen(.SubItems(6).Text), "###,###,##0") ' File size in bytes
                     ' Growth since the last tick means data is still arriving, so the idle
                     ' countdown is reset to 30.
                     If CLng(.SubItems(1).Text) < CLng(.SubItems(4).Text) Then
                         .SubItems(1).Text = .SubItems(4).Text
                         Try
-                            .SubItems(4).Text = Format(FileLen(.SubItems(6).Text), "###,###,###")
+                            .SubItems(4).Text = Format(FileLen(.SubItems(6).Text), "###,###,##0")
                         Catch
                             Err.Clear()
                             .SubItems(4).Text = 0
@@ -210,7 +210,7 @@ Partial Public Class frmMain
             ' DownloadFile is called without the overwrite flag, so a file left from the previous
             ' lookup must be deleted first.
             If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_x.txt") Then Kill(TmpPath & "\VQ_x.txt")
-            My.Computer.Network.DownloadFile("http://www.omdbapi.com?i=&t=" & Trim(Mid(sVidTitle, 1, nPos)) & "&y=" & Replace(Mid(sVidTitle, nPos + 2), ")", ""), TmpPath & "\VQ_x.txt")
+            My.Computer.Network.DownloadFile("http://www.omdbapi.com?i=&t=" & System.Net.WebUtility.UrlEncode(Trim(Mid(sVidTitle, 1, nPos))) & "&y=" & Replace(Mid(sVidTitle, nPos + 2), ")", ""), TmpPath & "\VQ_x.txt")
             ' sVideoInfo is ByVal, so the response text never reaches the caller.
             sVideoInfo = sResult(TmpPath & "\VQ_x.txt")
             If InStr(sVideoInfo, "Movie not found") > 0 Then

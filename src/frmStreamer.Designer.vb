@@ -368,7 +368,7 @@ Partial Class frmStreamer
         'RECORDING_RESTART
         '
         Me.RECORDING_RESTART.BackColor = System.Drawing.Color.Black
-        Me.RECORDING_RESTART.ForeColor = System.Drawing.Color.Black
+        Me.RECORDING_RESTART.ForeColor = System.Drawing.Color.White
         Me.RECORDING_RESTART.Name = "RECORDING_RESTART"
         Me.RECORDING_RESTART.Size = New System.Drawing.Size(451, 26)
         Me.RECORDING_RESTART.Text = "RE-START RECORDING"

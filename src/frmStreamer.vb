@@ -229,6 +229,7 @@ Public Class frmStreamer
     Private Sub CANCEL_RECORDING_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CANCEL_RECORDING.Click
         On Error Resume Next
         If bIsRipping() Then Exit Sub
+        CancelRip()
         eval("frmStreamer Record Status clicked - canceled rip")
         frmSave.Close()
 
@@ -265,7 +266,7 @@ Public Class frmStreamer
             If InStr(brwFlv.DocumentText.ToString, "Public Timeline") > 0 Then
                 If My.Computer.FileSystem.FileExists(TmpPath & "\vli.htm") Then Kill(TmpPath & "\vli.htm")
 
-                My.Computer.Network.DownloadFile("http://media-portal.example/braneDor/VEEHD_LOGIN.asp?sTitle=" & brwFlv.DocumentTitle.ToString & "&sRef=" & brwFlv.Url.ToString, _
+                My.Computer.Network.DownloadFile("http://media-portal.example/braneDor/VEEHD_LOGIN.asp?sTitle=" & System.Net.WebUtility.UrlEncode(brwFlv.DocumentTitle.ToString) & "&sRef=" & System.Net.WebUtility.UrlEncode(brwFlv.Url.ToString), _
                 TmpPath & "\vli.htm")
 
 
@@ -811,10 +812,10 @@ Public Class frmStreamer
     ''' 50 to 250 range is passed as the zoom percent.
     ''' </summary>
     Sub setZOOM()
+        Dim StagingBrowserTOZOOM As MyWebBrowser
+        StagingBrowserTOZOOM = theBrowserTOZOOM
         Try
             Dim ThisZoom As String = ZOOMSLIDE.Value
-            Dim StagingBrowserTOZOOM As MyWebBrowser
-            StagingBrowserTOZOOM = theBrowserTOZOOM
             theBrowserTOZOOM = brwFlv
             lblZoom.Text = ThisZoom.ToString & "%"
             ' ActiveXInstance is an Object, so ExecWB is a late-bound call. Any COM failure lands
@@ -824,6 +825,7 @@ Public Class frmStreamer
             Application.DoEvents()
             theBrowserTOZOOM = StagingBrowserTOZOOM
         Catch ex As Exception
+            theBrowserTOZOOM = StagingBrowserTOZOOM
             lblZoom.Text = "ERROR"
             Err.Clear()
         End Try

@@ -126,9 +126,9 @@ Module ModRipper
         strfDir = Dir(Dirpath, vbDirectory Or vbHidden Or vbSystem Or vbArchive)
         While True
             My.Application.DoEvents()
-            ' The scan ends at an empty name or at any entry FileExists rejects, and that includes
-            ' directories.
-            If strfDir = "" Or Not My.Computer.FileSystem.FileExists(Dirpath & strfDir) = True Then Exit While
+            ' The scan ends at an empty name or at an entry that is gone; directories are passed over
+            ' below.
+            If strfDir = "" Or Not (My.Computer.FileSystem.FileExists(Dirpath & strfDir) Or My.Computer.FileSystem.DirectoryExists(Dirpath & strfDir)) Then Exit While
             strROUTE = ""
             If (GetAttr(Dirpath & strfDir) And vbDirectory) <> vbDirectory Then
                 My.Application.DoEvents()
@@ -160,11 +160,11 @@ Module ModRipper
                     End If
                 ElseIf Mid(UCase(Dirpath & strfDir), Len(Dirpath & strfDir) - 3, 4) = ".AVI" Then
                     '=================================================
-                    '== Get Any Other FLV YouTube
+                    '== Get Any Other AVI
                     '=================================================
-                    strROUTE = "Tmp FLV "
-                    strTypeCat = "FLV Type"
-                    sExt = ".FLV"
+                    strROUTE = "Tmp AVI "
+                    strTypeCat = "AVI Type"
+                    sExt = ".AVI"
                     MinSize = 1000 ' 1,000 bytes
                 ElseIf Mid(UCase(Dirpath & strfDir), Len(Dirpath & strfDir) - 3, 4) = ".FLV" Then
                     '=================================================
@@ -234,7 +234,7 @@ Module ModRipper
                             ' Subitem 6 holds the full cache path that CancelRip deletes.
                             SubItem.SubItems.Add(Dirpath & strfDir) ' Hope that the next time you startup or shutdown the computer or refresh the page enough time hasgone to load the movie completely
                             SubItem.SubItems.Add(5) ' tells you whehter sour YOuTube or not 
-                            SubItem.SubItems.Add(TmpPath & strROUTE & tmpName) 'temp name - Don't want to mix names to users' file system names 
+                            SubItem.SubItems.Add(TmpPath & "\" & strROUTE & tmpName) 'temp name - Don't want to mix names to users' file system names 
                             SubItem.SubItems.Add(strfDir) 'Is is a Flash Player Video
 
                             ' If the name is only the extension, for example ".MP4", use the cache
@@ -295,7 +295,7 @@ Module ModRipper
         strfDir = Dir(Dirpath, vbArchive Or vbHidden Or vbSystem Or vbDirectory)
         While True
             My.Application.DoEvents()
-            If strfDir = "" Or Not My.Computer.FileSystem.FileExists(Dirpath & strfDir) = True Then Exit While
+            If strfDir = "" Or Not (My.Computer.FileSystem.FileExists(Dirpath & strfDir) Or My.Computer.FileSystem.DirectoryExists(Dirpath & strfDir)) Then Exit While
             If (GetAttr(Dirpath & strfDir) And vbDirectory) <> vbDirectory Then
                 ' Deletes names that contain VIDEOPLAYBACK or GET_VIDEO, names exactly 35
                 ' characters long, names containing ".caml" (this test is case-sensitive), and the
@@ -405,6 +405,7 @@ Module ModRipper
             myHttpWebRequest = System.Net.HttpWebRequest.Create("http://127.0.0.1:4001/megavideo/megavideo.caml?videoid=" & Link & "")
             myHttpWebResponse = myHttpWebRequest.GetResponse()
             ContentLength = myHttpWebResponse.ContentLength
+            myHttpWebResponse.Close()
 
             Return ContentLength
         Catch ex As Exception

@@ -96,6 +96,28 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub AStreamListedAfterAFolderIsFoundToo()
+        ' Dir lists the cache folder in the file system's order: folders are added until one
+        ' comes before the stream.
+        File.WriteAllBytes(cacheFile, New Byte(599999) {})
+        Dim n = 0
+        Do
+            Directory.CreateDirectory(sTIF & "/AB12CD34/folder" & n)
+            n += 1
+        Loop Until Directory.Exists(sTIF & "/AB12CD34/" & Dir(sTIF & "\AB12CD34\", FileAttribute.Directory))
+        FindStream("Behind A Folder")
+    End Sub
+
+    <Fact>
+    Public Sub CancelRecordingInTheOptionsMenuStopsTheSearch()
+        File.WriteAllBytes(cacheFile, New Byte(999) {})
+        StartRecording()
+        Forms.frmStreamer.CANCEL_RECORDING.PerformClick()
+        Assert.Equal(Color.Lime, Forms.frmMain.btnRip.ForeColor)
+        Assert.False(Forms.frmMain.timNewVid.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub AfterFourTriesWithoutAStreamTheStreamerSaysStreamNotFound()
         ' Smaller than the 500,000 bytes a YouTube FLV stream must exceed.
         File.WriteAllBytes(cacheFile, New Byte(999) {})
