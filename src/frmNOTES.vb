@@ -18,8 +18,12 @@ Public Class frmNOTES
            lblHelpTitle.Text <> "GLOWGAZE" And _
            lblHelpTitle.Text <> "AD IGNORE !" And _
            lblHelpTitle.Text <> "PRIMEWIRE.AG" And _
-           lblHelpTitle.Text <> "End of Content" Then
+           lblHelpTitle.Text <> "End of Content" And _
+           lblHelpTitle.Text <> "WELCOME - Getting Started" And _
+           lblHelpTitle.Text <> "INTERNET STREAMER & RECORDER HELP" Then
 
+            ' Only the first activation of a showing places the note and fades it in.
+            If Me.timRefresh.Enabled Then Exit Sub
             Dim pt As New Point(Cursor.Position)
             Dim pt2 As Object = pt
             Dim p As Point = pt2 'assign pt2 to p
@@ -83,6 +87,6 @@ Public Class frmNOTES
     End Sub
 
     Private Sub frmNOTES_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-
+        Me.timRefresh.Enabled = False
     End Sub
 End Class

@@ -177,6 +177,7 @@ Module ModMain
                             If MsgBox(Err.Description & vbCrLf & vbCrLf & "Cannot Create Default Media Storage folder for braneDor - Video On Demand at: " & vbCrLf & vbCrLf & sDefFolderW & vbCrLf & vbCrLf & "Make sure this disk area is not write protected !Click YES to selecting a new Default Storage area or NO to EXIT.", 4, "braneDor") = MsgBoxResult.No Then
                                 End
                             End If
+                            GoTo 10
                         End Try
                     Loop
                 Else
@@ -431,6 +432,7 @@ Module ModMain
             p.Start()
             Exit Sub
         Catch
+            MsgBox("The download could not be started: " & Err.Description, MsgBoxStyle.Critical)
             Err.Clear()
         End Try
     End Sub
@@ -702,7 +704,7 @@ Module ModMain
                 iEndLoc = InStr(sNameofVideo, "]")
             End If
             sYear = Mid(sNameofVideo, iStartLoc + 1, iEndLoc - iStartLoc - 1)
-            sAPIResp = GetStringResponse("http://www.omdbapi.com?t=" & Trim(Mid(sNameofVideo, 1, iStartLoc - 1)) & "&y=" & sYear, 1000)
+            sAPIResp = GetStringResponse("http://www.omdbapi.com?t=" & System.Net.WebUtility.UrlEncode(System.Net.WebUtility.HtmlDecode(Trim(Mid(sNameofVideo, 1, iStartLoc - 1)))) & "&y=" & sYear, 1000)
             iAPIStart = InStr(1, sAPIResp, "Title" & Chr(34) & ":" & Chr(34))
             If iAPIStart = 0 Then
                 srw.WriteLine("<tr><td align=" & Chr(34) & "center" & Chr(34) & " width=" & Chr(34) & "50%" & Chr(34) & "><br><hr><br><a href=" & Chr(34) & sHREF & Chr(34) & "  target=" & Chr(34) & "_blank" & Chr(34) & " ><h4>" & sNameHtml & "</h4></a><br>")
@@ -825,7 +827,7 @@ Module ModMain
                 sQueue = sResult(DataPath() & "\SITEQueue.txt")
             End If
 
-            sQueue = sQueue & "<a href=" & Chr(34) & sLink & Chr(34) & "><h4><font color=" & Chr(34) & "white" & Chr(34) & ">" & sTitle & "</font></h4></a>"
+            sQueue = sQueue & "<a href=" & Chr(34) & HtmlText(sLink) & Chr(34) & "><h4><font color=" & Chr(34) & "white" & Chr(34) & ">" & HtmlText(sTitle) & "</font></h4></a>"
 
             sFP = DataPath() & "\SITEQueue.txt"
 
@@ -911,7 +913,7 @@ Module ModMain
         sFileName = System.IO.Path.GetFileName(sApp)
         BrowserKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer\Main\FeatureControl\FEATURE_BROWSER_EMULATION", True)
         If BrowserKey Is Nothing Then
-            eKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer\Main\FeatureControl", True)
+            eKey = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Internet Explorer\Main\FeatureControl")
 
             BrowserKey = eKey.CreateSubKey("FEATURE_BROWSER_EMULATION")
         End If

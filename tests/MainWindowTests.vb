@@ -71,12 +71,12 @@ Public Class MainWindowTests
             File.Delete(q)
         Next
         Using d As New Dialogs()
-            AddSiteLink("A Film", "http://veehd.com/video/1")
+            AddSiteLink("Tom & Jerry ""Live"" <1>", "http://veehd.com/video/1?a=1&b=2")
             Forms.frmMain.AddCatchAMovie("", "http://stagevu.com/video/2")
         End Using
         Dim htm = File.ReadAllText(DataPath() & "\SITEQueue.htm")
         Assert.StartsWith("<html>", htm)
-        Assert.Contains("<a href=""http://veehd.com/video/1""><h4><font color=""white"">A Film</font></h4></a>", htm)
+        Assert.Contains("<a href=""http://veehd.com/video/1?a=1&amp;b=2""><h4><font color=""white"">Tom &amp; Jerry &quot;Live&quot; &lt;1&gt;</font></h4></a>", htm)
         Assert.Contains("<a href=""http://stagevu.com/video/2""><h4><font color=""white"">My Movie - UNTITLED</font></h4></a></font></body></html>", htm)
         Assert.DoesNotContain("<html>", File.ReadAllText(DataPath() & "\SITEQueue.txt"))
 
@@ -119,6 +119,13 @@ Public Class MainWindowTests
             Assert.Equal("APP TIPS are ON", Forms.frmMain.btnAppTips.Text)
             Assert.StartsWith("APP TIPS are now OFF", d.Texts(0))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheWelcomeNoteOpensLargerInTheMiddleOfTheScreen()
+        ShowNotes("WELCOME - Getting Started", "How to get the best video response")
+        Assert.True(Dialogs.Pump(5, Function() Forms.frmNOTES.Width = 800))
+        Assert.Equal(1.0, Forms.frmNOTES.Opacity)
     End Sub
 
     <Fact>

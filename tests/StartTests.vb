@@ -38,6 +38,20 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub AStorageFolderThatCannotBeMadeIsChosenAgain()
+        Dim chosen = NewFolder()
+        ' Not even root can make a folder in /proc.
+        Desktop = "/proc"
+        Using d As New Dialogs()
+            d.Choose = Sub(f) Desktop = chosen
+            BrowseForDefaultStorage()
+            Assert.Single(d.Texts, Function(t) t.Contains("Cannot Create Default Media Storage folder"))
+        End Using
+        Assert.Equal(chosen & "\braneDor Movies", DefaultStorage)
+        Assert.True(Directory.Exists(chosen & "/braneDor Movies/CONVERTED_MEDIA"))
+    End Sub
+
+    <Fact>
     Public Sub StartShowsTheMainWindowThenTheTrialIsRefused()
         SaveSetting("braneDor", "DefaultStorage", "value", NewFolder())
         bStartUp = True

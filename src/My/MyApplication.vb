@@ -12,8 +12,9 @@ Namespace My
         End Sub
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
+            Dim i As Integer = 0
+PingRetry:
             Try
-                Dim i As Integer = 0
                 bInternetConnected = My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping("google.com")
                 My.Application.DoEvents()
                 While (bInternetConnected = False)
@@ -24,6 +25,8 @@ Namespace My
                 End While
             Catch
                 Err.Clear()
+                i = i + 1
+                If i < 25 Then GoTo PingRetry
             End Try
             Try
                 If Not My.Computer.FileSystem.DirectoryExists(TmpPath) Then
@@ -52,8 +55,8 @@ Namespace My
                 eval("STIF: " & sTIF)
                 EmulateIE()
             Catch
-                Err.Clear()
                 eval(Err.Description.ToString)
+                Err.Clear()
                 eval("Error getting OS - STIF - browser version")
             End Try
             Try
@@ -148,9 +151,9 @@ DoUpdate: : Err.Clear()
             Else
                 i += 1
                 If i > 5 Then
-                    Err.Clear()
                     MsgBox("An error occurred checking for a new software update.  Please either try re-starting the program again OR downloading it again from FenleVo.example and re-installing. The program will now close and a browser with the program's download link will open.")
                     eval("ERROR: " & Err.Description & " - ERROR IN UPDATE SOFTWARE.")
+                    Err.Clear()
                     Process.Start("http://www.FenleVo.example/index.htm")
                     EndApp("Update Error - end App")
                 Else
