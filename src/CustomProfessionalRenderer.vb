@@ -1,8 +1,7 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' HL is shared state: each override sets it before calling Hilite, and a selected menu item reuses
-''' whatever brush the previous call left there.
+''' HL is shared state: each override sets it before calling Hilite.
 ''' </summary>
 Class CustomProfessionalRenderer
     Inherits ToolStripProfessionalRenderer
@@ -36,6 +35,7 @@ Class CustomProfessionalRenderer
             End If
         Else
             e.Item.ForeColor = Color.Lime
+            HL = Brushes.Transparent
             Hilite(e)
         End If
 

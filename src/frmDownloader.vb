@@ -38,6 +38,8 @@ Public Class frmDownloader
 
 
         client.DownloadFileAsync(New Uri(RTmp4DownloadLink), DefaultStorage & "\" & sFilename)
+        ' A download that cannot start ends as a failed one, once the form is up.
+        If Err.Number <> 0 Then BeginInvoke(New AsyncCompletedEventHandler(AddressOf OnDownloadComplete), Me, New AsyncCompletedEventArgs(Err.GetException(), False, Nothing))
     End Sub
 
     Private Sub OnDownloadComplete(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)

@@ -6,6 +6,7 @@ Public Class frmGoogleDrive
             killProc("ddmservice")
         End If
 
+        Err.Clear()
         System.Diagnostics.Process.Start("" & sGoogleDriveDL & "")
         ' With On Error Resume Next, a failed launch shows up only through Err.Number.
         If Err.Number > 0 Then

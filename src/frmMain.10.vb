@@ -25,12 +25,11 @@ Partial Public Class frmMain
         link = Replace(link, "%3F", "?")
         link = Replace(link, "%26", "&")
         link = Replace(link, "%3D", "=")
-        ' %0A becomes the marker "LF" so that a line break followed by the start parameter can be
-        ' cut as one piece. The next step then drops every remaining LF, including an uppercase LF
-        ' that was already in the link.
-        link = Replace(link, "%0A", "LF")
-        link = Replace(link, "LF&http.startparam=start", "")
-        link = Replace(link, "LF", "")
+        ' %0A becomes a line break so that a line break followed by the start parameter can be cut
+        ' as one piece. The next step then drops every remaining line break.
+        link = Replace(link, "%0A", vbLf)
+        link = Replace(link, vbLf & "&http.startparam=start", "")
+        link = Replace(link, vbLf, "")
         Return (link)
 
     End Function
@@ -48,8 +47,9 @@ Partial Public Class frmMain
             ' Only the first name is matched ignoring case; the others must match the URL's case
             ' exactly. While the pane shows the "Enter a Page or File Name" page, a link to one of
             ' these pages is started again as a fresh Navigate, the original navigation is
-            ' cancelled, and the URL is kept in sRedditPage.
-            If brwYouTube.DocumentTitle.ToString = "Enter a Page or File Name" And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
+            ' cancelled, and the URL is kept in sRedditPage. The fresh Navigate, already kept there,
+            ' goes through.
+            If brwYouTube.DocumentTitle.ToString = "Enter a Page or File Name" And e.Url.ToString <> sRedditPage And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
                 sRedditPage = e.Url.ToString
                 brwYouTube.Navigate(sRedditPage)
                 e.Cancel = True
@@ -396,9 +396,9 @@ Partial Public Class frmMain
 
     Private Sub cmbYTUrl_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbYTUrl.KeyDown
         On Error Resume Next
-        ' This is checked on every key, not only Enter. Once the text contains one of these hosts,
-        ' the main browser navigates at that keystroke. Only stagevu is matched ignoring case.
-        If InStr(1, cmbYTUrl.Text.ToString, "levidia.ch") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "viooz.ac") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "facebook.com") > 0 Or InStr(1, UCase(cmbYTUrl.Text.ToString), UCase("stagevu.com")) > 0 Or InStr(1, cmbYTUrl.Text.ToString, "veehd.com") > 0 Then
+        ' On Enter, an address on one of these hosts opens in the main browser. Only stagevu is
+        ' matched ignoring case.
+        If e.KeyCode = Keys.Enter And (InStr(1, cmbYTUrl.Text.ToString, "levidia.ch") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "viooz.ac") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "facebook.com") > 0 Or InStr(1, UCase(cmbYTUrl.Text.ToString), UCase("stagevu.com")) > 0 Or InStr(1, cmbYTUrl.Text.ToString, "veehd.com") > 0) Then
             brwMain.Navigate(cmbYTUrl.Text.ToString)
             ShowSelectedVideo()
             Exit Sub

@@ -102,15 +102,15 @@ Partial Public Class frmMain
     ''' </summary>
     Sub SearchAllHosts()
         Dim sSearchName As String = "Watch " & cboSearch.Text & " online"
-        ' The site-restricted queries use the filtered, trimmed title with spaces turned into "+".
-        ' For example, "The Thing" is sent as "The+Thing" followed by the site filter.
-        brwVeeHDSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:veehd.com")
-        brwStageVUSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:stagevu.com")
+        ' The site-restricted queries use the filtered, trimmed title, URL-encoded with spaces turned
+        ' into "+". For example, "The Thing" is sent as "The+Thing" followed by the site filter.
+        brwVeeHDSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:veehd.com")
+        brwStageVUSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:stagevu.com")
         ' The general search uses the unfiltered title wrapped as "Watch <title> online", with no
         ' site filter.
-        brwOnlineSearch.Navigate("http://www.google.com/search?q=" & sSearchName)
-        brwLevidiaSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:levidia.ch")
-        brwVioozSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:viooz.ac")
+        brwOnlineSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(sSearchName))
+        brwLevidiaSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:levidia.ch")
+        brwVioozSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:viooz.ac")
         ' The result buttons appear only after a search has been sent.
         btnShowVeeHD.Visible = True : btnShowStageVU.Visible = True
         btnShowLevidia.Visible = True : btnShowVIOOZ.Visible = True
@@ -425,44 +425,44 @@ Partial Public Class frmMain
     ''' search.
     ''' </summary>
     Private Sub btnGotoViooz_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGotoViooz.Click
-        brwVioozSearch.Navigate("http://viooz.ac/search?q=" & Replace(cboSearch.Text, " ", "+") & "&s=t")
+        brwVioozSearch.Navigate("http://viooz.ac/search?q=" & System.Net.WebUtility.UrlEncode(cboSearch.Text) & "&s=t")
     End Sub
 
     ''' <summary>
     ''' Re-runs the site-restricted search instead of reloading the current page.
     ''' </summary>
     Private Sub btnRefreshViooz_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshViooz.Click
-        brwVioozSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:viooz.ac")
+        brwVioozSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:viooz.ac")
     End Sub
 
     Private Sub btnGotoStageVU_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGotoStageVU.Click
-        brwStageVUSearch.Navigate("http://stagevu.com/search?for=" & cboSearch.Text & "&in=Videos")
+        brwStageVUSearch.Navigate("http://stagevu.com/search?for=" & System.Net.WebUtility.UrlEncode(cboSearch.Text) & "&in=Videos")
     End Sub
 
     ''' <summary>
     ''' Re-runs the site-restricted search instead of reloading the current page.
     ''' </summary>
     Private Sub btnRefreshStageVUSiteSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshStageVUSiteSearch.Click
-        brwStageVUSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:stagevu.com")
+        brwStageVUSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:stagevu.com")
     End Sub
 
     Private Sub btnGotoLevidia_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGotoLevidia.Click
-        brwLevidiaSearch.Navigate("http://www.levidia.ch/search.php?q=" & cboSearch.Text)
+        brwLevidiaSearch.Navigate("http://www.levidia.ch/search.php?q=" & System.Net.WebUtility.UrlEncode(cboSearch.Text))
     End Sub
 
     ''' <summary>
     ''' Re-runs the site-restricted search instead of reloading the current page.
     ''' </summary>
     Private Sub btnRefreshLevidiaSiteSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshLevidiaSiteSearch.Click
-        brwLevidiaSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:levidia.ch")
+        brwLevidiaSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:levidia.ch")
     End Sub
 
     Private Sub btnGotoVeeHD_Click(sender As System.Object, e As System.EventArgs) Handles btnGotoVeeHD.Click
-        brwVeeHDSearch.Navigate("http://veehd.com/search?q=" & cboSearch.Text)
+        brwVeeHDSearch.Navigate("http://veehd.com/search?q=" & System.Net.WebUtility.UrlEncode(cboSearch.Text))
     End Sub
 
     Private Sub btnRefreshVeeHDSiteSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnRefreshVeeHDSiteSearch.Click
-        brwVeeHDSearch.Navigate("http://www.google.com/search?q=" & Replace(Trim(FilteredName(cboSearch.Text)), " ", "+") & "+site:veehd.com")
+        brwVeeHDSearch.Navigate("http://www.google.com/search?q=" & System.Net.WebUtility.UrlEncode(Trim(FilteredName(cboSearch.Text))) & "+site:veehd.com")
     End Sub
 
     Private Sub btnShowFeedback_Click(sender As System.Object, e As System.EventArgs) Handles btnShowFeedback.Click

@@ -290,7 +290,7 @@ Partial Public Class frmMain
             ' CreateBackgroundMusicVideo names its pages ".htm": both cases are listed where file names are case-sensitive.
             OpenMedia.Filter = "(*.HTM)|*.HTM;*.htm"
             If OpenMedia.ShowDialog() = System.Windows.Forms.DialogResult.OK And OpenMedia.FileName <> "" Then
-                OpenMedia.OpenFile()
+                OpenMedia.OpenFile().Close()
                 ' The last four characters are taken in upper case. For example, "song.htm"
                 ' has length 8, so Mid from 5 gives ".HTM". A name ending in ".html" fails
                 ' this test because its last four characters are "HTML".
@@ -564,6 +564,7 @@ Partial Public Class frmMain
     Private Sub REDDIT_TVSHOWS_YOUTUBE_Click(sender As Object, e As EventArgs) Handles REDDIT_TVSHOWS_YOUTUBE.Click
         eval(REDDIT_TVSHOWS_YOUTUBE.Text)
         sRedditPage = "http://www.reddit.com/r/fulltvshowsonyoutube/new/"
+        sPageTitle = REDDIT_TVSHOWS_YOUTUBE.Text
         brwYouTube.Navigate(sRedditPage)
     End Sub
 

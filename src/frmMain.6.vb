@@ -114,6 +114,7 @@ Partial Public Class frmMain
         [sTOP] = Mid$(sUse, 1, pos1 - 1)
         pos2 = InStr(1, sUse, "<!--VS")
         pos1 = pos2
+        posStart = pos1 : posEnd = InStr(pos1 + 1, sUse, "--></td>") + 3
         Do Until pos2 <= 0 Or lCount >= 50
             lCount = lCount + 1
             If lCount = 50 Then

@@ -235,9 +235,9 @@ Partial Public Class frmMain
         Dim intRedTube As Integer
         Dim bRedtubeVideo As Boolean
         If InStr(sLink, "redtube.com/") > 0 Then
-            ' The check starts 5 characters after the first "com/". For "redtube.com/123", "com/"
-            ' is at 9, so the text from 14 ("23") must be numeric.
-            intRedTube = (InStr(1, sLink, "com/")) + 5
+            ' The check starts right after the first "com/". For "redtube.com/123", "com/" is at 9,
+            ' so the text from 13 ("123") must be numeric.
+            intRedTube = (InStr(1, sLink, "com/")) + 4
             If IsNumeric(Mid(sLink, intRedTube)) Then bRedtubeVideo = True
         End If
 

@@ -16,7 +16,7 @@ Public Class frmPlayer
             ' Replaces the filter set in the designer.
             OpenMedia.Filter = "(*.MP4;*.FLV;*.SWF;*.MP3)|*.MP4;*.FLV;*.SWF;*.MP3|(*.JPG;*.GIF;*.PNG)|*.JPG;*.GIF;*.PNG"
             If OpenMedia.ShowDialog() = Windows.Forms.DialogResult.OK And OpenMedia.FileName <> "" Then
-                OpenMedia.OpenFile()
+                OpenMedia.OpenFile().Close()
                 Me.Text = IO.Path.GetFileName(OpenMedia.FileName)
                 ' Mid is 1-based, so this takes the last four characters. For "C:\a\song.mp3" (13)
                 ' it reads from 10: ".MP3". MP3s go to the Windows Open With dialog, not the
@@ -61,7 +61,7 @@ Public Class frmPlayer
             End If
             eval("Movie: " & strFile & " was Played")
         Catch
-            ' Failures are only logged; the user sees no message.
+            MsgBox("The video could not be played: " & strFile, vbCritical, "Video Player")
             eval("ERROR PLAYING MOVIE: " & strFile)
             Err.Clear()
         End Try

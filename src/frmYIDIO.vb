@@ -8,10 +8,10 @@ Option Explicit On
 Public Class frmYIDIO
 
     Private Sub frmYIDIO_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Uses frmMain's Width and Height, not its Left and Top. Example: main 1000 wide, picker
-        ' 330 gives Left = 1000 - 330 - 15 = 655.
-        Me.Left = frmMain.Width - Me.Width - 15
-        Me.Top = frmMain.Height - Me.Height - 30
+        ' Inside the bottom-right corner of frmMain. Example: main at Left 100 and 1000 wide, picker
+        ' 330 gives Left = 100 + 1000 - 330 - 15 = 755.
+        Me.Left = frmMain.Left + frmMain.Width - Me.Width - 15
+        Me.Top = frmMain.Top + frmMain.Height - Me.Height - 30
     End Sub
 
     Private Sub btnYIDIO_Viooz_Click(sender As Object, e As EventArgs) Handles btnYIDIO_Viooz.Click
@@ -21,9 +21,9 @@ Public Class frmYIDIO
             .HideSearchPanels()
             .pnlVioozSearch.Visible = True
             .pnlVioozSearch.Dock = DockStyle.Fill
-            ' Only Viooz turns spaces into "+" ("big fish" becomes "big+fish"). The other sites
-            ' get the text as typed.
-            .brwVioozSearch.Navigate("http://viooz.ac/search?q=" & Replace(.cboSearch.Text, " ", "+") & "&s=t")
+            ' The text is URL-encoded, spaces turned into "+" ("big fish" becomes "big+fish"), as
+            ' for the other sites.
+            .brwVioozSearch.Navigate("http://viooz.ac/search?q=" & System.Net.WebUtility.UrlEncode(.cboSearch.Text) & "&s=t")
             ' Set last, so the browser marked for zoom is the one that was just shown.
             theBrowserTOZOOM = .brwVioozSearch
         End With
@@ -34,7 +34,7 @@ Public Class frmYIDIO
             .HideSearchPanels()
             .pnlVeeHDSearch.Visible = True
             .pnlVeeHDSearch.Dock = DockStyle.Fill
-            .brwVeeHDSearch.Navigate("http://veehd.com/search?q=" & .cboSearch.Text)
+            .brwVeeHDSearch.Navigate("http://veehd.com/search?q=" & System.Net.WebUtility.UrlEncode(.cboSearch.Text))
             theBrowserTOZOOM = .brwVeeHDSearch
         End With
     End Sub
@@ -44,7 +44,7 @@ Public Class frmYIDIO
             .HideSearchPanels()
             .pnlLevidiaSearch.Visible = True
             .pnlLevidiaSearch.Dock = DockStyle.Fill
-            .brwLevidiaSearch.Navigate("http://www.levidia.ch/search.php?q=" & .cboSearch.Text)
+            .brwLevidiaSearch.Navigate("http://www.levidia.ch/search.php?q=" & System.Net.WebUtility.UrlEncode(.cboSearch.Text))
             theBrowserTOZOOM = .brwLevidiaSearch
         End With
     End Sub
@@ -54,7 +54,7 @@ Public Class frmYIDIO
             .HideSearchPanels()
             .pnlStageVUSearch.Visible = True
             .pnlStageVUSearch.Dock = DockStyle.Fill
-            .brwStageVUSearch.Navigate("http://stagevu.com/search?for=" & .cboSearch.Text & "&in=Videos")
+            .brwStageVUSearch.Navigate("http://stagevu.com/search?for=" & System.Net.WebUtility.UrlEncode(.cboSearch.Text) & "&in=Videos")
             theBrowserTOZOOM = .brwStageVUSearch
         End With
     End Sub
