@@ -317,13 +317,12 @@ Partial Public Class frmMain
     Private Sub RECORD_MAIN_VID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RECORD_MAIN_VID.Click
         Select Case MsgBox("Move a Main Page to the Streamer" & vbCrLf & vbCrLf & "Sometimes you run into video on the MAIN page that you wish to RECORD, BUT the controls to record are on the Streamer Window. Note: With this option the Main page will be stopped and the page will be reloaded in the Streamer. This can also be accomplished by dragging a VIDEO LINK on the MAIN page to 'Catch A Movie' which will open the link in the Streamer Window and NOT stop the MAIN Page." & vbCrLf & vbCrLf & "To MOVE the MAIN Page to the Streamer to record videos from that page or site click YES or click NO to Cancel this option.", vbYesNo)
             Case MsgBoxResult.Yes
+                ' A recording that is kept leaves the main page as it is.
+                If bIsRipping() = True Then Exit Sub
                 ' The URL is captured before the stop page replaces it; read afterwards,
                 ' brwMain.Url would give the stop page.
                 Dim sTemp As String = brwMain.Url.ToString
                 brwMain.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
-                ' The main page has already been stopped at this point, so a True result leaves it
-                ' on the stop page without moving anything to the streamer.
-                If bIsRipping() = True Then Exit Sub
                 Me.WindowState = FormWindowState.Minimized
                 My.Application.DoEvents()
                 With frmStreamer
