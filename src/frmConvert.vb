@@ -271,8 +271,8 @@ Public Class frmConvert
                     Me.Close()
                 End If
             End If
-            ' Must come after the copy above, because cleanup deletes the working output file, and
-            ' before a batch moves on to the next file's name.
+            ' The one cleanup of every ending: after the copy above, because cleanup deletes the
+            ' working output file, and before a batch moves on to the next file's name.
             FFMPEG_CLEANUP()
             If IsDisposed Then Exit Sub
 
@@ -289,7 +289,6 @@ Public Class frmConvert
                         MsgBox("Folder Conversion Canceled")
                         ix = 0
                         HideSizes()
-                        FFMPEG_CLEANUP()
                         InitForBatch()
                     End If
                 Else
@@ -298,7 +297,6 @@ Public Class frmConvert
                     End If
                     ix = 0
                     HideSizes()
-                    FFMPEG_CLEANUP()
                     InitForBatch()
                 End If
             Else
@@ -310,7 +308,6 @@ Public Class frmConvert
                     eval("File Conversion CANCELLED")
                 End If
                 HideSizes()
-                FFMPEG_CLEANUP()
                 InitForSingle()
             End If
         Else

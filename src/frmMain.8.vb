@@ -49,7 +49,7 @@ Partial Public Class frmMain
                                     Case "viooz.ac"
                                         brwMain.Navigate("http://viooz.co/search?q=" & tSearch & "&s=t")
                                     Case "VEEHD.COM"
-                                        brwMain.Navigate("http://veehd.com/search?q=" & Replace(tSearch, " ", "+"))
+                                        brwMain.Navigate("http://veehd.com/search?q=" & tSearch)
                                     Case "LEVIDIA.CH"
                                         brwMain.Navigate("http://www.levidia.ch/search.php?q=" & tSearch)
                                     Case "STAGEVU.COM"
