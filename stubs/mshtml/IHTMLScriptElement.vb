@@ -1,5 +1,5 @@
 ' Stand-in for the MSHTML type library's script element interface, which no package serves:
-' only the text property that frmMain.13.vb and frmStreamer.vb set is declared.
+' only the text property that frmMain.Menus.vb and frmStreamer.vb set is declared.
 Namespace Global.mshtml
     Public Interface IHTMLScriptElement
         Property text As String
