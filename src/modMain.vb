@@ -645,15 +645,13 @@ Module ModMain
         Dim iStartLoc, iEndLoc As Integer
         Dim iTitleLoc, iAPIStart, iAPIEnd, iLinkLoc As Integer
         Dim sNext5Pages As String
-        Dim sH3Links As String
         Dim srw As StreamWriter
-        Dim sHTML, sHLink, sB4, sAPIResp, sImdbScore, sNxtPgLink, sPrvPgLink, sHREF, sNameofVideo, sYear As String
+        Dim sHTML, sDirectedBy, sImdbId, sAPIResp, sImdbScore, sGenre, sWrittenBy, sHREF, sNameofVideo, sYear As String
         Dim sRuntime, sPoster, sActors, sPlot, sNameHtml As String
 
         ShowCancelNav("Loading Content")
         sHTML = GetStringResponse(sRedditPage, 10000)
 
-        sH3Links = ""
 
         Dim sRedditFilename As String = TmpPath & "\RedditLinks.htm"
         srw = New StreamWriter(sRedditFilename)
@@ -720,19 +718,19 @@ Module ModMain
                 sRuntime = "{" & Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "Runtime" & Chr(34) & ":" & Chr(34), "") & "}"
                 iAPIStart = InStr(1, sAPIResp, "imdbID" & Chr(34) & ":" & Chr(34))
                 iAPIEnd = InStr(iAPIStart, sAPIResp, Chr(34) & ",")
-                sB4 = Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "imdbID" & Chr(34) & ":" & Chr(34), "")
+                sImdbId = Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "imdbID" & Chr(34) & ":" & Chr(34), "")
 
                 iAPIStart = InStr(1, sAPIResp, "Director" & Chr(34) & ":" & Chr(34))
                 iAPIEnd = InStr(iAPIStart, sAPIResp, Chr(34) & ",")
-                sHLink = "Directed by: " & Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "Director" & Chr(34) & ":" & Chr(34), "")
-                If Len(sHLink) > 125 Then sHLink = Mid(sHLink, 1, 125) & " .."
+                sDirectedBy = "Directed by: " & Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "Director" & Chr(34) & ":" & Chr(34), "")
+                If Len(sDirectedBy) > 125 Then sDirectedBy = Mid(sDirectedBy, 1, 125) & " .."
                 iAPIStart = InStr(1, sAPIResp, "Writer" & Chr(34) & ":" & Chr(34))
                 iAPIEnd = InStr(iAPIStart, sAPIResp, Chr(34) & ",")
-                sPrvPgLink = "Written by: " & Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "Writer" & Chr(34) & ":" & Chr(34), "")
-                If Len(sPrvPgLink) > 125 Then sPrvPgLink = Mid(sPrvPgLink, 1, 125) & " .."
+                sWrittenBy = "Written by: " & Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "Writer" & Chr(34) & ":" & Chr(34), "")
+                If Len(sWrittenBy) > 125 Then sWrittenBy = Mid(sWrittenBy, 1, 125) & " .."
                 iAPIStart = InStr(1, sAPIResp, "Genre" & Chr(34) & ":" & Chr(34))
                 iAPIEnd = InStr(iAPIStart, sAPIResp, Chr(34) & ",")
-                sNxtPgLink = "Genre: " & Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "Genre" & Chr(34) & ":" & Chr(34), "")
+                sGenre = "Genre: " & Replace(Mid(sAPIResp, iAPIStart, iAPIEnd - iAPIStart), "Genre" & Chr(34) & ":" & Chr(34), "")
 
                 iAPIStart = InStr(1, sAPIResp, "Actors" & Chr(34) & ":" & Chr(34))
                 iAPIEnd = InStr(iAPIStart, sAPIResp, Chr(34) & ",")
@@ -749,14 +747,14 @@ Module ModMain
 
 
                 srw.WriteLine("<tr><td align=" & Chr(34) & "center" & Chr(34) & " width=" & Chr(34) & "50%" & Chr(34) & "><br><hr><br><h4>" & sNameHtml & "&nbsp;" & HtmlText(sRuntime) & "</h4><br>")
-                srw.WriteLine("<a href=" & Chr(34) & sHREF & Chr(34) & "  target=" & Chr(34) & "_blank" & Chr(34) & " ><img src=" & Chr(34) & "http://www.vidhost.example/images/movies/posters/" & HtmlText(Replace(sB4, "tt", "PS")) & ".jpg" & Chr(34) & " alt=" & Chr(34) & "Click to Watch or Record" & Chr(34) & " style=" & Chr(34) & "border:none;" & Chr(34) & " onError=" & Chr(34) & "this.onerror=null;this.src='" & sPoster & "';" & Chr(34) & " width=" & Chr(34) & "210px" & Chr(34) & " height=" & Chr(34) & "280px" & Chr(34) & " /></a>")
+                srw.WriteLine("<a href=" & Chr(34) & sHREF & Chr(34) & "  target=" & Chr(34) & "_blank" & Chr(34) & " ><img src=" & Chr(34) & "http://www.vidhost.example/images/movies/posters/" & HtmlText(Replace(sImdbId, "tt", "PS")) & ".jpg" & Chr(34) & " alt=" & Chr(34) & "Click to Watch or Record" & Chr(34) & " style=" & Chr(34) & "border:none;" & Chr(34) & " onError=" & Chr(34) & "this.onerror=null;this.src='" & sPoster & "';" & Chr(34) & " width=" & Chr(34) & "210px" & Chr(34) & " height=" & Chr(34) & "280px" & Chr(34) & " /></a>")
                 iLinkLoc = InStr(sPlot, "<a href=")
                 If iLinkLoc > 0 Then sPlot = Mid(sPlot, 1, iLinkLoc - 1)
                 srw.WriteLine("<td width=" & Chr(34) & "50%" & Chr(34) & "><p>" & HtmlText(sPlot) & "</p>")
                 srw.WriteLine("<p>" & HtmlText(sActors) & "</p>")
-                srw.WriteLine("<p>" & HtmlText(sNxtPgLink) & "</p>")
-                srw.WriteLine("<p>" & HtmlText(sHLink) & " " & HtmlText(sPrvPgLink) & "</p>")
-                srw.WriteLine("<a href=" & Chr(34) & "http://www.imdb.com/title/" & HtmlText(sB4) & Chr(34) & " target=" & Chr(34) & "_blank" & Chr(34) & ">" & sImdbScore & "</a></td></tr>")
+                srw.WriteLine("<p>" & HtmlText(sGenre) & "</p>")
+                srw.WriteLine("<p>" & HtmlText(sDirectedBy) & " " & HtmlText(sWrittenBy) & "</p>")
+                srw.WriteLine("<a href=" & Chr(34) & "http://www.imdb.com/title/" & HtmlText(sImdbId) & Chr(34) & " target=" & Chr(34) & "_blank" & Chr(34) & ">" & sImdbScore & "</a></td></tr>")
             End If
 22:
             iTitleLoc = InStr(iTitleLoc + 5, sHTML, "<p class=" & Chr(34) & "title" & Chr(34) & ">")
