@@ -877,34 +877,34 @@ Module ModMain
 
         Dim oVersionInfo As Object = FileVersionInfo.GetVersionInfo("c:\windows\system32\ieframe.dll")
         Dim BrowserKey As RegistryKey
-        Dim sOSVersion As String = oVersionInfo.ProductVersion.ToString
+        Dim sIEVersion As String = oVersionInfo.ProductVersion.ToString
         Dim eKey As RegistryKey
-        Dim iIEverion As Integer
+        Dim iIEVersion As Integer
         Dim sApp As String
         Dim sFileName As String
 
-        eval("IE VERS: " & sOSVersion)
+        eval("IE VERS: " & sIEVersion)
 
 
-        sOSVersion = Mid(sOSVersion, 1, InStr(sOSVersion, ".") - 1)
+        sIEVersion = Mid(sIEVersion, 1, InStr(sIEVersion, ".") - 1)
 
-        Select Case sOSVersion
+        Select Case sIEVersion
             Case "11"
-                iIEverion = 11000
+                iIEVersion = 11000
 
             Case "10"
-                iIEverion = 10000
+                iIEVersion = 10000
 
             Case "9"
-                iIEverion = 9000
+                iIEVersion = 9000
 
             Case "8"
-                iIEverion = 8000
+                iIEVersion = 8000
 
             Case "7"
-                iIEverion = 7000
+                iIEVersion = 7000
             Case Else
-                iIEverion = 11000
+                iIEVersion = 11000
         End Select
 
         sApp = System.Environment.GetCommandLineArgs(0)
@@ -915,7 +915,7 @@ Module ModMain
 
             BrowserKey = eKey.CreateSubKey("FEATURE_BROWSER_EMULATION")
         End If
-        BrowserKey.SetValue(sFileName, iIEverion, RegistryValueKind.DWord)
+        BrowserKey.SetValue(sFileName, iIEVersion, RegistryValueKind.DWord)
 
 
         BrowserKey.Close()
