@@ -107,13 +107,10 @@ Module ModMain
 
     Function sFileVersion(ByVal sFileName As String) As String
         Try
-            Dim oFSO As String
             Dim getVersion As FileVersionInfo
             getVersion = FileVersionInfo.GetVersionInfo(sFileName)
 
-            oFSO = getVersion.FileVersion.ToString
-
-            Return oFSO
+            Return getVersion.FileVersion.ToString
         Catch
             eval("ERROR: " & Err.Description & " - FILE VERSION ERROR.")
             Err.Clear()
@@ -123,16 +120,10 @@ Module ModMain
     End Function
 
     Public Function AppPath() As String
-        Dim sResult As String
-        sResult = My.Application.Info.DirectoryPath
-
-        Return sResult
+        Return My.Application.Info.DirectoryPath
     End Function
     Public Function DataPath() As String
-        Dim sResult As String
-        sResult = Roaming & "\braneDor Utilities"
-
-        Return sResult
+        Return Roaming & "\braneDor Utilities"
     End Function
 
     Public Function sResult(ByVal sPath As String) As String
@@ -289,10 +280,9 @@ Module ModMain
 
     Public Sub Pause(ByVal Milliseconds As Integer)
         On Error Resume Next
-        Dim d As Date = Now
-        Dim Start As DateTime = d.AddMilliseconds(Milliseconds)
+        Dim EndTime As DateTime = Now.AddMilliseconds(Milliseconds)
 
-        While Start > Now
+        While EndTime > Now
             My.Application.DoEvents()
         End While
     End Sub
