@@ -147,36 +147,28 @@ Module ModMain
                 .FolderBrowser.ShowNewFolderButton = False
                 ReturnValue = .FolderBrowser.ShowDialog()
                 If ReturnValue = DialogResult.OK And Not (.FolderBrowser.SelectedPath = "") Then
-29:
                     Dim bContinue As Boolean = True
                     Do While bContinue
                         Try
-31:
                             sRes = Dir(Replace(.FolderBrowser.SelectedPath & "\braneDor Movies", "\\", "\"), FileAttribute.Directory)
-32:
                             If sRes = "" Then
-33:
                                 MkDir(Replace(.FolderBrowser.SelectedPath & "\braneDor Movies", "\\", "\"))
                                 MkDir(Replace(.FolderBrowser.SelectedPath & "\braneDor Movies\CONVERTED_MEDIA", "\\", "\"))
                             End If
-39:
                             sDefFolderW = Replace(.FolderBrowser.SelectedPath & "\braneDor Movies", "\\", "\")
                             SaveSetting("braneDor", "DefaultStorage", "value", sDefFolderW)
                             bContinue = False
                         Catch ex As Exception
-45:
-                            If MsgBox(Err.Description & vbCrLf & vbCrLf & "Cannot Create Default Media Storage folder for braneDor - Video On Demand at: " & vbCrLf & vbCrLf & sDefFolderW & vbCrLf & vbCrLf & "Make sure this disk area is not write protected !Click YES to selecting a new Default Storage area or NO to EXIT.", 4, "braneDor") = MsgBoxResult.No Then
+                            If MsgBox(Err.Description & vbCrLf & vbCrLf & "Cannot Create Default Media Storage folder for braneDor - Video On Demand at: " & vbCrLf & vbCrLf & sDefFolderW & vbCrLf & vbCrLf & "Make sure this disk area is not write protected !Click YES to selecting a new Default Storage area or NO to EXIT.", MsgBoxStyle.YesNo, "braneDor") = MsgBoxResult.No Then
                                 End
                             End If
                             GoTo 10
                         End Try
                     Loop
                 Else
-54:
                     If ReturnValue = DialogResult.Cancel Then
                         If sDefFolderW = "NOT THERE" Or Not My.Computer.FileSystem.DirectoryExists(sDefFolderW) Then
                             MsgBox("No Default Storage exists.  You must create it to run the program. Click OK to try again.", MsgBoxStyle.Critical, "NO DEFAULT STORAGE SELECTED")
-56:
                             GoTo 10
                         End If
                     End If
@@ -332,9 +324,7 @@ Module ModMain
         Dim iCnt As Integer
         ''''Copies the program's data folders to the Roaming location and updates their files.
         Try
-30:
             sSourceDISKPathname = AppPath() & "\braneDor Utilities"
-40:
             sTargetDiskPathname = Roaming & "\braneDor Utilities"
             If Not My.Computer.FileSystem.DirectoryExists(sSourceDISKPathname) Then
                 MsgBox("Cannot access and copy required program directory. YOU MUST HAVE FULL SYSTEM READ AND WRITE PRIVILEGES TO USE THIS PROGRAM. Program must end.", MsgBoxStyle.Critical)
@@ -506,8 +496,8 @@ Module ModMain
         Dim iRes As Integer
 
         iRes = MsgBox("If the recording process has been working for you and it doesn't work now there are a couple of reasons why.  The USUAL reason WHY is that your Internet Explorer(IE) cache needs to be cleared or (other uncommon reasons) the IE browser has gone south on you and needs to be re-installed or you have installed a security program that will not allow this program to copy the IE cache file to create your recording." & vbCrLf & vbCrLf & "To CLEAR the Internet Explorer Cache click YES.  " & _
-                    "If you wish to do this through IE, click NO and open IE and goto Internet Options and Delete Temporary Files.", 4)
-        If iRes = 6 Then
+                    "If you wish to do this through IE, click NO and open IE and goto Internet Options and Delete Temporary Files.", MsgBoxStyle.YesNo)
+        If iRes = MsgBoxResult.Yes Then
             Process.Start("rundll32.exe", "InetCpl.cpl,ClearMyTracksByProcess 8")
             eval("CLEARTHECACHE performed")
         End If
