@@ -106,7 +106,7 @@ Module ModRipper
             End If
             Try
                 ' An error from Dir() is cleared and the loop goes on.
-                strfDir = (Dir())
+                strfDir = Dir()
             Catch
                 Err.Clear()
             End Try
@@ -278,7 +278,7 @@ Module ModRipper
             End If
             ' An error from Dir() ends this folder's scan.
             Try
-                strfDir = (Dir())
+                strfDir = Dir()
             Catch
                 Err.Clear()
                 Exit While 'cancelled video download
@@ -318,7 +318,7 @@ Module ModRipper
                 End If
             End If
             Try
-                strfDir = (Dir())
+                strfDir = Dir()
             Catch
                 Err.Clear()
                 Exit While
