@@ -32,25 +32,25 @@ Module ModRipper
 
     Public Sub LoadRecentTemp()
         Dim Scanx As Integer
-        Dim TypeTemp As Integer
-        Dim TravTroughTif As String = sTIF & "\"
+        Dim iPass As Integer
+        Dim sTifFolder As String = sTIF & "\"
 
         ' Pass 1 scans the cache root, and passes 2 to 5 scan the fixed subpaths below it.
-        For TypeTemp = 1 To 5
+        For iPass = 1 To 5
             ' Crimson is set only when GetFLV starts a capture, so scanning stops once a recording
             ' is running.
             If frmMain.btnRip.ForeColor = Color.Crimson Then
                 frmMain.timNewVid.Enabled = False : Exit Sub
             End If
 
-            If TypeTemp = 2 Then TravTroughTif = sTIF & "\Content.IE5\"
-            If TypeTemp = 3 Then TravTroughTif = sTIF & "\Low\Content.IE5\"
-            If TypeTemp = 4 Then TravTroughTif = sTIF & "\IE\"
-            If TypeTemp = 5 Then TravTroughTif = sTIF & "\IE\Content.IE5\"
+            If iPass = 2 Then sTifFolder = sTIF & "\Content.IE5\"
+            If iPass = 3 Then sTifFolder = sTIF & "\Low\Content.IE5\"
+            If iPass = 4 Then sTifFolder = sTIF & "\IE\"
+            If iPass = 5 Then sTifFolder = sTIF & "\IE\Content.IE5\"
 
             Try
-                If My.Computer.FileSystem.DirectoryExists(TravTroughTif) = True Then
-                    If GetTempDirList(TravTroughTif) > 0 Then
+                If My.Computer.FileSystem.DirectoryExists(sTifFolder) = True Then
+                    If GetTempDirList(sTifFolder) > 0 Then
                         ' Collect every subfolder before scanning any of them, because ClearFLV
                         ' and GetFLV each start a new Dir search, which would end the one
                         ' GetTempDirList runs.
@@ -71,7 +71,7 @@ Module ModRipper
                 eval(Err.Description & " ")
                 Err.Clear()
             End Try
-        Next TypeTemp '== For TypeTemp = 1 To 5
+        Next iPass '== For iPass = 1 To 5
         '---
         If frmMain.btnRip.ForeColor = Color.Yellow Then frmMain.timNewVid.Enabled = True
     End Sub
