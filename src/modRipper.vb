@@ -355,10 +355,9 @@ Module ModRipper
     End Sub
 
     Function FilteredName(ByVal FileName As String) As String
-        Dim sTempName As String
         Dim sChar As String
         Dim I As Integer
-        Dim w As String = ""
+        Dim sFiltered As String = ""
         '-- THIS FUNCTION FILTERS FILES IN THE WINDOWS SYSTEM
         '--- FIRST REPLACE ESCAPE CHARACTERS
         FileName = Replace(FileName, "&amp;", "and") '--&
@@ -374,10 +373,9 @@ Module ModRipper
             Else
                 sChar = Mid(FileName, I, 1)
             End If
-            w = w & sChar
+            sFiltered = sFiltered & sChar
         Next I
-        sTempName = Trim(w)
-        Return sTempName
+        Return Trim(sFiltered)
         '--
     End Function
 
