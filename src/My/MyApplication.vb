@@ -108,11 +108,11 @@ PingRetry:
         Sub DoUpdate()
             On Error Resume Next : Dim i As Integer
 DoUpdate: : Err.Clear()
-            Dim newV As String = GetStringResponse("http://fenlevo.example/ASP/ReturnVersionFENLEVO.asp", 30000)
-            Dim bReq As String = GetStringResponse("http://fenlevo.example/ASP/isUpdateRequiredFENLEVO.asp", 30000)
-            If Err.Number = 0 And Not newV = "NOTFOUND" And Not bReq = "NOTFOUND" Then
-                If sFileVersion(AppPath() & "\braneDor.exe") <> newV Then
-                    Select Case bReq
+            Dim sNewVersion As String = GetStringResponse("http://fenlevo.example/ASP/ReturnVersionFENLEVO.asp", 30000)
+            Dim sUpdateRequired As String = GetStringResponse("http://fenlevo.example/ASP/isUpdateRequiredFENLEVO.asp", 30000)
+            If Err.Number = 0 And Not sNewVersion = "NOTFOUND" And Not sUpdateRequired = "NOTFOUND" Then
+                If sFileVersion(AppPath() & "\braneDor.exe") <> sNewVersion Then
+                    Select Case sUpdateRequired
                         Case "YES"
                             eval("UPDATE IS REQUIRED")
                             If MsgBox("A REQUIRED NEW UPDATE for braneDor is available.  Click YES to install it NOW OR wait until later. NOTE: braneDor Desktop Software Updates are FREE to EVERYONE AND ARE REQUIRED FOR ITS USE. (If a link to install braneDor Desktop is not shown open your browser at  http://www.FenleVo.example and look for the Download Link on the page.)", MsgBoxStyle.YesNo, "REQUIRED NEW UPDATE") = MsgBoxResult.Yes Then
