@@ -79,19 +79,19 @@ PingRetry:
             Try
                 Dim sRet As String = GetSetting("braneDor", "DefaultStorage", "value", "NOT THERE")
                 If sRet = "NOT THERE" Then
-                    Dim PKDLpath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyVideos).ToString
-                    Dim ConVidPath As String = PKDLpath + "\braneDor Movies"
-                    If My.Computer.FileSystem.DirectoryExists(ConVidPath) = False Then
+                    Dim sVideosPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyVideos)
+                    Dim sMoviesPath As String = sVideosPath + "\braneDor Movies"
+                    If My.Computer.FileSystem.DirectoryExists(sMoviesPath) = False Then
                         Try
-                            My.Computer.FileSystem.CreateDirectory(ConVidPath)
-                            My.Computer.FileSystem.CreateDirectory(ConVidPath & "\CONVERTED_MEDIA")
-                            SaveSetting("braneDor", "DefaultStorage", "value", ConVidPath)
+                            My.Computer.FileSystem.CreateDirectory(sMoviesPath)
+                            My.Computer.FileSystem.CreateDirectory(sMoviesPath & "\CONVERTED_MEDIA")
+                            SaveSetting("braneDor", "DefaultStorage", "value", sMoviesPath)
                         Catch
                             eval("ERROR SETTING DEFAULT STORAGE: " & Err.Description)
                             Err.Clear()
                         End Try
                     Else
-                        SaveSetting("braneDor", "DefaultStorage", "value", ConVidPath)
+                        SaveSetting("braneDor", "DefaultStorage", "value", sMoviesPath)
                     End If
                 End If
                 sRet = GetSetting("braneDor", "DefaultStorage", "value", "NOT THERE")
