@@ -7,7 +7,7 @@ Namespace My
         End Sub
 
         Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As UnhandledExceptionEventArgs) Handles Me.UnhandledException
-            eval("UNHANDLED ERROR REPORT: " & e.Exception.Message.ToString)
+            eval("UNHANDLED ERROR REPORT: " & e.Exception.Message)
             e.ExitApplication = False
         End Sub
 
@@ -51,18 +51,18 @@ PingRetry:
                 End
             End Try
             Try
-                eval("APP STARTED: OS IS - " & My.Computer.Info.OSFullName.ToString)
+                eval("APP STARTED: OS IS - " & My.Computer.Info.OSFullName)
                 eval("STIF: " & sTIF)
                 EmulateIE()
             Catch
-                eval(Err.Description.ToString)
+                eval(Err.Description)
                 Err.Clear()
                 eval("Error getting OS - STIF - browser version")
             End Try
             Try
                 DefaultStorage = GetDefaultStorage()
                 If Not My.Computer.FileSystem.DirectoryExists(DefaultStorage) Then
-                    MsgBox("No data storage area defined - program must end.", MsgBoxStyle.Critical) : eval("NO DOWNLOADS FOLDER AVAILABLE - OS IS: " & My.Computer.Info.OSFullName.ToString)
+                    MsgBox("No data storage area defined - program must end.", MsgBoxStyle.Critical) : eval("NO DOWNLOADS FOLDER AVAILABLE - OS IS: " & My.Computer.Info.OSFullName)
                     EndApp("ERROR CREATING Downloads folder - END PROGRAM")
                 End If
                 CopyToRoaming()
