@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' HL is shared state: each override sets it before calling Hilite.
 ''' </summary>

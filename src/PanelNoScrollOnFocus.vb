@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 Friend Class PanelNoScrollOnFocus
     Inherits Panel
 
