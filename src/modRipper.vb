@@ -117,7 +117,7 @@ Module ModRipper
     Private Sub GetFLV(ByVal Dirpath As String)
         Dim strfDir As String
         Dim strROUTE As String = ""
-        Dim SubItem As ListViewItem
+        Dim CaptureItem As ListViewItem
         Dim strTypeCat As String = ""
         '== Make sure the directory passed in to the routine
         '== ends with a "\" character.
@@ -224,22 +224,22 @@ Module ModRipper
                         ' The file must be strictly larger than MinSize, and Yellow must show that
                         ' no recording is running.
                         If My.Computer.FileSystem.GetFileInfo(Dirpath & strfDir).Length > MinSize And frmMain.btnRip.ForeColor = Color.Yellow Then  '---recording not started  (MinSize) 500,000 bytes is justification to capture Is the file size of the captured movie > the minimum size
-                            SubItem = frmMain.lvwCapture.Items.Add(strROUTE & tmpName)
-                            SubItem.SubItems.Add(0)
-                            SubItem.SubItems.Add("New Video Detected")
-                            SubItem.SubItems.Add("STARTING CAPTURE - Please Wait")                '' human interpretable
+                            CaptureItem = frmMain.lvwCapture.Items.Add(strROUTE & tmpName)
+                            CaptureItem.SubItems.Add(0)
+                            CaptureItem.SubItems.Add("New Video Detected")
+                            CaptureItem.SubItems.Add("STARTING CAPTURE - Please Wait")                '' human interpretable
                             ' A size of 1234567 is shown as "1,234,567".
-                            SubItem.SubItems.Add(Format(FileLen(Dirpath & strfDir), "###,###,###")) 'Movie File Size - file will get larger but wait ' ONCE YOU HAVE TO BEGIN SAVE file size will not increase
-                            SubItem.SubItems.Add(tmpName)
+                            CaptureItem.SubItems.Add(Format(FileLen(Dirpath & strfDir), "###,###,###")) 'Movie File Size - file will get larger but wait ' ONCE YOU HAVE TO BEGIN SAVE file size will not increase
+                            CaptureItem.SubItems.Add(tmpName)
                             ' Subitem 6 holds the full cache path that CancelRip deletes.
-                            SubItem.SubItems.Add(Dirpath & strfDir) ' Hope that the next time you startup or shutdown the computer or refresh the page enough time hasgone to load the movie completely
-                            SubItem.SubItems.Add(5) ' tells you whehter sour YOuTube or not 
-                            SubItem.SubItems.Add(TmpPath & "\" & strROUTE & tmpName) 'temp name - Don't want to mix names to users' file system names 
-                            SubItem.SubItems.Add(strfDir) 'Is is a Flash Player Video
+                            CaptureItem.SubItems.Add(Dirpath & strfDir) ' Hope that the next time you startup or shutdown the computer or refresh the page enough time hasgone to load the movie completely
+                            CaptureItem.SubItems.Add(5) ' tells you whehter sour YOuTube or not 
+                            CaptureItem.SubItems.Add(TmpPath & "\" & strROUTE & tmpName) 'temp name - Don't want to mix names to users' file system names 
+                            CaptureItem.SubItems.Add(strfDir) 'Is is a Flash Player Video
 
                             ' If the name is only the extension, for example ".MP4", use the cache
                             ' name at subitem 5 instead.
-                            If Trim(saveAsName) = sExt Then saveAsName = SubItem.SubItems(5).Text
+                            If Trim(saveAsName) = sExt Then saveAsName = CaptureItem.SubItems(5).Text
                             saveAsName = FilteredName(saveAsName)
 
                             strVideoCachePath = Dirpath & strfDir
@@ -249,7 +249,7 @@ Module ModRipper
                             ' ignoring case. "clip.mp4" stays as it is, and "clip" becomes
                             ' "clip.MP4".
                             If Not (InStr(UCase(saveAsName), UCase(sExt)) > 0) Then saveAsName = saveAsName & sExt
-                            If Trim(saveAsName) = sExt Then saveAsName = SubItem.SubItems(5).Text
+                            If Trim(saveAsName) = sExt Then saveAsName = CaptureItem.SubItems(5).Text
                             saveAsName = FilteredName(saveAsName)
 
                             If frmStreamer.Visible = True And frmNewVid.Visible = True Then
