@@ -598,7 +598,7 @@ Module ModMain
         Try
             Dim proc As Process = New Process()
             proc.StartInfo.FileName = DataPath() & "\SupportFiles\dc.exe"
-            proc.StartInfo.Arguments = "-width=" & theSreenWidth.ToString & " -height=" & theSreenHeight.ToString
+            proc.StartInfo.Arguments = "-width=" & theSreenWidth & " -height=" & theSreenHeight
             proc.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             proc.StartInfo.CreateNoWindow = True
             proc.Start()
