@@ -1,7 +1,3 @@
-Imports braneDor.ModMain
-Imports System.IO
-Imports System.Runtime.InteropServices.Marshal
-Imports System.Threading.Thread
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

@@ -1,9 +1,4 @@
-Imports System.IO
-Imports System.Drawing.Drawing2D
-Imports System.Security
-Imports System.Security.Permissions
 Imports VB = Microsoft.VisualBasic
-Imports System.ComponentModel
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
