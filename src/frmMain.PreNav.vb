@@ -216,7 +216,7 @@ Partial Public Class frmMain
 
                 If InStr(1, sLink, "levidia.ch") > 0 Then fTip.Show() : _
                         fTip.Msg.Text = "CLICK HERE TO CLOSE TIP. When viewing videos on Levidia:  Stick with WOOTLY, VEEHD OR STAGEVUE for BEST viewing. To get better video quality change your 'Screen Resolution' to 1920 X 1080." : _
-                        fTip.Opacity = "1"
+                        fTip.Opacity = 1
 
                 If InStr(sLink, "primewire.ag/watch") > 0 Then fTip.Show() : _
                         fTip.Msg.Text = "SELECT:  MOVSHARE, NOSVIDEO, SHARESIX, FILENUKE, THEVIDEO.ME, BESTREAMS, NOWVIDEO, UPLOADC, YOUTUBE or ZAALA from the PRIMEWIRE.AG 'Version' site List to view the video.  The others may not work for you. FOLLOW 'CONTINUE' AND 'FREE' PROMPTS. CLOSE ADS (CLICK X) WHERE POSSIBLE. USE FULL SCREEN VIDEO." : _
@@ -237,7 +237,7 @@ Partial Public Class frmMain
         If InStr(sLink, "redtube.com/") > 0 Then
             ' The check starts right after the first "com/". For "redtube.com/123", "com/" is at 9,
             ' so the text from 13 ("123") must be numeric.
-            intRedTube = (InStr(1, sLink, "com/")) + 4
+            intRedTube = InStr(1, sLink, "com/") + 4
             If IsNumeric(Mid(sLink, intRedTube)) Then bRedtubeVideo = True
         End If
 

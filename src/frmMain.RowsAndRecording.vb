@@ -67,7 +67,7 @@ Partial Public Class frmMain
         If MEGALINK <> "" Then
 
             Try
-                Select Case theBrowser.Name.ToString
+                Select Case theBrowser.Name
                     Case "brwMain", "brwFlv", "brwYouTube"
                         brwMain.Navigate(MEGALINK)
                     Case "brwOnlineSearch"
@@ -100,7 +100,7 @@ Partial Public Class frmMain
 
         ' With Resume Next, one failed delete does not stop the loop.
         On Error Resume Next
-        If (My.Computer.FileSystem.DirectoryExists(TmpPath)) Then
+        If My.Computer.FileSystem.DirectoryExists(TmpPath) Then
             sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(TmpPath).GetFiles.ToArray()
 
             If sDirInfo.Length > 0 Then
