@@ -28,9 +28,9 @@ Partial Public Class frmMain
 
             brwMain.Navigate(ModMain.DataPath & "\SupportFiles\STOPPED.htm")
             My.Application.DoEvents()
-            Dim s As String = GetStringResponse("http://videosites.example/MovieSiteStartup.txt", 3000)
-            If s <> "NOTFOUND" And s <> "" Then
-                brwMain.Navigate(s)
+            Dim sStartPage As String = GetStringResponse("http://videosites.example/MovieSiteStartup.txt", 3000)
+            If sStartPage <> "NOTFOUND" And sStartPage <> "" Then
+                brwMain.Navigate(sStartPage)
             Else
                 brwMain.Navigate("http://www.videosites.example/VideoSites.aspx")
 
@@ -100,14 +100,14 @@ Partial Public Class frmMain
         Dim pos3 As Integer
         Dim posStart As Integer
         Dim posEnd As Integer
-        Dim [sTOP] As String
+        Dim sPageHead As String
         Dim sUse As String
         Dim sSave As String
         Dim sEnding As String
 
         sUse = ModMain.sResult(ModRipper.TmpPath & "\VQ.txt")
         pos1 = InStr(sUse, "<table width=" & Chr(34) & "100%" & Chr(34) & "><tr><td>")
-        [sTOP] = Mid$(sUse, 1, pos1 - 1)
+        sPageHead = Mid$(sUse, 1, pos1 - 1)
         pos2 = InStr(1, sUse, "<!--VS")
         pos1 = pos2
         posStart = pos1 : posEnd = InStr(pos1 + 1, sUse, "--></td>") + 3
@@ -117,7 +117,7 @@ Partial Public Class frmMain
                 mCount = mCount + 1
                 lCount = 0
                 pos3 = InStr(pos2 + 1, sUse, "--></td>") + 3
-                sSave = [sTOP] & "<table width=" & Chr(34) & "100%" & Chr(34) & "><tr><td>" & Mid$(sUse, pos1, pos3 - pos1) & "</td></tr></table></body></html>"
+                sSave = sPageHead & "<table width=" & Chr(34) & "100%" & Chr(34) & "><tr><td>" & Mid$(sUse, pos1, pos3 - pos1) & "</td></tr></table></body></html>"
                 saveParse(sSave, "PG" & mCount.ToString & ".htm")
                 pos1 = InStr(pos3, sUse, "<!--VS")
                 pos2 = pos1
@@ -129,7 +129,7 @@ Partial Public Class frmMain
 
         Loop
 
-        sEnding = [sTOP] & "<table width=" & Chr(34) & "100%" & Chr(34) & "><tr><td>" & Mid$(sUse, posStart, posEnd - posStart) & "</td></tr></table></body></html>"
+        sEnding = sPageHead & "<table width=" & Chr(34) & "100%" & Chr(34) & "><tr><td>" & Mid$(sUse, posStart, posEnd - posStart) & "</td></tr></table></body></html>"
         'save last one
         saveParse(sEnding, "PG" & (mCount + 1).ToString & ".htm")
 
