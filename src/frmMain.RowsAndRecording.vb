@@ -386,12 +386,12 @@ Partial Public Class frmMain
     End Sub
 
 
-    Public Sub showDescription(ByVal T As String, ByVal sDesc As String)
+    Public Sub showDescription(ByVal sTitle As String, ByVal sDesc As String)
 
         ' With Resume Next, the form is still shown even if an earlier step fails.
         On Error Resume Next
         frmNOTES.Close()
-        frmNOTES.lblHelpTitle.Text = T
+        frmNOTES.lblHelpTitle.Text = sTitle
         frmNOTES.lblHelpNotes.Text = sDesc & vbCrLf + vbCr + "Click to show Available Direct Links to play the video along with an IMDB information link and Links to search other sites on the net for this video title."
         frmNOTES.Show()
 
@@ -401,15 +401,15 @@ Partial Public Class frmMain
     ''' These values record the chosen video for later steps. Setting theBrowser to brwMain makes
     ''' doMegavideo open the next pending link in brwMain.
     ''' </summary>
-    Public Sub saveDescription(ByVal T As String, ByVal sDesc As String, ByVal P As String, ByVal I As String)
+    Public Sub saveDescription(ByVal sTitle As String, ByVal sDesc As String, ByVal sPicLink As String, ByVal sIMDB As String)
 
         frmNOTES.Hide()
         theBrowser = brwMain
         sVidDesc = sDesc
-        sVidPicLink = P
-        saveAsName = T
-        sQueueFileName = FilteredName(T)
-        sIMDBInfo = I
+        sVidPicLink = sPicLink
+        saveAsName = sTitle
+        sQueueFileName = FilteredName(sTitle)
+        sIMDBInfo = sIMDB
         Application.DoEvents()
 
     End Sub
