@@ -2,7 +2,7 @@ Partial Public Class frmMain
     Inherits Form
 
     Dim part As String
-    Dim G2GVIDS As String
+    Dim sG2GMovieId As String
     Dim bGoBack As Boolean
 
     ''' <summary>
@@ -125,17 +125,17 @@ Partial Public Class frmMain
 
                         If InStr(sLink, "g2gmov=") > 0 Then
 
-                            ' G2GVIDS keeps everything after the first "=", and later part links
+                            ' sG2GMovieId keeps everything after the first "=", and later part links
                             ' are compared against it. For example, "...?g2gmov=abc" stores "abc"
                             ' and sets part to "I".
-                            G2GVIDS = Mid(sLink, InStr(sLink, "=") + 1)
+                            sG2GMovieId = Mid(sLink, InStr(sLink, "=") + 1)
                             part = "I"
                         Else
-                            ' This takes the last 5 characters of the link once G2GVIDS is
+                            ' This takes the last 5 characters of the link once sG2GMovieId is
                             ' removed. If the first of them is a digit, that digit is the part:
                             ' "2" becomes "II" and "3" becomes "III", but other digits such as "4"
                             ' stay as digits.
-                            part = Mid(Replace(sLink, G2GVIDS, ""), Len(Replace(sLink, G2GVIDS, "")) - 4)
+                            part = Mid(Replace(sLink, sG2GMovieId, ""), Len(Replace(sLink, sG2GMovieId, "")) - 4)
                             If IsNumeric(Mid(part, 1, 1)) Then
                                 part = Mid(part, 1, 1)
                                 If part = "2" Then part = "II"
