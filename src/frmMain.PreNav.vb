@@ -2,7 +2,7 @@ Partial Public Class frmMain
     Inherits Form
 
     Dim part As String
-    Dim G2GVIDS As String
+    Dim sG2GMovieId As String
     Dim bGoBack As Boolean
 
     ''' <summary>
@@ -125,17 +125,17 @@ Partial Public Class frmMain
 
                         If InStr(sLink, "g2gmov=") > 0 Then
 
-                            ' G2GVIDS keeps everything after the first "=", and later part links
+                            ' sG2GMovieId keeps everything after the first "=", and later part links
                             ' are compared against it. For example, "...?g2gmov=abc" stores "abc"
                             ' and sets part to "I".
-                            G2GVIDS = Mid(sLink, InStr(sLink, "=") + 1)
+                            sG2GMovieId = Mid(sLink, InStr(sLink, "=") + 1)
                             part = "I"
                         Else
-                            ' This takes the last 5 characters of the link once G2GVIDS is
+                            ' This takes the last 5 characters of the link once sG2GMovieId is
                             ' removed. If the first of them is a digit, that digit is the part:
                             ' "2" becomes "II" and "3" becomes "III", but other digits such as "4"
                             ' stay as digits.
-                            part = Mid(Replace(sLink, G2GVIDS, ""), Len(Replace(sLink, G2GVIDS, "")) - 4)
+                            part = Mid(Replace(sLink, sG2GMovieId, ""), Len(Replace(sLink, sG2GMovieId, "")) - 4)
                             If IsNumeric(Mid(part, 1, 1)) Then
                                 part = Mid(part, 1, 1)
                                 If part = "2" Then part = "II"
@@ -216,7 +216,7 @@ Partial Public Class frmMain
 
                 If InStr(1, sLink, "levidia.ch") > 0 Then fTip.Show() : _
                         fTip.Msg.Text = "CLICK HERE TO CLOSE TIP. When viewing videos on Levidia:  Stick with WOOTLY, VEEHD OR STAGEVUE for BEST viewing. To get better video quality change your 'Screen Resolution' to 1920 X 1080." : _
-                        fTip.Opacity = "1"
+                        fTip.Opacity = 1
 
                 If InStr(sLink, "primewire.ag/watch") > 0 Then fTip.Show() : _
                         fTip.Msg.Text = "SELECT:  MOVSHARE, NOSVIDEO, SHARESIX, FILENUKE, THEVIDEO.ME, BESTREAMS, NOWVIDEO, UPLOADC, YOUTUBE or ZAALA from the PRIMEWIRE.AG 'Version' site List to view the video.  The others may not work for you. FOLLOW 'CONTINUE' AND 'FREE' PROMPTS. CLOSE ADS (CLICK X) WHERE POSSIBLE. USE FULL SCREEN VIDEO." : _
@@ -237,7 +237,7 @@ Partial Public Class frmMain
         If InStr(sLink, "redtube.com/") > 0 Then
             ' The check starts right after the first "com/". For "redtube.com/123", "com/" is at 9,
             ' so the text from 13 ("123") must be numeric.
-            intRedTube = (InStr(1, sLink, "com/")) + 4
+            intRedTube = InStr(1, sLink, "com/") + 4
             If IsNumeric(Mid(sLink, intRedTube)) Then bRedtubeVideo = True
         End If
 
