@@ -188,7 +188,7 @@ Partial Public Class frmMain
         brwLevidiaSearch.Refresh()
     End Sub
 
-    Private Sub btnVioozSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardVIOOZSearch.Click
+    Private Sub btnForwardVIOOZSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardVIOOZSearch.Click
         On Error Resume Next
         If brwVioozSearch.CanGoForward Then brwVioozSearch.GoForward()
     End Sub
@@ -213,7 +213,7 @@ Partial Public Class frmMain
         If brwOnlineSearch.CanGoBack Then brwOnlineSearch.GoBack()
     End Sub
 
-    Private Sub btnRefreshCrackleSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshOnlineSearch.Click
+    Private Sub btnRefreshOnlineSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshOnlineSearch.Click
         On Error Resume Next
         brwOnlineSearch.Refresh()
     End Sub
@@ -499,7 +499,7 @@ Partial Public Class frmMain
         ShowSelectedVideo()
     End Sub
 
-    Private Sub btnLevidiaSite_Click(ByVal sendr As System.Object, ByVal e As System.EventArgs) Handles btnLevidiaSite.Click
+    Private Sub btnLevidiaSite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLevidiaSite.Click
         On Error Resume Next
 
         eval("Selected Levidia MAIN")
