@@ -393,11 +393,11 @@ Partial Public Class frmMain
             ' Every "Watch " in the page title is removed, not just a leading one. The title is
             ' then cut at " Online". For example, "Watch Some Show Online Free" becomes "Some
             ' Show".
-            Dim sSearchName As String = Replace(brwFilmSearch.Document.Title.ToString, "Watch ", "")
+            Dim sSearchName As String = Replace(brwFilmSearch.Document.Title, "Watch ", "")
             ' Titles without " Online" are ignored and leave the search box as it is.
-            Dim i2 As Integer = InStr(sSearchName, " Online")
-            If i2 > 0 Then
-                sSearchName = Mid(sSearchName, 1, i2 - 1)
+            Dim iOnline As Integer = InStr(sSearchName, " Online")
+            If iOnline > 0 Then
+                sSearchName = Mid(sSearchName, 1, iOnline - 1)
                 cboSearch.Text = sSearchName
                 ' Acts only while the wiki panel is showing.
                 If pnlWikiSearch.Visible = True Then
