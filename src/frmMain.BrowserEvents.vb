@@ -1,7 +1,3 @@
-Imports System.Runtime.InteropServices
-Imports Microsoft.Win32
-Imports System.Security.Permissions
-Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Imports System.IO
-Imports Microsoft.VisualBasic.FileIO
-Imports System.Runtime.InteropServices
 
 Partial Public Class frmMain
     Inherits Form
