@@ -26,7 +26,7 @@ Partial Public Class frmMain
         link = Replace(link, "%0A", vbLf)
         link = Replace(link, vbLf & "&http.startparam=start", "")
         link = Replace(link, vbLf, "")
-        Return (link)
+        Return link
 
     End Function
     Private Sub brwYouTube_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles brwYouTube.Navigating
@@ -45,7 +45,7 @@ Partial Public Class frmMain
             ' these pages is started again as a fresh Navigate, the original navigation is
             ' cancelled, and the URL is kept in sRedditPage. The fresh Navigate, already kept there,
             ' goes through.
-            If brwYouTube.DocumentTitle.ToString = "Enter a Page or File Name" And e.Url.ToString <> sRedditPage And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
+            If brwYouTube.DocumentTitle = "Enter a Page or File Name" And e.Url.ToString <> sRedditPage And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
                 sRedditPage = e.Url.ToString
                 brwYouTube.Navigate(sRedditPage)
                 e.Cancel = True
@@ -70,9 +70,9 @@ Partial Public Class frmMain
             btnYTRefresh.Image = My.Resources.Button_Reload
             btnYTRefresh.ToolTipText = "Refresh"
             ' An empty title leaves the save name in frmCatch as it is.
-            If Not (brwYouTube.DocumentTitle.ToString = "") Then
+            If Not (brwYouTube.DocumentTitle = "") Then
                 If frmCatch.Visible Then
-                    frmCatch.cmbSave.Text = brwYouTube.DocumentTitle.ToString
+                    frmCatch.cmbSave.Text = brwYouTube.DocumentTitle
                 End If
             End If
         Catch ex As Exception
@@ -214,10 +214,10 @@ Partial Public Class frmMain
             ' MyBase.WndProc still runs afterwards for every message, this one included.
             Case WM_DISPLAYCHANGE
                 Try
-                    Dim frmNameTemp As Form
-                    For Each frmNameTemp In My.Application.OpenForms
-                        If Not InStr(frmNameTemp.Name.ToString, "frmNewVid") > 0 Then
-                            frmNameTemp.WindowState = FormWindowState.Minimized
+                    Dim frmOpen As Form
+                    For Each frmOpen In My.Application.OpenForms
+                        If Not InStr(frmOpen.Name, "frmNewVid") > 0 Then
+                            frmOpen.WindowState = FormWindowState.Minimized
                         End If
                     Next
                 Catch ex As Exception
@@ -347,9 +347,9 @@ Partial Public Class frmMain
         bDocumentCompleted = True
 
         ' An empty title leaves the save name in frmCatch as it is.
-        If Not (brwYouTube.DocumentTitle.ToString = "") Then
+        If Not (brwYouTube.DocumentTitle = "") Then
             If frmCatch.Visible Then
-                frmCatch.cmbSave.Text = brwYouTube.DocumentTitle.ToString
+                frmCatch.cmbSave.Text = brwYouTube.DocumentTitle
             End If
         End If
     End Sub
@@ -394,8 +394,8 @@ Partial Public Class frmMain
         On Error Resume Next
         ' On Enter, an address on one of these hosts opens in the main browser. Only stagevu is
         ' matched ignoring case.
-        If e.KeyCode = Keys.Enter And (InStr(1, cmbYTUrl.Text.ToString, "levidia.ch") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "viooz.ac") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "facebook.com") > 0 Or InStr(1, UCase(cmbYTUrl.Text.ToString), UCase("stagevu.com")) > 0 Or InStr(1, cmbYTUrl.Text.ToString, "veehd.com") > 0) Then
-            brwMain.Navigate(cmbYTUrl.Text.ToString)
+        If e.KeyCode = Keys.Enter And (InStr(1, cmbYTUrl.Text, "levidia.ch") > 0 Or InStr(1, cmbYTUrl.Text, "viooz.ac") > 0 Or InStr(1, cmbYTUrl.Text, "facebook.com") > 0 Or InStr(1, UCase(cmbYTUrl.Text), UCase("stagevu.com")) > 0 Or InStr(1, cmbYTUrl.Text, "veehd.com") > 0) Then
+            brwMain.Navigate(cmbYTUrl.Text)
             ShowSelectedVideo()
             Exit Sub
         End If
