@@ -186,10 +186,8 @@ Partial Public Class frmMain
         If bStartUp Then Exit Sub
         If bClosingProgram Then Exit Sub
         theBrowser = brwMain
-        ' SelectedIndex is zero-based, so the page number is SelectedIndex + 1. 1.ToString binds
-        ' first and yields "1", and VB converts that back to a number for +. Index 2 therefore
-        ' gives PG3.htm, not PG21.htm.
-        brwPutlocker.Navigate("http://www.fenlevo.com/braneDor/PUTLOCKER/N/PG" & cmbPutlocker.SelectedIndex + 1.ToString & ".htm")
+        ' SelectedIndex is zero-based, so the page number is SelectedIndex + 1: index 2 gives PG3.htm.
+        brwPutlocker.Navigate("http://www.fenlevo.com/braneDor/PUTLOCKER/N/PG" & (cmbPutlocker.SelectedIndex + 1) & ".htm")
     End Sub
     Private Sub cmbVeeHD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVeeHD.SelectedIndexChanged
         On Error Resume Next
@@ -197,7 +195,7 @@ Partial Public Class frmMain
         If bClosingProgram Then Exit Sub
         theBrowser = brwMain
         ' Same page numbering as the Putlocker list: index 0 loads PG1.htm.
-        brwVeeHD.Navigate("http://www.fenlevo.com/braneDor/VEEHD/N/PG" & cmbVeeHD.SelectedIndex + 1.ToString & ".htm")
+        brwVeeHD.Navigate("http://www.fenlevo.com/braneDor/VEEHD/N/PG" & (cmbVeeHD.SelectedIndex + 1) & ".htm")
     End Sub
     Private Sub cmbStageVU_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStageVU.SelectedIndexChanged
         On Error Resume Next
@@ -206,7 +204,7 @@ Partial Public Class frmMain
         If bClosingProgram Then Exit Sub
         theBrowser = brwMain
         ' Same page numbering as the Putlocker list: index 0 loads PG1.htm.
-        brwStageVU.Navigate("http://www.fenlevo.com/braneDor/STAGEVU/N/PG" & cmbStageVU.SelectedIndex + 1.ToString & ".htm")
+        brwStageVU.Navigate("http://www.fenlevo.com/braneDor/STAGEVU/N/PG" & (cmbStageVU.SelectedIndex + 1) & ".htm")
     End Sub
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
