@@ -297,7 +297,6 @@ Partial Public Class frmMain
             .Style &= ";scrollbar-arrow-color: white;scrollbar-base-color: black;"
         End With
         Dim strOldUrl As String
-        Dim strErr As String
         ' On Error Resume Next lets any failure in the steps above fall through to here. Err still
         ' holds that failure, so the page is treated as unreachable.
         If Err.Number <> 0 Then
@@ -305,8 +304,6 @@ Partial Public Class frmMain
             ' The URL must be read before navigating to STOPPED.htm, which replaces it.
             strOldUrl = brwMain.Url.ToString
             brwMain.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
-            ' The description is read before Err.Clear empties it.
-            strErr = Err.Description
             Err.Clear()
             Dim MbRes As MsgBoxResult
             MbRes = MsgBox("The URL:" & vbCrLf & vbCrLf & strOldUrl & vbCrLf & vbCrLf & "Could not be reached." & vbCrLf & vbCrLf & "Click YES - to try to reach it again", vbYesNo, "No Domain")
