@@ -374,20 +374,20 @@ Partial Public Class frmMain
 
     Private Sub ZOOMSLIDE_Scroll(sender As Object, e As EventArgs) Handles ZOOMSLIDE.Scroll
 
-        SetScroll()
+        SetZoom()
     End Sub
 
-    Private Sub SetScroll()
-        Dim b As Object
-        Dim s As String
+    Private Sub SetZoom()
+        Dim oBrowser As Object
+        Dim sZoom As String
         Try
-            s = ZOOMSLIDE.Value
-            lblZoom.Text = s.ToString & "%"
+            sZoom = ZOOMSLIDE.Value
+            lblZoom.Text = sZoom & "%"
             ' The slider value is a percent, e.g. 150 shows "150%" and asks for 150% optical
             ' zoom. ExecWB is late-bound on the ActiveX instance, which relies on Option
             ' Strict Off. The zoom goes to whichever browser theBrowserTOZOOM currently holds.
-            b = theBrowserTOZOOM.ActiveXInstance
-            b.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(s), IntPtr.Zero)
+            oBrowser = theBrowserTOZOOM.ActiveXInstance
+            oBrowser.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(sZoom), IntPtr.Zero)
             My.Application.DoEvents()
         Catch ex As Exception
             ' Any failure, such as theBrowserTOZOOM not being set, only shows up in the label.
@@ -511,7 +511,7 @@ Partial Public Class frmMain
         ShowSelectedVideo()
     End Sub
 
-    Private Sub T_Tick(sender As Object, e As EventArgs) Handles YT.Tick
+    Private Sub YT_Tick(sender As Object, e As EventArgs) Handles YT.Tick
         On Error Resume Next
         ' On every tick, any open streamer or catch window is closed. The YouTube panel is
         ' shown only if it is hidden.
