@@ -52,28 +52,28 @@ Partial Public Class frmMain
         Dim shead As String = "<html><head><meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""></head><body bgColor=""black""><font color=""white"">"
         Dim sfoot As String = "</font></body></html>"
 
-        Dim s As String = ""
+        Dim sQueue As String = ""
 
         ' SITEQueue.txt holds only the accumulated anchor tags, with no head or foot. Each new
         ' link is appended to that text, and the whole list is written out again.
-        If My.Computer.FileSystem.FileExists(DataPath() & "\SITEQueue.txt") Then s = sResult(DataPath() & "\SITEQueue.txt")
+        If My.Computer.FileSystem.FileExists(DataPath() & "\SITEQueue.txt") Then sQueue = sResult(DataPath() & "\SITEQueue.txt")
 
         ' Both the link and the title are HTML-encoded, so a quote or angle bracket in either
         ' cannot end the href attribute or break the markup.
-        s = s & "<a href=" & Chr(34) & System.Net.WebUtility.HtmlEncode(sLink) & Chr(34) & "><h4><font color=""white"">" & System.Net.WebUtility.HtmlEncode(sTitle) & "</font></h4></a>"
+        sQueue = sQueue & "<a href=" & Chr(34) & System.Net.WebUtility.HtmlEncode(sLink) & Chr(34) & "><h4><font color=""white"">" & System.Net.WebUtility.HtmlEncode(sTitle) & "</font></h4></a>"
 
         sFile = DataPath() & "\SITEQueue.txt"
         ' New StreamWriter(path) overwrites the file and writes UTF-8 by default, which
         ' matches the charset declared in shead.
         sw = New StreamWriter(sFile)
-        sw.WriteLine(s)
+        sw.WriteLine(sQueue)
         sw.Dispose()
 
         ' SITEQueue.htm is rebuilt from the full text on every add by wrapping it in shead and
         ' sfoot. Appending to the .htm directly would place new links after the closing tags.
         sFileHtm = DataPath() & "\SITEQueue.htm"
         sw = New StreamWriter(sFileHtm)
-        sw.WriteLine(shead & s & sfoot)
+        sw.WriteLine(shead & sQueue & sfoot)
         sw.Dispose()
     End Sub
 
@@ -311,25 +311,25 @@ Partial Public Class frmMain
         Try
 
             Dim sw As StreamWriter
-            Dim s As String
+            Dim sEmbedHtml As String
             Dim sTitle As String
             Dim i As Integer
-            Dim u As String
+            Dim sVideoId As String
 
-            s = sResult(DataPath() & "\SupportFiles\VQ_EMBEDVID.txt")
-            u = brwYouTube.Url.ToString
+            sEmbedHtml = sResult(DataPath() & "\SupportFiles\VQ_EMBEDVID.txt")
+            sVideoId = brwYouTube.Url.ToString
             ' Only a URL containing "watch?v=" counts as a video page. InStr returns the
             ' 1-based position of the "w", and adding 8 skips the eight characters of
             ' "watch?v=". Everything after that, including any later query parameters, becomes
             ' the ID. For example, "...watch?v=abc&t=5" gives "abc&t=5".
-            i = InStr(u, "watch?v=")
+            i = InStr(sVideoId, "watch?v=")
             If i > 0 Then
                 i = i + 8
-                u = Mid(u, i)
+                sVideoId = Mid(sVideoId, i)
 
                 ' The template must contain the placeholder VIDID. Every occurrence of it is
                 ' replaced by the extracted ID.
-                s = Replace(s, "VIDID", u)
+                sEmbedHtml = Replace(sEmbedHtml, "VIDID", sVideoId)
                 ' Mid(..., 2) drops the first character of the document title. Then " -
                 ' YouTube" is removed before the title is used as the file name.
                 sTitle = Replace(Mid(brwYouTube.DocumentTitle.ToString, 2), " - YouTube", "")
@@ -340,7 +340,7 @@ Partial Public Class frmMain
 
                 ' A file with the same title in BackGround is overwritten.
                 sw = New StreamWriter(sFileEmbed)
-                sw.WriteLine(s)
+                sw.WriteLine(sEmbedHtml)
                 sw.Dispose()
                 eval("EMBED: Trial vid saved: " & sTitle)
                 MsgBox("Your EMBEDDED Video file was saved as:" & vbCrLf & vbCrLf & sTitle & ".htm" & vbCrLf & vbCrLf & "CLICK OK TO TEST IT !!")
