@@ -37,7 +37,7 @@ Partial Public Class frmMain
 
         ' The script is appended to the first body element; if the page has none, the index fails
         ' and the later steps are skipped.
-        Dim head As HtmlElement = brwYouTube.Document.GetElementsByTagName("body")(0)
+        Dim bodyEl As HtmlElement = brwYouTube.Document.GetElementsByTagName("body")(0)
         Dim element As Mshtml.IHTMLScriptElement
         Dim scriptEl As HtmlElement = brwYouTube.Document.CreateElement("script")
         ' The script text is set through the MSHTML IHTMLScriptElement interface, because
@@ -46,7 +46,7 @@ Partial Public Class frmMain
         ' The file under SupportFiles must define a global function named Run, because the
         ' InvokeScript call below calls it by that name.
         element.text = sResult(DataPath() & "\SupportFiles\sCript.js")
-        head.AppendChild(scriptEl)
+        bodyEl.AppendChild(scriptEl)
         ' Run is called only after the element is appended, so the script has been added to the
         ' page before it is invoked.
         brwYouTube.Document.InvokeScript("Run")
@@ -321,7 +321,7 @@ Partial Public Class frmMain
                 If bIsRipping() = True Then Exit Sub
                 ' The URL is captured before the stop page replaces it; read afterwards,
                 ' brwMain.Url would give the stop page.
-                Dim sTemp As String = brwMain.Url.ToString
+                Dim sMainUrl As String = brwMain.Url.ToString
                 brwMain.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
                 Me.WindowState = FormWindowState.Minimized
                 My.Application.DoEvents()
@@ -345,7 +345,7 @@ Partial Public Class frmMain
                     .Activate()
                     ' Navigation comes last, after the recording label and the window state are
                     ' ready.
-                    .brwFlv.Navigate(sTemp)
+                    .brwFlv.Navigate(sMainUrl)
                 End With
         End Select
     End Sub
@@ -384,11 +384,11 @@ Partial Public Class frmMain
                 My.Application.DoEvents()
                 MsgBox("After ProxFree.com opens, click OK." & vbCrLf & vbCrLf & "1) The Youtube Link you were viewing: " & brwYouTube.Url.ToString & " will be automatically inserted into the ProxFree textbox on the loaded Proxfree.com page. This will allow you to view and record videos, if you wish, using ProxFree." & vbCrLf & vbCrLf & "2) Also, On the ProxFree page, check that a PROXY server that will work for you has been selected for your country and location." & vbCrLf & vbCrLf & "3) And finally, click the BLUE PROXFREE BUTTON on the page to open the Youtube link you were viewing using ProxFree.com." & vbCrLf & vbCrLf & "TIP: If PROXFREE does not connect (ie.. YouTube does NOT open) Select a different country and server from the drop down lists and click the PROXFREE button again.", MsgBoxStyle.Exclamation)
                 Dim URLField As HtmlElement
-                Dim StremerUrl As String = Replace(brwYouTube.Url.ToString, "https", "http", 1, -1, CompareMethod.Binary)
+                Dim StreamerUrl As String = Replace(brwYouTube.Url.ToString, "https", "http", 1, -1, CompareMethod.Binary)
                 ' The field is looked up by the id "get". If no element has that id, URLField is
                 ' Nothing and the assignment is skipped by On Error Resume Next.
                 URLField = frmStreamer.brwFlv.Document.GetElementById("get")
-                URLField.InnerText = StremerUrl
+                URLField.InnerText = StreamerUrl
                 ' The YouTube browser leaves the video only after its URL has been read above.
                 brwYouTube.Navigate("http://www.reddit.com/r/fullmoviesonyoutube/new/")
         End Select
