@@ -158,12 +158,12 @@ Partial Public Class frmMain
         On Error Resume Next
         brwStageVUSearch.Refresh()
     End Sub
-    Private Sub btnForwardPutlockerBZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardPutlockerBZSearch.Click
+    Private Sub btnForwardPutlockerBZSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardPutlockerBZSearch.Click
         On Error Resume Next
         If brwPutlockerBZ.CanGoForward Then brwPutlockerBZ.GoForward()
     End Sub
 
-    Private Sub btnBackPutlockerBZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBackPutlockerBZSearch.Click
+    Private Sub btnBackPutlockerBZSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBackPutlockerBZSearch.Click
         On Error Resume Next
         If brwPutlockerBZ.CanGoBack Then brwPutlockerBZ.GoBack()
     End Sub
