@@ -1,7 +1,3 @@
-Imports System.Runtime.InteropServices
-Imports Microsoft.Win32
-Imports System.Security.Permissions
-Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
@@ -30,7 +26,7 @@ Partial Public Class frmMain
         link = Replace(link, "%0A", vbLf)
         link = Replace(link, vbLf & "&http.startparam=start", "")
         link = Replace(link, vbLf, "")
-        Return (link)
+        Return link
 
     End Function
     Private Sub brwYouTube_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles brwYouTube.Navigating
@@ -49,7 +45,7 @@ Partial Public Class frmMain
             ' these pages is started again as a fresh Navigate, the original navigation is
             ' cancelled, and the URL is kept in sRedditPage. The fresh Navigate, already kept there,
             ' goes through.
-            If brwYouTube.DocumentTitle.ToString = "Enter a Page or File Name" And e.Url.ToString <> sRedditPage And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
+            If brwYouTube.DocumentTitle = "Enter a Page or File Name" And e.Url.ToString <> sRedditPage And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
                 sRedditPage = e.Url.ToString
                 brwYouTube.Navigate(sRedditPage)
                 e.Cancel = True
@@ -74,9 +70,9 @@ Partial Public Class frmMain
             btnYTRefresh.Image = My.Resources.Button_Reload
             btnYTRefresh.ToolTipText = "Refresh"
             ' An empty title leaves the save name in frmCatch as it is.
-            If Not (brwYouTube.DocumentTitle.ToString = "") Then
+            If Not (brwYouTube.DocumentTitle = "") Then
                 If frmCatch.Visible Then
-                    frmCatch.cmbSave.Text = brwYouTube.DocumentTitle.ToString
+                    frmCatch.cmbSave.Text = brwYouTube.DocumentTitle
                 End If
             End If
         Catch ex As Exception
@@ -190,10 +186,8 @@ Partial Public Class frmMain
         If bStartUp Then Exit Sub
         If bClosingProgram Then Exit Sub
         theBrowser = brwMain
-        ' SelectedIndex is zero-based, so the page number is SelectedIndex + 1. 1.ToString binds
-        ' first and yields "1", and VB converts that back to a number for +. Index 2 therefore
-        ' gives PG3.htm, not PG21.htm.
-        brwPutlocker.Navigate("http://www.fenlevo.com/braneDor/PUTLOCKER/N/PG" & cmbPutlocker.SelectedIndex + 1.ToString & ".htm")
+        ' SelectedIndex is zero-based, so the page number is SelectedIndex + 1: index 2 gives PG3.htm.
+        brwPutlocker.Navigate("http://www.fenlevo.com/braneDor/PUTLOCKER/N/PG" & (cmbPutlocker.SelectedIndex + 1) & ".htm")
     End Sub
     Private Sub cmbVeeHD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVeeHD.SelectedIndexChanged
         On Error Resume Next
@@ -201,7 +195,7 @@ Partial Public Class frmMain
         If bClosingProgram Then Exit Sub
         theBrowser = brwMain
         ' Same page numbering as the Putlocker list: index 0 loads PG1.htm.
-        brwVeeHD.Navigate("http://www.fenlevo.com/braneDor/VEEHD/N/PG" & cmbVeeHD.SelectedIndex + 1.ToString & ".htm")
+        brwVeeHD.Navigate("http://www.fenlevo.com/braneDor/VEEHD/N/PG" & (cmbVeeHD.SelectedIndex + 1) & ".htm")
     End Sub
     Private Sub cmbStageVU_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStageVU.SelectedIndexChanged
         On Error Resume Next
@@ -210,7 +204,7 @@ Partial Public Class frmMain
         If bClosingProgram Then Exit Sub
         theBrowser = brwMain
         ' Same page numbering as the Putlocker list: index 0 loads PG1.htm.
-        brwStageVU.Navigate("http://www.fenlevo.com/braneDor/STAGEVU/N/PG" & cmbStageVU.SelectedIndex + 1.ToString & ".htm")
+        brwStageVU.Navigate("http://www.fenlevo.com/braneDor/STAGEVU/N/PG" & (cmbStageVU.SelectedIndex + 1) & ".htm")
     End Sub
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
@@ -218,10 +212,10 @@ Partial Public Class frmMain
             ' MyBase.WndProc still runs afterwards for every message, this one included.
             Case WM_DISPLAYCHANGE
                 Try
-                    Dim frmNameTemp As Form
-                    For Each frmNameTemp In My.Application.OpenForms
-                        If Not InStr(frmNameTemp.Name.ToString, "frmNewVid") > 0 Then
-                            frmNameTemp.WindowState = FormWindowState.Minimized
+                    Dim frmOpen As Form
+                    For Each frmOpen In My.Application.OpenForms
+                        If Not InStr(frmOpen.Name, "frmNewVid") > 0 Then
+                            frmOpen.WindowState = FormWindowState.Minimized
                         End If
                     Next
                 Catch ex As Exception
@@ -303,7 +297,6 @@ Partial Public Class frmMain
             .Style &= ";scrollbar-arrow-color: white;scrollbar-base-color: black;"
         End With
         Dim strOldUrl As String
-        Dim strErr As String
         ' On Error Resume Next lets any failure in the steps above fall through to here. Err still
         ' holds that failure, so the page is treated as unreachable.
         If Err.Number <> 0 Then
@@ -311,8 +304,6 @@ Partial Public Class frmMain
             ' The URL must be read before navigating to STOPPED.htm, which replaces it.
             strOldUrl = brwMain.Url.ToString
             brwMain.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
-            ' The description is read before Err.Clear empties it.
-            strErr = Err.Description
             Err.Clear()
             Dim MbRes As MsgBoxResult
             MbRes = MsgBox("The URL:" & vbCrLf & vbCrLf & strOldUrl & vbCrLf & vbCrLf & "Could not be reached." & vbCrLf & vbCrLf & "Click YES - to try to reach it again", vbYesNo, "No Domain")
@@ -351,9 +342,9 @@ Partial Public Class frmMain
         bDocumentCompleted = True
 
         ' An empty title leaves the save name in frmCatch as it is.
-        If Not (brwYouTube.DocumentTitle.ToString = "") Then
+        If Not (brwYouTube.DocumentTitle = "") Then
             If frmCatch.Visible Then
-                frmCatch.cmbSave.Text = brwYouTube.DocumentTitle.ToString
+                frmCatch.cmbSave.Text = brwYouTube.DocumentTitle
             End If
         End If
     End Sub
@@ -398,8 +389,8 @@ Partial Public Class frmMain
         On Error Resume Next
         ' On Enter, an address on one of these hosts opens in the main browser. Only stagevu is
         ' matched ignoring case.
-        If e.KeyCode = Keys.Enter And (InStr(1, cmbYTUrl.Text.ToString, "levidia.ch") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "viooz.ac") > 0 Or InStr(1, cmbYTUrl.Text.ToString, "facebook.com") > 0 Or InStr(1, UCase(cmbYTUrl.Text.ToString), UCase("stagevu.com")) > 0 Or InStr(1, cmbYTUrl.Text.ToString, "veehd.com") > 0) Then
-            brwMain.Navigate(cmbYTUrl.Text.ToString)
+        If e.KeyCode = Keys.Enter And (InStr(1, cmbYTUrl.Text, "levidia.ch") > 0 Or InStr(1, cmbYTUrl.Text, "viooz.ac") > 0 Or InStr(1, cmbYTUrl.Text, "facebook.com") > 0 Or InStr(1, UCase(cmbYTUrl.Text), UCase("stagevu.com")) > 0 Or InStr(1, cmbYTUrl.Text, "veehd.com") > 0) Then
+            brwMain.Navigate(cmbYTUrl.Text)
             ShowSelectedVideo()
             Exit Sub
         End If

@@ -158,12 +158,12 @@ Partial Public Class frmMain
         On Error Resume Next
         brwStageVUSearch.Refresh()
     End Sub
-    Private Sub btnForwardPutlockerBZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardPutlockerBZSearch.Click
+    Private Sub btnForwardPutlockerBZSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardPutlockerBZSearch.Click
         On Error Resume Next
         If brwPutlockerBZ.CanGoForward Then brwPutlockerBZ.GoForward()
     End Sub
 
-    Private Sub btnBackPutlockerBZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBackPutlockerBZSearch.Click
+    Private Sub btnBackPutlockerBZSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBackPutlockerBZSearch.Click
         On Error Resume Next
         If brwPutlockerBZ.CanGoBack Then brwPutlockerBZ.GoBack()
     End Sub
@@ -188,7 +188,7 @@ Partial Public Class frmMain
         brwLevidiaSearch.Refresh()
     End Sub
 
-    Private Sub btnVioozSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardVIOOZSearch.Click
+    Private Sub btnForwardVIOOZSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnForwardVIOOZSearch.Click
         On Error Resume Next
         If brwVioozSearch.CanGoForward Then brwVioozSearch.GoForward()
     End Sub
@@ -213,7 +213,7 @@ Partial Public Class frmMain
         If brwOnlineSearch.CanGoBack Then brwOnlineSearch.GoBack()
     End Sub
 
-    Private Sub btnRefreshCrackleSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshOnlineSearch.Click
+    Private Sub btnRefreshOnlineSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefreshOnlineSearch.Click
         On Error Resume Next
         brwOnlineSearch.Refresh()
     End Sub
@@ -393,11 +393,11 @@ Partial Public Class frmMain
             ' Every "Watch " in the page title is removed, not just a leading one. The title is
             ' then cut at " Online". For example, "Watch Some Show Online Free" becomes "Some
             ' Show".
-            Dim sSearchName As String = Replace(brwFilmSearch.Document.Title.ToString, "Watch ", "")
+            Dim sSearchName As String = Replace(brwFilmSearch.Document.Title, "Watch ", "")
             ' Titles without " Online" are ignored and leave the search box as it is.
-            Dim i2 As Integer = InStr(sSearchName, " Online")
-            If i2 > 0 Then
-                sSearchName = Mid(sSearchName, 1, i2 - 1)
+            Dim iOnline As Integer = InStr(sSearchName, " Online")
+            If iOnline > 0 Then
+                sSearchName = Mid(sSearchName, 1, iOnline - 1)
                 cboSearch.Text = sSearchName
                 ' Acts only while the wiki panel is showing.
                 If pnlWikiSearch.Visible = True Then
@@ -499,7 +499,7 @@ Partial Public Class frmMain
         ShowSelectedVideo()
     End Sub
 
-    Private Sub btnLevidiaSite_Click(ByVal sendr As System.Object, ByVal e As System.EventArgs) Handles btnLevidiaSite.Click
+    Private Sub btnLevidiaSite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLevidiaSite.Click
         On Error Resume Next
 
         eval("Selected Levidia MAIN")
