@@ -45,7 +45,7 @@ Partial Public Class frmMain
             ' these pages is started again as a fresh Navigate, the original navigation is
             ' cancelled, and the URL is kept in sRedditPage. The fresh Navigate, already kept there,
             ' goes through.
-            If brwYouTube.DocumentTitle = "Enter a Page or File Name" And e.Url.ToString <> sRedditPage And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
+            If brwYouTube.DocumentTitle.ToString = "Enter a Page or File Name" And e.Url.ToString <> sRedditPage And (InStr(UCase(e.Url.ToString), UCase("fullmoviesongoogle")) > 0 Or InStr(e.Url.ToString, "fulltvshowsonvimeo") > 0 Or InStr(e.Url.ToString, "Fullmoviesonvimeo") > 0 Or InStr(e.Url.ToString, "kungfuonyoutube") > 0 Or InStr(e.Url.ToString, "fullmoviesonyoutube") > 0 Or InStr(e.Url.ToString, "FullMovieonViooz") > 0 Or InStr(e.Url.ToString, "fulltvshowsonyoutube") > 0 Or InStr(e.Url.ToString, "FullMoviesonSockshare") > 0 Or InStr(e.Url.ToString, "fullforeignmovies") > 0 Or InStr(e.Url.ToString, "FullMoviesDailyMotion") > 0) Then
                 sRedditPage = e.Url.ToString
                 brwYouTube.Navigate(sRedditPage)
                 e.Cancel = True
@@ -70,9 +70,9 @@ Partial Public Class frmMain
             btnYTRefresh.Image = My.Resources.Button_Reload
             btnYTRefresh.ToolTipText = "Refresh"
             ' An empty title leaves the save name in frmCatch as it is.
-            If Not (brwYouTube.DocumentTitle = "") Then
+            If Not (brwYouTube.DocumentTitle.ToString = "") Then
                 If frmCatch.Visible Then
-                    frmCatch.cmbSave.Text = brwYouTube.DocumentTitle
+                    frmCatch.cmbSave.Text = brwYouTube.DocumentTitle.ToString
                 End If
             End If
         Catch ex As Exception
@@ -342,9 +342,9 @@ Partial Public Class frmMain
         bDocumentCompleted = True
 
         ' An empty title leaves the save name in frmCatch as it is.
-        If Not (brwYouTube.DocumentTitle = "") Then
+        If Not (brwYouTube.DocumentTitle.ToString = "") Then
             If frmCatch.Visible Then
-                frmCatch.cmbSave.Text = brwYouTube.DocumentTitle
+                frmCatch.cmbSave.Text = brwYouTube.DocumentTitle.ToString
             End If
         End If
     End Sub

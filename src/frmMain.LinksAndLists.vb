@@ -332,7 +332,7 @@ Partial Public Class frmMain
                 sEmbedHtml = Replace(sEmbedHtml, "VIDID", sVideoId)
                 ' Mid(..., 2) drops the first character of the document title. Then " -
                 ' YouTube" is removed before the title is used as the file name.
-                sTitle = Replace(Mid(brwYouTube.DocumentTitle, 2), " - YouTube", "")
+                sTitle = Replace(Mid(brwYouTube.DocumentTitle.ToString, 2), " - YouTube", "")
                 sTitle = FilteredName(sTitle)
 
                 Dim sFileEmbed As String

@@ -393,7 +393,7 @@ Partial Public Class frmMain
             ' Every "Watch " in the page title is removed, not just a leading one. The title is
             ' then cut at " Online". For example, "Watch Some Show Online Free" becomes "Some
             ' Show".
-            Dim sSearchName As String = Replace(brwFilmSearch.Document.Title, "Watch ", "")
+            Dim sSearchName As String = Replace(brwFilmSearch.Document.Title.ToString, "Watch ", "")
             ' Titles without " Online" are ignored and leave the search box as it is.
             Dim iOnline As Integer = InStr(sSearchName, " Online")
             If iOnline > 0 Then
