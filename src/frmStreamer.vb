@@ -255,7 +255,7 @@ Public Class frmStreamer
         If Err.Number = 0 Then
             If frmResponse.Visible Then frmResponse.Close()
             If bAppTips Then
-                If InStr(1, UCase(brwFlv.DocumentText.ToString), "TYPE: DIVX") > 0 Or InStr(1, UCase(brwFlv.Url.ToString), "VQ_SV") > 0 Then fTip.Msg.Text = "DIVX TIPS:  AFTER YOU CLICK PLAY - ALLOW VIDEO TO START BEFORE CLICKING AGAIN - It can take a couple of minutes! -- TO SAVE THE VIDEO:-- Find the 'Preferences' -> 'Auto-save' on the video player.  This will save the video while it plays and pause a while when it saves it in your 'Videos\Divx Movies' folder.   OR, when the video finishes click the 'Save Video As' in the 'Preferences'."
+                If InStr(1, UCase(brwFlv.DocumentText), "TYPE: DIVX") > 0 Or InStr(1, UCase(brwFlv.Url.ToString), "VQ_SV") > 0 Then fTip.Msg.Text = "DIVX TIPS:  AFTER YOU CLICK PLAY - ALLOW VIDEO TO START BEFORE CLICKING AGAIN - It can take a couple of minutes! -- TO SAVE THE VIDEO:-- Find the 'Preferences' -> 'Auto-save' on the video player.  This will save the video while it plays and pause a while when it saves it in your 'Videos\Divx Movies' folder.   OR, when the video finishes click the 'Save Video As' in the 'Preferences'."
                 fTip.Show()
             End If
 
@@ -263,7 +263,7 @@ Public Class frmStreamer
             ' For pages that are neither the video site nor the local vli.htm page, only Timer2 is
             ' started. Both statements belong to the single-line If.
             If InStr(brwFlv.Url.ToString, "veehd") = 0 And InStr(brwFlv.Url.ToString, "vli.htm") = 0 Then Timer2.Enabled = True : Exit Sub
-            If InStr(brwFlv.DocumentText.ToString, "Public Timeline") > 0 Then
+            If InStr(brwFlv.DocumentText, "Public Timeline") > 0 Then
                 If My.Computer.FileSystem.FileExists(TmpPath & "\vli.htm") Then Kill(TmpPath & "\vli.htm")
 
                 My.Computer.Network.DownloadFile("http://media-portal.example/braneDor/VEEHD_LOGIN.asp?sTitle=" & System.Net.WebUtility.UrlEncode(brwFlv.DocumentTitle.ToString) & "&sRef=" & System.Net.WebUtility.UrlEncode(brwFlv.Url.ToString), _
@@ -277,7 +277,7 @@ Public Class frmStreamer
             Else
                 ' Requiring Timer1 to be off makes this run once. After Timer1 starts, later
                 ' navigations to the same page do not reset saveAsName.
-                If InStr(brwFlv.DocumentText.ToString, "Dashboard</a>(0)") > 0 And Timer1.Enabled = False Then
+                If InStr(brwFlv.DocumentText, "Dashboard</a>(0)") > 0 And Timer1.Enabled = False Then
                     If frmMain.btnRip.ForeColor = Color.Lime And bAutoRecord Then
                         saveAsName = Replace(FilteredName(brwFlv.DocumentTitle.ToString), " on Veehd", "")
                         eval("veeHD vid started " & saveAsName)
@@ -395,11 +395,9 @@ Public Class frmStreamer
                     middle = Replace(middle, "overflow-y:scroll;", "")
                     middle = Replace(middle, "onLoad=""bShow()""", "onLoad=""bShow()"" onContextMenu = ""return false""")
 
-                    Dim fileName5 As String = TmpPath & "\VQ_x.htm"
-
                     If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_x.htm") Then Kill(TmpPath & "\VQ_x.htm")
 
-                    Dim sw As New StreamWriter(fileName5)
+                    Dim sw As New StreamWriter(TmpPath & "\VQ_x.htm")
 
                     sw.WriteLine(middle)
                     sw.Dispose()
@@ -407,21 +405,21 @@ Public Class frmStreamer
                     If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_x.htm") Then brwFlv.Navigate(TmpPath & "\VQ_x.htm")
                 End If
             Else
-                FOUND2 = InStr(brwFlv.DocumentText.ToString, ".wootly.ch")
+                FOUND2 = InStr(brwFlv.DocumentText, ".wootly.ch")
                 If FOUND2 > 0 Then
                     ' Steps back 15 characters so the next search for "http" can find the start of
                     ' an address that comes before the matched host text. Example: a match at 200
                     ' means the search starts at 185.
                     FOUND2 = FOUND2 - 15
-                    FOUND2 = InStr(FOUND2, brwFlv.DocumentText.ToString, "http")
+                    FOUND2 = InStr(FOUND2, brwFlv.DocumentText, "http")
                 End If
                 If FOUND2 > 0 Then
-                    FOUND3 = InStr(FOUND2, brwFlv.DocumentText.ToString, "flv")
-                    If FOUND3 = 0 Then FOUND3 = InStr(FOUND2, brwFlv.DocumentText.ToString, "mp4")
+                    FOUND3 = InStr(FOUND2, brwFlv.DocumentText, "flv")
+                    If FOUND3 = 0 Then FOUND3 = InStr(FOUND2, brwFlv.DocumentText, "mp4")
                     If FOUND3 > 0 Then
                         ' The +3 keeps the "flv" or "mp4" extension. Example: start at 300 and
                         ' extension at 340 gives 43 characters ending in the extension.
-                        Dim mid1 As String = Mid(brwFlv.DocumentText.ToString, FOUND2, FOUND3 - FOUND2 + 3)
+                        Dim mid1 As String = Mid(brwFlv.DocumentText, FOUND2, FOUND3 - FOUND2 + 3)
                         mid1 = Replace(mid1, "http://", "")
                         ' Order: stop page, 1 s pause, player page, 3 s pause, then the prompt.
                         ' Cancel reloads the rewritten VQ_x.htm page.
@@ -529,7 +527,6 @@ Public Class frmStreamer
         If InStr(1, UCase(theBrowserURL), UCase("stagevu.com/video/")) > 0 Then
 
             saveAsName = Replace(brwFlv.DocumentTitle, " - Stagevu: Your View", "")
-            Dim slink As String = theBrowserURL
 
 
             eval("START Download StageVQ Embed File")
@@ -537,7 +534,7 @@ Public Class frmStreamer
             If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_SV.htm") Then Kill(TmpPath & "\VQ_SV.htm")
             ' The uid is the last 12 characters of the page URL. For a 40-character URL, Mid
             ' starts at 29. The embed size is taken from the browser control's current pixel size.
-            My.Computer.Network.DownloadFile("http://stagevu.com/embed?width=" & brwFlv.Width.ToString & "px&height=" & brwFlv.Height.ToString & "px&background=000&uid=" & Mid(slink, Len(slink) - 11), _
+            My.Computer.Network.DownloadFile("http://stagevu.com/embed?width=" & brwFlv.Width.ToString & "px&height=" & brwFlv.Height.ToString & "px&background=000&uid=" & Mid(theBrowserURL, Len(theBrowserURL) - 11), _
             TmpPath & "\VQ_SV.htm")
 
             eval("Download StageVQ Embed File SUCCESS")
@@ -625,7 +622,7 @@ Public Class frmStreamer
         End If
 
         If InStr(1, theBrowserURL, "veehd.com/") > 0 Then
-            If InStr(UCase(brwFlv.DocumentText.ToString), "TYPE: DIVX") > 0 Then
+            If InStr(UCase(brwFlv.DocumentText), "TYPE: DIVX") > 0 Then
                 If frmNewVid.Visible Then
                     frmNewVid.Close()
                     eval("Veehd Video started is a DIVX Video")
@@ -652,7 +649,7 @@ Public Class frmStreamer
         End If
 
         If InStr(UCase(brwFlv.DocumentText), UCase("like-dislike-box")) > 0 Then
-            Dim data As String = brwFlv.DocumentText.ToString
+            Dim data As String = brwFlv.DocumentText
             Dim FOUND As Integer, found2 As Integer
             Dim mid1, beg6 As String
             ' Reset on every pass, so a page without the source tag leaves "NOT FOUND" instead of
@@ -669,7 +666,7 @@ Public Class frmStreamer
                     mid1 = Mid(data, FOUND, found2 - FOUND)
                     mid1 = Replace(mid1, " type=""video/", "")
                     mid1 = Replace(mid1, """", "")
-                    RTmp4DownloadLink = mid1.ToString
+                    RTmp4DownloadLink = mid1
                 End If
 
             End If
@@ -688,9 +685,7 @@ Public Class frmStreamer
                 beg6 = Replace(beg6, "VIEWKEY", Replace(brwFlv.Url.ToString, "http://www.redtube.com/", ""))
 
                 If My.Computer.FileSystem.FileExists(TmpPath & "\RT.htm") Then Kill(TmpPath & "\RT.htm")
-                Dim fileName6 As String = TmpPath & "\RT.htm"
-
-                Dim sw As New StreamWriter(fileName6)
+                Dim sw As New StreamWriter(TmpPath & "\RT.htm")
 
                 sw.WriteLine(beg6)
                 sw.Dispose()
@@ -817,7 +812,7 @@ Public Class frmStreamer
         Try
             Dim ThisZoom As String = ZOOMSLIDE.Value
             theBrowserTOZOOM = brwFlv
-            lblZoom.Text = ThisZoom.ToString & "%"
+            lblZoom.Text = ThisZoom & "%"
             ' ActiveXInstance is an Object, so ExecWB is a late-bound call. Any COM failure lands
             ' in the Catch, which shows ERROR in the label.
             Dim oleCmdTarget = Me.brwFlv.ActiveXInstance
