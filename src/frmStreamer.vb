@@ -1010,7 +1010,7 @@ Public Class frmStreamer
         On Error Resume Next
         If bIsRipping() Then Exit Sub
         If InStr(brwFlv.Url.ToString, "http://") > 0 Or InStr(brwFlv.Url.ToString, "https://") > 0 Then
-            MsgBox("IMPORTANT: Please CLOSE ALL Internet Explorer Browsers NOW - This program will open the video in a NEW Internet Explorer browser to allow you to Stream & RECORD it.  Recording will be compromised with multiple Internet Explorer Browser open while recording.", 16)
+            MsgBox("IMPORTANT: Please CLOSE ALL Internet Explorer Browsers NOW - This program will open the video in a NEW Internet Explorer browser to allow you to Stream & RECORD it.  Recording will be compromised with multiple Internet Explorer Browser open while recording.", MsgBoxStyle.Critical)
             System.Diagnostics.Process.Start("IEXPLORE.EXE", """" & brwFlv.Url.ToString & """")
             minMove()
         Else
