@@ -141,13 +141,13 @@ Public Class frmStreamer
         If bStartUp Then Exit Sub
         If bClosingProgram Then Exit Sub
         Dim sThisZoom As String
-        Dim itfx As Object
+        Dim oleCmdTarget As Object
         Try
 
             sThisZoom = Replace(lblZoom.Text, "%", "")
 
-            itfx = Me.brwFlv.ActiveXInstance
-            itfx.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(sThisZoom), IntPtr.Zero)
+            oleCmdTarget = Me.brwFlv.ActiveXInstance
+            oleCmdTarget.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(sThisZoom), IntPtr.Zero)
             Application.DoEvents()
 
 
@@ -287,11 +287,11 @@ Public Class frmStreamer
                 End If
             End If
         Else
-            Dim thisDomain As String
-            thisDomain = brwFlv.Url.ToString
+            Dim sThisUrl As String
+            sThisUrl = brwFlv.Url.ToString
             brwFlv.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
             Dim Answer
-            Answer = MsgBox("The URL:" & vbNewLine & vbNewLine & thisDomain & vbNewLine & vbNewLine & "Could not be reached." & vbNewLine & vbNewLine & "Click RETRY - to try to reach it again" & vbNewLine & vbNewLine & "Click IGNORE - to search Google for the link" & vbNewLine & vbNewLine & "Click ABORT - to CLOSE the Streamer & Recorder Link or video.", MsgBoxStyle.AbortRetryIgnore, "No Domain")
+            Answer = MsgBox("The URL:" & vbNewLine & vbNewLine & sThisUrl & vbNewLine & vbNewLine & "Could not be reached." & vbNewLine & vbNewLine & "Click RETRY - to try to reach it again" & vbNewLine & vbNewLine & "Click IGNORE - to search Google for the link" & vbNewLine & vbNewLine & "Click ABORT - to CLOSE the Streamer & Recorder Link or video.", MsgBoxStyle.AbortRetryIgnore, "No Domain")
 
             If Answer = MsgBoxResult.Abort Then
                 CloseStreamer()
@@ -299,12 +299,12 @@ Public Class frmStreamer
                 bUserSiteEntered = True
                 ' Retry and Ignore both navigate the main window's browser, not brwFlv, which has
                 ' already been sent to the stop page.
-                frmMain.brwMain.Navigate(thisDomain)
+                frmMain.brwMain.Navigate(sThisUrl)
                 Application.DoEvents()
             Else
 
                 bUserSiteEntered = True
-                frmMain.brwMain.Navigate("https://www.google.com/#q=" & thisDomain)
+                frmMain.brwMain.Navigate("https://www.google.com/#q=" & sThisUrl)
                 Application.DoEvents()
             End If
         End If
@@ -367,39 +367,39 @@ Public Class frmStreamer
     Sub CheckForAndPlayVideo(ByVal theBrowserURL As String)
         On Error Resume Next
 
-        Dim s2 As String
+        Dim sEmbedUrl As String
         If InStr(1, UCase(brwFlv.Url.ToString), UCase("wootly.ch/?v=")) > 0 Then
-            Dim lbm As String = brwFlv.DocumentText
-            Dim FOUND2 As Integer = InStr(lbm, "<form")
+            Dim sPage As String = brwFlv.DocumentText
+            Dim FOUND2 As Integer = InStr(sPage, "<form")
             Dim FOUND3 As Integer
             If FOUND2 > 0 Then
-                FOUND3 = InStr(FOUND2, lbm, "</div>")
+                FOUND3 = InStr(FOUND2, sPage, "</div>")
                 If FOUND3 > 0 Then
                     saveAsName = brwFlv.DocumentTitle.ToString
                     ' InStr and Mid are 1-based, and the slice ends just before "</div>". Example:
                     ' "<form" at 10 and "</div>" at 50 gives 40 characters, positions 10 to 49.
-                    Dim mid1 As String = Mid(lbm, FOUND2, FOUND3 - FOUND2)
-                    mid1 = Replace(mid1, "alt=""Play", "alt=""Watch " & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & """", 1, -1, CompareMethod.Binary)
+                    Dim sForm As String = Mid(sPage, FOUND2, FOUND3 - FOUND2)
+                    sForm = Replace(sForm, "alt=""Play", "alt=""Watch " & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & """", 1, -1, CompareMethod.Binary)
                     sVidPicLink = "http://media-portal.example/images/play-button.jpg"
-                    mid1 = Replace(mid1, "src=""static/play.png""", "src=""" & sVidPicLink & """ width=""300"" height=""300""", 1, -1, CompareMethod.Binary)
-                    mid1 = Replace(mid1, "90px 60px", "5px 5px")
-                    FOUND2 = InStr(1, mid1, "action=")
-                    FOUND3 = InStr(FOUND2, mid1, " name=")
-                    mid1 = Replace(mid1, Mid(mid1, FOUND2, FOUND3 - FOUND2), "action=""" & System.Net.WebUtility.HtmlEncode(brwFlv.Url.ToString) & """")
-                    FOUND2 = InStr(1, lbm, "<body")
+                    sForm = Replace(sForm, "src=""static/play.png""", "src=""" & sVidPicLink & """ width=""300"" height=""300""", 1, -1, CompareMethod.Binary)
+                    sForm = Replace(sForm, "90px 60px", "5px 5px")
+                    FOUND2 = InStr(1, sForm, "action=")
+                    FOUND3 = InStr(FOUND2, sForm, " name=")
+                    sForm = Replace(sForm, Mid(sForm, FOUND2, FOUND3 - FOUND2), "action=""" & System.Net.WebUtility.HtmlEncode(brwFlv.Url.ToString) & """")
+                    FOUND2 = InStr(1, sPage, "<body")
                     ' FOUND3 is one past the ">" that closes the body tag. Example: ">" at 120
                     ' gives 121, so Mid keeps the first 121 characters of the page.
-                    FOUND3 = InStr(FOUND2 + 1, lbm, ">") + 1
-                    Dim middle As String = Mid(lbm, 1, FOUND3)
-                    middle = middle & "<script>document.body.style.backgroundColor=""black""</script><br/><br/><br/><br/> <h2 style=" & """text-align: center;color:white" & """>" & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & "</h2><br><br><center>" & mid1 & "<br><h3 style=" & """text-align: center;color:white" & """>Ads were blocked. Click the Play Button to start the video.</h3></center></body></html>"
-                    middle = Replace(middle, "overflow-y:scroll;", "")
-                    middle = Replace(middle, "onLoad=""bShow()""", "onLoad=""bShow()"" onContextMenu = ""return false""")
+                    FOUND3 = InStr(FOUND2 + 1, sPage, ">") + 1
+                    Dim sNewPage As String = Mid(sPage, 1, FOUND3)
+                    sNewPage = sNewPage & "<script>document.body.style.backgroundColor=""black""</script><br/><br/><br/><br/> <h2 style=" & """text-align: center;color:white" & """>" & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & "</h2><br><br><center>" & sForm & "<br><h3 style=" & """text-align: center;color:white" & """>Ads were blocked. Click the Play Button to start the video.</h3></center></body></html>"
+                    sNewPage = Replace(sNewPage, "overflow-y:scroll;", "")
+                    sNewPage = Replace(sNewPage, "onLoad=""bShow()""", "onLoad=""bShow()"" onContextMenu = ""return false""")
 
                     If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_x.htm") Then Kill(TmpPath & "\VQ_x.htm")
 
                     Dim sw As New StreamWriter(TmpPath & "\VQ_x.htm")
 
-                    sw.WriteLine(middle)
+                    sw.WriteLine(sNewPage)
                     sw.Dispose()
                     brwFlv.ScrollBarsEnabled = False
                     If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_x.htm") Then brwFlv.Navigate(TmpPath & "\VQ_x.htm")
@@ -419,13 +419,13 @@ Public Class frmStreamer
                     If FOUND3 > 0 Then
                         ' The +3 keeps the "flv" or "mp4" extension. Example: start at 300 and
                         ' extension at 340 gives 43 characters ending in the extension.
-                        Dim mid1 As String = Mid(brwFlv.DocumentText, FOUND2, FOUND3 - FOUND2 + 3)
-                        mid1 = Replace(mid1, "http://", "")
+                        Dim sVideoPath As String = Mid(brwFlv.DocumentText, FOUND2, FOUND3 - FOUND2 + 3)
+                        sVideoPath = Replace(sVideoPath, "http://", "")
                         ' Order: stop page, 1 s pause, player page, 3 s pause, then the prompt.
                         ' Cancel reloads the rewritten VQ_x.htm page.
                         brwFlv.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
                         Pause(1000)
-                        brwFlv.Navigate("http://media-portal.example/braneDor/Player/Player.asp?Movie=" & mid1)
+                        brwFlv.Navigate("http://media-portal.example/braneDor/Player/Player.asp?Movie=" & sVideoPath)
                         Pause(3000)
                         If MsgBox("Click OK once the video starts up." & vbNewLine & vbNewLine & "If the video does NOT start in a few moments click CANCEL TO RE-START IT.", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
                             brwFlv.Navigate(TmpPath & "\VQ_x.htm")
@@ -514,9 +514,9 @@ Public Class frmStreamer
 
         If InStr(1, UCase(theBrowserURL), UCase("sockshare.com")) > 0 Then
             If InStr(1, UCase(theBrowserURL), UCase("/file/")) > 0 And InStr(1, UCase(theBrowserURL), UCase("/mobile/")) = 0 Then
-                s2 = Replace(theBrowserURL, "/file/", "/embed/")
+                sEmbedUrl = Replace(theBrowserURL, "/file/", "/embed/")
 
-                brwFlv.Navigate(s2)
+                brwFlv.Navigate(sEmbedUrl)
                 ' Navigate returns before the new page loads, so this title still belongs to the
                 ' page that was showing when the check ran.
                 saveAsName = brwFlv.DocumentTitle
@@ -651,7 +651,7 @@ Public Class frmStreamer
         If InStr(UCase(brwFlv.DocumentText), UCase("like-dislike-box")) > 0 Then
             Dim data As String = brwFlv.DocumentText
             Dim FOUND As Integer, found2 As Integer
-            Dim mid1, beg6 As String
+            Dim sMp4Link, sRTPage As String
             ' Reset on every pass, so a page without the source tag leaves "NOT FOUND" instead of
             ' an earlier link.
             RTmp4DownloadLink = "NOT FOUND"
@@ -663,10 +663,10 @@ Public Class frmStreamer
                 found2 = InStr(FOUND, data, "mp4"">")
 
                 If found2 > 0 Then
-                    mid1 = Mid(data, FOUND, found2 - FOUND)
-                    mid1 = Replace(mid1, " type=""video/", "")
-                    mid1 = Replace(mid1, """", "")
-                    RTmp4DownloadLink = mid1
+                    sMp4Link = Mid(data, FOUND, found2 - FOUND)
+                    sMp4Link = Replace(sMp4Link, " type=""video/", "")
+                    sMp4Link = Replace(sMp4Link, """", "")
+                    RTmp4DownloadLink = sMp4Link
                 End If
 
             End If
@@ -679,15 +679,15 @@ Public Class frmStreamer
                 saveAsName = Mid(brwFlv.DocumentTitle.ToString, 1, FOUND)
 
 
-                beg6 = sResult(DataPath() & "\SupportFiles\RT.txt")
+                sRTPage = sResult(DataPath() & "\SupportFiles\RT.txt")
                 ' The VIEWKEY placeholder in the RT.txt template becomes the URL path that follows
                 ' the host prefix.
-                beg6 = Replace(beg6, "VIEWKEY", Replace(brwFlv.Url.ToString, "http://www.redtube.com/", ""))
+                sRTPage = Replace(sRTPage, "VIEWKEY", Replace(brwFlv.Url.ToString, "http://www.redtube.com/", ""))
 
                 If My.Computer.FileSystem.FileExists(TmpPath & "\RT.htm") Then Kill(TmpPath & "\RT.htm")
                 Dim sw As New StreamWriter(TmpPath & "\RT.htm")
 
-                sw.WriteLine(beg6)
+                sw.WriteLine(sRTPage)
                 sw.Dispose()
                 brwFlv.Navigate(TmpPath & "\RT.htm")
                 eval("RedTube " & saveAsName & " STREAMED")
@@ -807,8 +807,8 @@ Public Class frmStreamer
     ''' 50 to 250 range is passed as the zoom percent.
     ''' </summary>
     Sub setZOOM()
-        Dim StagingBrowserTOZOOM As MyWebBrowser
-        StagingBrowserTOZOOM = theBrowserTOZOOM
+        Dim savedBrowserTOZOOM As MyWebBrowser
+        savedBrowserTOZOOM = theBrowserTOZOOM
         Try
             Dim ThisZoom As String = ZOOMSLIDE.Value
             theBrowserTOZOOM = brwFlv
@@ -818,9 +818,9 @@ Public Class frmStreamer
             Dim oleCmdTarget = Me.brwFlv.ActiveXInstance
             oleCmdTarget.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(ThisZoom), IntPtr.Zero)
             Application.DoEvents()
-            theBrowserTOZOOM = StagingBrowserTOZOOM
+            theBrowserTOZOOM = savedBrowserTOZOOM
         Catch ex As Exception
-            theBrowserTOZOOM = StagingBrowserTOZOOM
+            theBrowserTOZOOM = savedBrowserTOZOOM
             lblZoom.Text = "ERROR"
             Err.Clear()
         End Try
@@ -860,10 +860,10 @@ Public Class frmStreamer
         ' Scrolling is done by appending a script element to the body, and each scroll event adds
         ' another one. The bar's 1 to 3000 value is the y position in pixels.
         With brwFlv.Document.GetElementsByTagName("body")(0)
-            Dim e1 As HtmlElement = brwFlv.Document.CreateElement("script")
-            Dim sc As mshtml.IHTMLScriptElement = CType(e1.DomElement, mshtml.IHTMLScriptElement)
+            Dim scriptElement As HtmlElement = brwFlv.Document.CreateElement("script")
+            Dim sc As mshtml.IHTMLScriptElement = CType(scriptElement.DomElement, mshtml.IHTMLScriptElement)
             sc.text = "window.scrollTo(0, " & brw_ScrollBar.Value.ToString & ");"
-            .AppendChild(e1)
+            .AppendChild(scriptElement)
         End With
     End Sub
 
