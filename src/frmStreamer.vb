@@ -141,13 +141,13 @@ Public Class frmStreamer
         If bStartUp Then Exit Sub
         If bClosingProgram Then Exit Sub
         Dim sThisZoom As String
-        Dim itfx As Object
+        Dim oleCmdTarget As Object
         Try
 
             sThisZoom = Replace(lblZoom.Text, "%", "")
 
-            itfx = Me.brwFlv.ActiveXInstance
-            itfx.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(sThisZoom), IntPtr.Zero)
+            oleCmdTarget = Me.brwFlv.ActiveXInstance
+            oleCmdTarget.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(sThisZoom), IntPtr.Zero)
             Application.DoEvents()
 
 
@@ -255,7 +255,7 @@ Public Class frmStreamer
         If Err.Number = 0 Then
             If frmResponse.Visible Then frmResponse.Close()
             If bAppTips Then
-                If InStr(1, UCase(brwFlv.DocumentText.ToString), "TYPE: DIVX") > 0 Or InStr(1, UCase(brwFlv.Url.ToString), "VQ_SV") > 0 Then fTip.Msg.Text = "DIVX TIPS:  AFTER YOU CLICK PLAY - ALLOW VIDEO TO START BEFORE CLICKING AGAIN - It can take a couple of minutes! -- TO SAVE THE VIDEO:-- Find the 'Preferences' -> 'Auto-save' on the video player.  This will save the video while it plays and pause a while when it saves it in your 'Videos\Divx Movies' folder.   OR, when the video finishes click the 'Save Video As' in the 'Preferences'."
+                If InStr(1, UCase(brwFlv.DocumentText), "TYPE: DIVX") > 0 Or InStr(1, UCase(brwFlv.Url.ToString), "VQ_SV") > 0 Then fTip.Msg.Text = "DIVX TIPS:  AFTER YOU CLICK PLAY - ALLOW VIDEO TO START BEFORE CLICKING AGAIN - It can take a couple of minutes! -- TO SAVE THE VIDEO:-- Find the 'Preferences' -> 'Auto-save' on the video player.  This will save the video while it plays and pause a while when it saves it in your 'Videos\Divx Movies' folder.   OR, when the video finishes click the 'Save Video As' in the 'Preferences'."
                 fTip.Show()
             End If
 
@@ -263,7 +263,7 @@ Public Class frmStreamer
             ' For pages that are neither the video site nor the local vli.htm page, only Timer2 is
             ' started. Both statements belong to the single-line If.
             If InStr(brwFlv.Url.ToString, "veehd") = 0 And InStr(brwFlv.Url.ToString, "vli.htm") = 0 Then Timer2.Enabled = True : Exit Sub
-            If InStr(brwFlv.DocumentText.ToString, "Public Timeline") > 0 Then
+            If InStr(brwFlv.DocumentText, "Public Timeline") > 0 Then
                 If My.Computer.FileSystem.FileExists(TmpPath & "\vli.htm") Then Kill(TmpPath & "\vli.htm")
 
                 My.Computer.Network.DownloadFile("http://media-portal.example/braneDor/VEEHD_LOGIN.asp?sTitle=" & System.Net.WebUtility.UrlEncode(brwFlv.DocumentTitle.ToString) & "&sRef=" & System.Net.WebUtility.UrlEncode(brwFlv.Url.ToString), _
@@ -277,7 +277,7 @@ Public Class frmStreamer
             Else
                 ' Requiring Timer1 to be off makes this run once. After Timer1 starts, later
                 ' navigations to the same page do not reset saveAsName.
-                If InStr(brwFlv.DocumentText.ToString, "Dashboard</a>(0)") > 0 And Timer1.Enabled = False Then
+                If InStr(brwFlv.DocumentText, "Dashboard</a>(0)") > 0 And Timer1.Enabled = False Then
                     If frmMain.btnRip.ForeColor = Color.Lime And bAutoRecord Then
                         saveAsName = Replace(FilteredName(brwFlv.DocumentTitle.ToString), " on Veehd", "")
                         eval("veeHD vid started " & saveAsName)
@@ -287,11 +287,11 @@ Public Class frmStreamer
                 End If
             End If
         Else
-            Dim thisDomain As String
-            thisDomain = brwFlv.Url.ToString
+            Dim sThisUrl As String
+            sThisUrl = brwFlv.Url.ToString
             brwFlv.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
             Dim Answer
-            Answer = MsgBox("The URL:" & vbNewLine & vbNewLine & thisDomain & vbNewLine & vbNewLine & "Could not be reached." & vbNewLine & vbNewLine & "Click RETRY - to try to reach it again" & vbNewLine & vbNewLine & "Click IGNORE - to search Google for the link" & vbNewLine & vbNewLine & "Click ABORT - to CLOSE the Streamer & Recorder Link or video.", MsgBoxStyle.AbortRetryIgnore, "No Domain")
+            Answer = MsgBox("The URL:" & vbNewLine & vbNewLine & sThisUrl & vbNewLine & vbNewLine & "Could not be reached." & vbNewLine & vbNewLine & "Click RETRY - to try to reach it again" & vbNewLine & vbNewLine & "Click IGNORE - to search Google for the link" & vbNewLine & vbNewLine & "Click ABORT - to CLOSE the Streamer & Recorder Link or video.", MsgBoxStyle.AbortRetryIgnore, "No Domain")
 
             If Answer = MsgBoxResult.Abort Then
                 CloseStreamer()
@@ -299,12 +299,12 @@ Public Class frmStreamer
                 bUserSiteEntered = True
                 ' Retry and Ignore both navigate the main window's browser, not brwFlv, which has
                 ' already been sent to the stop page.
-                frmMain.brwMain.Navigate(thisDomain)
+                frmMain.brwMain.Navigate(sThisUrl)
                 Application.DoEvents()
             Else
 
                 bUserSiteEntered = True
-                frmMain.brwMain.Navigate("https://www.google.com/#q=" & thisDomain)
+                frmMain.brwMain.Navigate("https://www.google.com/#q=" & sThisUrl)
                 Application.DoEvents()
             End If
         End If
@@ -367,67 +367,65 @@ Public Class frmStreamer
     Sub CheckForAndPlayVideo(ByVal theBrowserURL As String)
         On Error Resume Next
 
-        Dim s2 As String
+        Dim sEmbedUrl As String
         If InStr(1, UCase(brwFlv.Url.ToString), UCase("wootly.ch/?v=")) > 0 Then
-            Dim lbm As String = brwFlv.DocumentText
-            Dim FOUND2 As Integer = InStr(lbm, "<form")
+            Dim sPage As String = brwFlv.DocumentText
+            Dim FOUND2 As Integer = InStr(sPage, "<form")
             Dim FOUND3 As Integer
             If FOUND2 > 0 Then
-                FOUND3 = InStr(FOUND2, lbm, "</div>")
+                FOUND3 = InStr(FOUND2, sPage, "</div>")
                 If FOUND3 > 0 Then
                     saveAsName = brwFlv.DocumentTitle.ToString
                     ' InStr and Mid are 1-based, and the slice ends just before "</div>". Example:
                     ' "<form" at 10 and "</div>" at 50 gives 40 characters, positions 10 to 49.
-                    Dim mid1 As String = Mid(lbm, FOUND2, FOUND3 - FOUND2)
-                    mid1 = Replace(mid1, "alt=""Play", "alt=""Watch " & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & """", 1, -1, CompareMethod.Binary)
+                    Dim sForm As String = Mid(sPage, FOUND2, FOUND3 - FOUND2)
+                    sForm = Replace(sForm, "alt=""Play", "alt=""Watch " & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & """", 1, -1, CompareMethod.Binary)
                     sVidPicLink = "http://media-portal.example/images/play-button.jpg"
-                    mid1 = Replace(mid1, "src=""static/play.png""", "src=""" & sVidPicLink & """ width=""300"" height=""300""", 1, -1, CompareMethod.Binary)
-                    mid1 = Replace(mid1, "90px 60px", "5px 5px")
-                    FOUND2 = InStr(1, mid1, "action=")
-                    FOUND3 = InStr(FOUND2, mid1, " name=")
-                    mid1 = Replace(mid1, Mid(mid1, FOUND2, FOUND3 - FOUND2), "action=""" & System.Net.WebUtility.HtmlEncode(brwFlv.Url.ToString) & """")
-                    FOUND2 = InStr(1, lbm, "<body")
+                    sForm = Replace(sForm, "src=""static/play.png""", "src=""" & sVidPicLink & """ width=""300"" height=""300""", 1, -1, CompareMethod.Binary)
+                    sForm = Replace(sForm, "90px 60px", "5px 5px")
+                    FOUND2 = InStr(1, sForm, "action=")
+                    FOUND3 = InStr(FOUND2, sForm, " name=")
+                    sForm = Replace(sForm, Mid(sForm, FOUND2, FOUND3 - FOUND2), "action=""" & System.Net.WebUtility.HtmlEncode(brwFlv.Url.ToString) & """")
+                    FOUND2 = InStr(1, sPage, "<body")
                     ' FOUND3 is one past the ">" that closes the body tag. Example: ">" at 120
                     ' gives 121, so Mid keeps the first 121 characters of the page.
-                    FOUND3 = InStr(FOUND2 + 1, lbm, ">") + 1
-                    Dim middle As String = Mid(lbm, 1, FOUND3)
-                    middle = middle & "<script>document.body.style.backgroundColor=""black""</script><br/><br/><br/><br/> <h2 style=" & """text-align: center;color:white" & """>" & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & "</h2><br><br><center>" & mid1 & "<br><h3 style=" & """text-align: center;color:white" & """>Ads were blocked. Click the Play Button to start the video.</h3></center></body></html>"
-                    middle = Replace(middle, "overflow-y:scroll;", "")
-                    middle = Replace(middle, "onLoad=""bShow()""", "onLoad=""bShow()"" onContextMenu = ""return false""")
-
-                    Dim fileName5 As String = TmpPath & "\VQ_x.htm"
+                    FOUND3 = InStr(FOUND2 + 1, sPage, ">") + 1
+                    Dim sNewPage As String = Mid(sPage, 1, FOUND3)
+                    sNewPage = sNewPage & "<script>document.body.style.backgroundColor=""black""</script><br/><br/><br/><br/> <h2 style=" & """text-align: center;color:white" & """>" & System.Net.WebUtility.HtmlEncode(brwFlv.DocumentTitle.ToString) & "</h2><br><br><center>" & sForm & "<br><h3 style=" & """text-align: center;color:white" & """>Ads were blocked. Click the Play Button to start the video.</h3></center></body></html>"
+                    sNewPage = Replace(sNewPage, "overflow-y:scroll;", "")
+                    sNewPage = Replace(sNewPage, "onLoad=""bShow()""", "onLoad=""bShow()"" onContextMenu = ""return false""")
 
                     If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_x.htm") Then Kill(TmpPath & "\VQ_x.htm")
 
-                    Dim sw As New StreamWriter(fileName5)
+                    Dim sw As New StreamWriter(TmpPath & "\VQ_x.htm")
 
-                    sw.WriteLine(middle)
+                    sw.WriteLine(sNewPage)
                     sw.Dispose()
                     brwFlv.ScrollBarsEnabled = False
                     If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_x.htm") Then brwFlv.Navigate(TmpPath & "\VQ_x.htm")
                 End If
             Else
-                FOUND2 = InStr(brwFlv.DocumentText.ToString, ".wootly.ch")
+                FOUND2 = InStr(brwFlv.DocumentText, ".wootly.ch")
                 If FOUND2 > 0 Then
                     ' Steps back 15 characters so the next search for "http" can find the start of
                     ' an address that comes before the matched host text. Example: a match at 200
                     ' means the search starts at 185.
                     FOUND2 = FOUND2 - 15
-                    FOUND2 = InStr(FOUND2, brwFlv.DocumentText.ToString, "http")
+                    FOUND2 = InStr(FOUND2, brwFlv.DocumentText, "http")
                 End If
                 If FOUND2 > 0 Then
-                    FOUND3 = InStr(FOUND2, brwFlv.DocumentText.ToString, "flv")
-                    If FOUND3 = 0 Then FOUND3 = InStr(FOUND2, brwFlv.DocumentText.ToString, "mp4")
+                    FOUND3 = InStr(FOUND2, brwFlv.DocumentText, "flv")
+                    If FOUND3 = 0 Then FOUND3 = InStr(FOUND2, brwFlv.DocumentText, "mp4")
                     If FOUND3 > 0 Then
                         ' The +3 keeps the "flv" or "mp4" extension. Example: start at 300 and
                         ' extension at 340 gives 43 characters ending in the extension.
-                        Dim mid1 As String = Mid(brwFlv.DocumentText.ToString, FOUND2, FOUND3 - FOUND2 + 3)
-                        mid1 = Replace(mid1, "http://", "")
+                        Dim sVideoPath As String = Mid(brwFlv.DocumentText, FOUND2, FOUND3 - FOUND2 + 3)
+                        sVideoPath = Replace(sVideoPath, "http://", "")
                         ' Order: stop page, 1 s pause, player page, 3 s pause, then the prompt.
                         ' Cancel reloads the rewritten VQ_x.htm page.
                         brwFlv.Navigate(DataPath() & "\SupportFiles\STOPPED.htm")
                         Pause(1000)
-                        brwFlv.Navigate("http://media-portal.example/braneDor/Player/Player.asp?Movie=" & mid1)
+                        brwFlv.Navigate("http://media-portal.example/braneDor/Player/Player.asp?Movie=" & sVideoPath)
                         Pause(3000)
                         If MsgBox("Click OK once the video starts up." & vbNewLine & vbNewLine & "If the video does NOT start in a few moments click CANCEL TO RE-START IT.", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
                             brwFlv.Navigate(TmpPath & "\VQ_x.htm")
@@ -516,9 +514,9 @@ Public Class frmStreamer
 
         If InStr(1, UCase(theBrowserURL), UCase("sockshare.com")) > 0 Then
             If InStr(1, UCase(theBrowserURL), UCase("/file/")) > 0 And InStr(1, UCase(theBrowserURL), UCase("/mobile/")) = 0 Then
-                s2 = Replace(theBrowserURL, "/file/", "/embed/")
+                sEmbedUrl = Replace(theBrowserURL, "/file/", "/embed/")
 
-                brwFlv.Navigate(s2)
+                brwFlv.Navigate(sEmbedUrl)
                 ' Navigate returns before the new page loads, so this title still belongs to the
                 ' page that was showing when the check ran.
                 saveAsName = brwFlv.DocumentTitle
@@ -529,7 +527,6 @@ Public Class frmStreamer
         If InStr(1, UCase(theBrowserURL), UCase("stagevu.com/video/")) > 0 Then
 
             saveAsName = Replace(brwFlv.DocumentTitle, " - Stagevu: Your View", "")
-            Dim slink As String = theBrowserURL
 
 
             eval("START Download StageVQ Embed File")
@@ -537,7 +534,7 @@ Public Class frmStreamer
             If My.Computer.FileSystem.FileExists(TmpPath & "\VQ_SV.htm") Then Kill(TmpPath & "\VQ_SV.htm")
             ' The uid is the last 12 characters of the page URL. For a 40-character URL, Mid
             ' starts at 29. The embed size is taken from the browser control's current pixel size.
-            My.Computer.Network.DownloadFile("http://stagevu.com/embed?width=" & brwFlv.Width.ToString & "px&height=" & brwFlv.Height.ToString & "px&background=000&uid=" & Mid(slink, Len(slink) - 11), _
+            My.Computer.Network.DownloadFile("http://stagevu.com/embed?width=" & brwFlv.Width.ToString & "px&height=" & brwFlv.Height.ToString & "px&background=000&uid=" & Mid(theBrowserURL, Len(theBrowserURL) - 11), _
             TmpPath & "\VQ_SV.htm")
 
             eval("Download StageVQ Embed File SUCCESS")
@@ -625,7 +622,7 @@ Public Class frmStreamer
         End If
 
         If InStr(1, theBrowserURL, "veehd.com/") > 0 Then
-            If InStr(UCase(brwFlv.DocumentText.ToString), "TYPE: DIVX") > 0 Then
+            If InStr(UCase(brwFlv.DocumentText), "TYPE: DIVX") > 0 Then
                 If frmNewVid.Visible Then
                     frmNewVid.Close()
                     eval("Veehd Video started is a DIVX Video")
@@ -652,9 +649,9 @@ Public Class frmStreamer
         End If
 
         If InStr(UCase(brwFlv.DocumentText), UCase("like-dislike-box")) > 0 Then
-            Dim data As String = brwFlv.DocumentText.ToString
+            Dim data As String = brwFlv.DocumentText
             Dim FOUND As Integer, found2 As Integer
-            Dim mid1, beg6 As String
+            Dim sMp4Link, sRTPage As String
             ' Reset on every pass, so a page without the source tag leaves "NOT FOUND" instead of
             ' an earlier link.
             RTmp4DownloadLink = "NOT FOUND"
@@ -666,10 +663,10 @@ Public Class frmStreamer
                 found2 = InStr(FOUND, data, "mp4"">")
 
                 If found2 > 0 Then
-                    mid1 = Mid(data, FOUND, found2 - FOUND)
-                    mid1 = Replace(mid1, " type=""video/", "")
-                    mid1 = Replace(mid1, """", "")
-                    RTmp4DownloadLink = mid1.ToString
+                    sMp4Link = Mid(data, FOUND, found2 - FOUND)
+                    sMp4Link = Replace(sMp4Link, " type=""video/", "")
+                    sMp4Link = Replace(sMp4Link, """", "")
+                    RTmp4DownloadLink = sMp4Link
                 End If
 
             End If
@@ -682,17 +679,15 @@ Public Class frmStreamer
                 saveAsName = Mid(brwFlv.DocumentTitle.ToString, 1, FOUND)
 
 
-                beg6 = sResult(DataPath() & "\SupportFiles\RT.txt")
+                sRTPage = sResult(DataPath() & "\SupportFiles\RT.txt")
                 ' The VIEWKEY placeholder in the RT.txt template becomes the URL path that follows
                 ' the host prefix.
-                beg6 = Replace(beg6, "VIEWKEY", Replace(brwFlv.Url.ToString, "http://www.redtube.com/", ""))
+                sRTPage = Replace(sRTPage, "VIEWKEY", Replace(brwFlv.Url.ToString, "http://www.redtube.com/", ""))
 
                 If My.Computer.FileSystem.FileExists(TmpPath & "\RT.htm") Then Kill(TmpPath & "\RT.htm")
-                Dim fileName6 As String = TmpPath & "\RT.htm"
+                Dim sw As New StreamWriter(TmpPath & "\RT.htm")
 
-                Dim sw As New StreamWriter(fileName6)
-
-                sw.WriteLine(beg6)
+                sw.WriteLine(sRTPage)
                 sw.Dispose()
                 brwFlv.Navigate(TmpPath & "\RT.htm")
                 eval("RedTube " & saveAsName & " STREAMED")
@@ -812,20 +807,20 @@ Public Class frmStreamer
     ''' 50 to 250 range is passed as the zoom percent.
     ''' </summary>
     Sub setZOOM()
-        Dim StagingBrowserTOZOOM As MyWebBrowser
-        StagingBrowserTOZOOM = theBrowserTOZOOM
+        Dim savedBrowserTOZOOM As MyWebBrowser
+        savedBrowserTOZOOM = theBrowserTOZOOM
         Try
             Dim ThisZoom As String = ZOOMSLIDE.Value
             theBrowserTOZOOM = brwFlv
-            lblZoom.Text = ThisZoom.ToString & "%"
+            lblZoom.Text = ThisZoom & "%"
             ' ActiveXInstance is an Object, so ExecWB is a late-bound call. Any COM failure lands
             ' in the Catch, which shows ERROR in the label.
             Dim oleCmdTarget = Me.brwFlv.ActiveXInstance
             oleCmdTarget.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, CInt(ThisZoom), IntPtr.Zero)
             Application.DoEvents()
-            theBrowserTOZOOM = StagingBrowserTOZOOM
+            theBrowserTOZOOM = savedBrowserTOZOOM
         Catch ex As Exception
-            theBrowserTOZOOM = StagingBrowserTOZOOM
+            theBrowserTOZOOM = savedBrowserTOZOOM
             lblZoom.Text = "ERROR"
             Err.Clear()
         End Try
@@ -865,10 +860,10 @@ Public Class frmStreamer
         ' Scrolling is done by appending a script element to the body, and each scroll event adds
         ' another one. The bar's 1 to 3000 value is the y position in pixels.
         With brwFlv.Document.GetElementsByTagName("body")(0)
-            Dim e1 As HtmlElement = brwFlv.Document.CreateElement("script")
-            Dim sc As mshtml.IHTMLScriptElement = CType(e1.DomElement, mshtml.IHTMLScriptElement)
+            Dim scriptElement As HtmlElement = brwFlv.Document.CreateElement("script")
+            Dim sc As mshtml.IHTMLScriptElement = CType(scriptElement.DomElement, mshtml.IHTMLScriptElement)
             sc.text = "window.scrollTo(0, " & brw_ScrollBar.Value.ToString & ");"
-            .AppendChild(e1)
+            .AppendChild(scriptElement)
         End With
     End Sub
 
@@ -1015,7 +1010,7 @@ Public Class frmStreamer
         On Error Resume Next
         If bIsRipping() Then Exit Sub
         If InStr(brwFlv.Url.ToString, "http://") > 0 Or InStr(brwFlv.Url.ToString, "https://") > 0 Then
-            MsgBox("IMPORTANT: Please CLOSE ALL Internet Explorer Browsers NOW - This program will open the video in a NEW Internet Explorer browser to allow you to Stream & RECORD it.  Recording will be compromised with multiple Internet Explorer Browser open while recording.", 16)
+            MsgBox("IMPORTANT: Please CLOSE ALL Internet Explorer Browsers NOW - This program will open the video in a NEW Internet Explorer browser to allow you to Stream & RECORD it.  Recording will be compromised with multiple Internet Explorer Browser open while recording.", MsgBoxStyle.Critical)
             System.Diagnostics.Process.Start("IEXPLORE.EXE", """" & brwFlv.Url.ToString & """")
             minMove()
         Else
