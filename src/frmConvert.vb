@@ -224,7 +224,7 @@ Public Class frmConvert
         ' This is the same working name convert() built: "x" plus the last four characters of the
         ' file name, e.g. "clip.flv" gives "x.flv". It is relative, so it relies on the current
         ' directory being SupportFiles.
-        Dim sCheck = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
+        Dim sWorkingName = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
         MinuteCnt += 1
         ' Static, so the batch index survives between ticks. It is reset to 0 only when a batch
         ' ends or is cancelled.
@@ -241,7 +241,7 @@ Public Class frmConvert
         End If
 
         ' Sizes appear only once ffmpeg has created the output file.
-        If My.Computer.FileSystem.FileExists(sCheck & "_out." & ConEXT) Then
+        If My.Computer.FileSystem.FileExists(sWorkingName & "_out." & ConEXT) Then
             ShowSizes()
         End If
 
@@ -259,8 +259,8 @@ Public Class frmConvert
 
                 ' The result is stored as the original name plus "_out." and the extension, e.g.
                 ' "clip.flv_out.mp3". An existing file of that name is overwritten.
-                If My.Computer.FileSystem.FileExists(sCheck & "_out." & ConEXT) Then
-                    My.Computer.FileSystem.CopyFile(sCheck & "_out." & ConEXT, DefaultStorage & "\CONVERTED_MEDIA\" & sJustFilename & "_out." & ConEXT, True)
+                If My.Computer.FileSystem.FileExists(sWorkingName & "_out." & ConEXT) Then
+                    My.Computer.FileSystem.CopyFile(sWorkingName & "_out." & ConEXT, DefaultStorage & "\CONVERTED_MEDIA\" & sJustFilename & "_out." & ConEXT, True)
                 Else
                     timConvert.Enabled = False
                     frmNOTES.lblHelpTitle.Text = "UN-RECOVERABLE ERROR"
@@ -334,19 +334,19 @@ Public Class frmConvert
                 ' Mid needs a start of at least 1, so a file name shorter than four characters
                 ' throws here and ends in the Catch. Files with the same extension share one
                 ' working name.
-                Dim sCheck = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
+                Dim sWorkingName = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
                 My.Application.DoEvents()
                 TS_FILENAME_TO_CONVERT_label.Text = sJustFilename
                 ' Works on a copy in SupportFiles, so the user's file is never touched. An earlier
                 ' working copy with the same name is replaced.
-                My.Computer.FileSystem.CopyFile(sFileWithPathname, DataPath() & "\SupportFiles\" & sCheck, True)
+                My.Computer.FileSystem.CopyFile(sFileWithPathname, DataPath() & "\SupportFiles\" & sWorkingName, True)
                 ' Must precede Start. The ffmpeg arguments use names relative to the current
                 ' directory.
                 ChDir(DataPath() & "\SupportFiles")
                 Converter.StartInfo.FileName = "ffmpeg.exe"
                 ' "-y" makes ffmpeg overwrite an existing output without prompting, which would
                 ' otherwise stall a hidden process. Names are quoted so spaces survive.
-                Converter.StartInfo.Arguments = "-i """ & sCheck & """ " & ConATTR & " -y """ & sCheck & "_out." & ConEXT & """"
+                Converter.StartInfo.Arguments = "-i """ & sWorkingName & """ " & ConATTR & " -y """ & sWorkingName & "_out." & ConEXT & """"
 
                 Converter.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
                 Converter.StartInfo.CreateNoWindow = True
@@ -354,7 +354,7 @@ Public Class frmConvert
 
                 ' ConEXT forms part of every working and result name. It must not change while a
                 ' conversion is in progress.
-                sConvertedMedia = sCheck & "_out." & ConEXT
+                sConvertedMedia = sWorkingName & "_out." & ConEXT
 
                 MinuteCnt = 1
                 timConvert.Enabled = True
@@ -572,7 +572,7 @@ Public Class frmConvert
     ''' </summary>
     Private Sub FFMPEG_CLEANUP()
 
-        Dim sCheck = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
+        Dim sWorkingName = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
         Try
             frmMain.timRefresh.Enabled = False
             Dim Process_TOBE_Trapped() As Process
@@ -601,8 +601,8 @@ Public Class frmConvert
             Try
                 ' Both deletes and the ChDir share one Try, so a failure on the input copy skips
                 ' the output delete and the ChDir.
-                Kill(DataPath() & "\SupportFiles\" & sCheck)
-                Kill(DataPath() & "\SupportFiles\" & sCheck & "_out." & ConEXT)
+                Kill(DataPath() & "\SupportFiles\" & sWorkingName)
+                Kill(DataPath() & "\SupportFiles\" & sWorkingName & "_out." & ConEXT)
                 ChDir(DataPath)
             Catch
                 Err.Clear()
@@ -622,7 +622,7 @@ Public Class frmConvert
     ''' on some ticks.
     ''' </summary>
     Private Sub ShowSizes()
-        Dim sCheck = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
+        Dim sWorkingName = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
         lblFileSizes.Visible = True
         INSize.Visible = True
         OUTSize.Visible = True
@@ -630,7 +630,7 @@ Public Class frmConvert
             ' The type shown is the last three characters of the name, upper-cased. For example,
             ' "clip.flv" shows "FLV TYPE IN: 1,234,567 bytes".
             INSize.Text = UCase(Mid(sJustFilename, Len(sJustFilename) - 2, 3) & " TYPE IN: " & Format(FileLen(DataPath() & "\SupportFiles\x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)), "###,###,###") & " bytes")
-            OUTSize.Text = UCase(ConEXT & " TYPE OUT: " & Format(FileLen(DataPath() & "\SupportFiles\" & sCheck & "_out." & ConEXT), "###,###,###") & " bytes")
+            OUTSize.Text = UCase(ConEXT & " TYPE OUT: " & Format(FileLen(DataPath() & "\SupportFiles\" & sWorkingName & "_out." & ConEXT), "###,###,###") & " bytes")
         Catch
             Err.Clear()
         End Try
