@@ -220,7 +220,7 @@ Public Class frmConvert
     ''' </summary>
     Private Sub timConvert_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timConvert.Tick
         On Error Resume Next
-        Dim Process_TOBE_Trapped() As Process
+        Dim aFFmpegProcesses() As Process
         ' This is the same working name convert() built: "x" plus the last four characters of the
         ' file name, e.g. "clip.flv" gives "x.flv". It is relative, so it relies on the current
         ' directory being SupportFiles.
@@ -245,12 +245,12 @@ Public Class frmConvert
             ShowSizes()
         End If
 
-        Process_TOBE_Trapped = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
-        Process_TOBE_Trapped = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
+        aFFmpegProcesses = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
+        aFFmpegProcesses = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
         bConverting = True
         ' A conversion counts as finished when no process named ffmpeg is running at all, whoever
         ' started it, or when Cancel was clicked.
-        If Process_TOBE_Trapped.Length = 0 Or bUserClickedCancel Then
+        If aFFmpegProcesses.Length = 0 Or bUserClickedCancel Then
             bConverting = False
             timConvert.Enabled = False
             TS_FILENAME_TO_CONVERT_label.Text = "Finalizing .."
@@ -324,9 +324,9 @@ Public Class frmConvert
     ''' This keeps the fixed working names from being shared by two conversions.
     ''' </summary>
     Private Sub convert()
-        Dim Process_TOBE_Trapped() As Process
-        Process_TOBE_Trapped = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
-        If Process_TOBE_Trapped.Length = 0 Then
+        Dim aFFmpegProcesses() As Process
+        aFFmpegProcesses = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
+        If aFFmpegProcesses.Length = 0 Then
             Try
                 TS_FILENAME_TO_CONVERT_label.Text = "Please Wait .."
                 My.Application.DoEvents()
@@ -575,14 +575,14 @@ Public Class frmConvert
         Dim sWorkingName = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
         Try
             frmMain.timRefresh.Enabled = False
-            Dim Process_TOBE_Trapped() As Process
+            Dim aFFmpegProcesses() As Process
 
-            Process_TOBE_Trapped = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
-            If Process_TOBE_Trapped.Length > 0 Then
+            aFFmpegProcesses = System.Diagnostics.Process.GetProcessesByName("ffmpeg") ' Make Handle Available
+            If aFFmpegProcesses.Length > 0 Then
                 Dim runningProcess As Process
                 ' Kills every process named ffmpeg whose main module is ffmpeg.exe and which has
                 ' no main window title.
-                For Each runningProcess In Process_TOBE_Trapped
+                For Each runningProcess In aFFmpegProcesses
                     ' Reading MainModule can throw for some processes. The inner Try keeps the
                     ' loop going over the rest.
                     Try
