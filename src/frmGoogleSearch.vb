@@ -247,10 +247,10 @@ Public Class frmGoogleSearch
     End Sub
 
     ''' <summary>
-    ''' sParamType "GOOGLE" means sSearch came from a clicked Google link. "NORMAL" means it came
+    ''' sTermSource "GOOGLE" means sSearch came from a clicked Google link. "NORMAL" means it came
     ''' from the selected list value.
     ''' </summary>
-    Private Sub SearchByParamType(sParamType As String, sSearch As String)
+    Private Sub SearchByParamType(sTermSource As String, sSearch As String)
         On Error Resume Next
         ' The "Site" placeholder is swapped for the default site with the flag raised, so that
         ' change does not re-enter the site handler.
@@ -270,14 +270,14 @@ Public Class frmGoogleSearch
                             Exit Select
                         Case "Year"
 
-                            If sParamType = "GOOGLE" Then
+                            If sTermSource = "GOOGLE" Then
                                 .brwMain.Navigate("http://veehd.com/search?q=" & sSearch)
                             Else
                                 .brwMain.Navigate("http://veehd.com/search?q=" & cmbYear.Text)
                             End If
                             Exit Select
                         Case "Actor", "Actress", "Director", "Genre"
-                            If sParamType = "GOOGLE" Then
+                            If sTermSource = "GOOGLE" Then
                                 .brwMain.Navigate("http://veehd.com/search?q=" & sSearch)
                                 Exit Sub
                             End If
@@ -294,28 +294,28 @@ Public Class frmGoogleSearch
                         Case "Movie"
                             .brwMain.Navigate("http://viooz.ac/search?q=" & cmbGOOGLE_Top250IMDB_Movies.Text & "&s=t")
                         Case "Actor"
-                            If sParamType = "GOOGLE" Then
+                            If sTermSource = "GOOGLE" Then
                                 .brwMain.Navigate("http://viooz.ac/search?q=" & sSearch & "&s=t")
                                 Exit Select
                             End If
                             .brwMain.Navigate("http://viooz.ac/search?q=" & cmbGOOGLE_Actors.Text & "&s=a")
                             Exit Select
                         Case "Actress"
-                            If sParamType = "GOOGLE" Then
+                            If sTermSource = "GOOGLE" Then
                                 .brwMain.Navigate("http://viooz.ac/search?q=" & sSearch & "&s=t")
                                 Exit Select
                             End If
                             .brwMain.Navigate("http://viooz.ac/search?q=" & cmbGOOGLE_Actresses.Text & "&s=a")
                             Exit Select
                         Case "Director"
-                            If sParamType = "GOOGLE" Then
+                            If sTermSource = "GOOGLE" Then
                                 .brwMain.Navigate("http://viooz.ac/search?q=" & sSearch & "&s=t")
                                 Exit Select
                             End If
                             .brwMain.Navigate("http://viooz.ac/search?q=" & cmbGOOGLE_Directors.Text & "&s=d")
                             Exit Select
                         Case "Genre"
-                            If sParamType = "GOOGLE" Then
+                            If sTermSource = "GOOGLE" Then
                                 .brwMain.Navigate("http://viooz.ac/search?q=" & sSearch & "&s=t")
                                 Exit Select
                             End If
@@ -324,7 +324,7 @@ Public Class frmGoogleSearch
                             .brwMain.Navigate("http://viooz.ac/movies/" & Trim(LCase(cmbGOOGLE_Genre.Text)) & "/")
                             Exit Select
                         Case "Year"
-                            If sParamType = "GOOGLE" Then
+                            If sTermSource = "GOOGLE" Then
                                 .brwMain.Navigate("http://viooz.ac/search?q=" & sSearch & "&s=t")
                                 Exit Select
                             End If
@@ -336,7 +336,7 @@ Public Class frmGoogleSearch
                     End Select
                     ' A term taken from a Google link, for any type but Movie, is shown with
                     ' spaces restored, so the user can edit it next to the retry button.
-                    If GOOGLE_ParmType <> "Movie" And sParamType = "GOOGLE" Then
+                    If GOOGLE_ParmType <> "Movie" And sTermSource = "GOOGLE" Then
                         txtGOOGLE_LINK_STRING.Text = Replace(sSearch, "+", " ")
                         txtGOOGLE_LINK_STRING.Visible = True
                         btnGOOGLE_RETRY.Visible = True
