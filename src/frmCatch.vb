@@ -3,7 +3,7 @@ Imports System.Windows.Forms.ToolStripRenderer
 
 Public Class frmCatch
 
-    Private Sub cmbUrl_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) _
+    Private Sub TS_Catch_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) _
      Handles TS_Catch.DragDrop
 
         On Error Resume Next
@@ -45,7 +45,7 @@ Public Class frmCatch
         VIDTITLE.Visible = False
     End Sub
 
-    Private Sub cmbUrl_DragEnter(ByVal sender As Object, ByVal e _
+    Private Sub TS_Catch_DragEnter(ByVal sender As Object, ByVal e _
          As System.Windows.Forms.DragEventArgs) _
          Handles TS_Catch.DragEnter
 
@@ -61,7 +61,7 @@ Public Class frmCatch
 
     End Sub
 
-    Private Sub cmbUrl_DragOver(ByVal sender As Object, ByVal e _
+    Private Sub TS_Catch_DragOver(ByVal sender As Object, ByVal e _
         As System.Windows.Forms.DragEventArgs) _
         Handles TS_Catch.DragOver
 

@@ -19,7 +19,7 @@ Public Class frmDownloader
         client = Nothing
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmDownloader_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         On Error Resume Next
 
         ' For example, a saveAsName of " clip " gives "clip.MP4".
