@@ -1,6 +1,3 @@
-Imports System.Windows.Forms.ToolStripRenderer
-
-
 Public Class frmCatch
 
     Private Sub TS_Catch_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) _
@@ -10,14 +7,14 @@ Public Class frmCatch
 
         If e.Data.GetDataPresent(DataFormats.Text) Then
 
-            Dim sPath As String
-            sPath = e.Data.GetData(DataFormats.StringFormat).ToString
+            Dim sLink As String
+            sLink = e.Data.GetData(DataFormats.StringFormat).ToString
 
             ' Only the first line of dropped text is kept, so "a" & vbLf & "b" becomes "a".
-            If sPath.Contains(vbLf) Then sPath = sPath.Substring(0,
-             sPath.IndexOf(vbLf))
+            If sLink.Contains(vbLf) Then sLink = sLink.Substring(0,
+             sLink.IndexOf(vbLf))
 
-            cmbUrl.Text = sPath
+            cmbUrl.Text = sLink
 
             Beep()
 
