@@ -24,9 +24,7 @@ Public Class frmNOTES
 
             ' Only the first activation of a showing places the note and fades it in.
             If Me.timRefresh.Enabled Then Exit Sub
-            Dim pt As New Point(Cursor.Position)
-            Dim pt2 As Object = pt
-            Dim p As Point = pt2 'assign pt2 to p
+            Dim p As Point = Cursor.Position
             ' Pointer in the left half of frmMain puts the popup's left edge at the middle.
             ' Pointer in the right half puts its right edge there. With width 1000 and popup 370,
             ' X 300 gives 500 and X 700 gives 130. Only X changes, and X past frmMain.Width is
