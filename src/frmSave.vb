@@ -85,8 +85,6 @@ Public Class frmSave
 
     Private Sub BGWSaveVideo_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BGWSaveVideo.DoWork
 
-        Dim bw As System.ComponentModel.BackgroundWorker = CType(sender, System.ComponentModel.BackgroundWorker)
-
         ' Runs on the worker thread, so it touches no controls; any exception, such as a locked
         ' source or a full disk, arrives as e.Error in RunWorkerCompleted.
         My.Computer.FileSystem.CopyFile(sCOPY_FROM, sCOPY_TO)
