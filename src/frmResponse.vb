@@ -1,6 +1,6 @@
 Public Class frmResponse
 
-    Private i As Integer
+    Private iSecsWaited As Integer
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs)
 
@@ -41,13 +41,13 @@ Public Class frmResponse
 
         On Error Resume Next
 
-        i = i + 1
+        iSecsWaited = iSecsWaited + 1
 
-        Msg.Text = "Waiting for Site " & i.ToString + " Secs"
+        Msg.Text = "Waiting for Site " & iSecsWaited.ToString + " Secs"
 
         ' With the 1000 ms interval the label counts 1 to 5, so the popup closes itself after
         ' about five seconds.
-        If i >= 5 Then
+        If iSecsWaited >= 5 Then
 
             ' Stop the timer first so no further tick runs on the closing form.
             timSecond.Enabled = False
