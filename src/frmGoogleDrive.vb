@@ -7,7 +7,7 @@ Public Class frmGoogleDrive
         End If
 
         Err.Clear()
-        System.Diagnostics.Process.Start("" & sGoogleDriveDL & "")
+        System.Diagnostics.Process.Start(sGoogleDriveDL)
         ' With On Error Resume Next, a failed launch shows up only through Err.Number.
         If Err.Number > 0 Then
             MsgBox("Error opening your default browser")
@@ -30,10 +30,10 @@ Public Class frmGoogleDrive
 
         ' Chrome is tried first. If that fails, the default handler opens the Tag, and the message
         ' appears only when both attempts fail.
-        System.Diagnostics.Process.Start("chrome.exe", "" & btnStream.Tag.ToString & "")
+        System.Diagnostics.Process.Start("chrome.exe", btnStream.Tag.ToString)
         If Err.Number > 0 Then
             Err.Clear()
-            System.Diagnostics.Process.Start("" & btnStream.Tag.ToString & "")
+            System.Diagnostics.Process.Start(btnStream.Tag.ToString)
         End If
         If Err.Number > 0 Then
             MsgBox("Error opening your default browser")
