@@ -1,23 +1,20 @@
-Imports System.Windows.Forms.ToolStripRenderer
-
-
 Public Class frmCatch
 
-    Private Sub cmbUrl_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) _
+    Private Sub TS_Catch_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) _
      Handles TS_Catch.DragDrop
 
         On Error Resume Next
 
         If e.Data.GetDataPresent(DataFormats.Text) Then
 
-            Dim sPath As String
-            sPath = e.Data.GetData(DataFormats.StringFormat).ToString
+            Dim sLink As String
+            sLink = e.Data.GetData(DataFormats.StringFormat).ToString
 
             ' Only the first line of dropped text is kept, so "a" & vbLf & "b" becomes "a".
-            If sPath.Contains(vbLf) Then sPath = sPath.Substring(0,
-             sPath.IndexOf(vbLf))
+            If sLink.Contains(vbLf) Then sLink = sLink.Substring(0,
+             sLink.IndexOf(vbLf))
 
-            cmbUrl.Text = sPath
+            cmbUrl.Text = sLink
 
             Beep()
 
@@ -45,7 +42,7 @@ Public Class frmCatch
         VIDTITLE.Visible = False
     End Sub
 
-    Private Sub cmbUrl_DragEnter(ByVal sender As Object, ByVal e _
+    Private Sub TS_Catch_DragEnter(ByVal sender As Object, ByVal e _
          As System.Windows.Forms.DragEventArgs) _
          Handles TS_Catch.DragEnter
 
@@ -61,7 +58,7 @@ Public Class frmCatch
 
     End Sub
 
-    Private Sub cmbUrl_DragOver(ByVal sender As Object, ByVal e _
+    Private Sub TS_Catch_DragOver(ByVal sender As Object, ByVal e _
         As System.Windows.Forms.DragEventArgs) _
         Handles TS_Catch.DragOver
 
