@@ -182,7 +182,7 @@ Partial Public Class frmMain
 
 
         If bMAXEDSCREEN Then
-            DO_NORMCREEN()
+            DO_NORMSCREEN()
             My.Application.DoEvents()
         End If
 

@@ -115,7 +115,7 @@ Partial Public Class frmMain
 
         NORMSCREEN.Enabled = False
 
-        DO_NORMCREEN()
+        DO_NORMSCREEN()
         If bMAXEDSCREEN = False Then MAXSCREEN.Enabled = True
         If bMAXEDSCREEN = False Then frmStreamer.MAXSCREEN.Enabled = True
         Me.WindowState = FormWindowState.Normal

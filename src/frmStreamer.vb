@@ -49,7 +49,7 @@ Public Class frmStreamer
         On Error Resume Next
         NORMSCREEN.Enabled = False
 
-        DO_NORMCREEN()
+        DO_NORMSCREEN()
         WindowState = Windows.Forms.FormWindowState.Normal
         eval("NORM SCREEN SELECTED")
     End Sub

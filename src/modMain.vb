@@ -592,7 +592,7 @@ Module ModMain
     End Sub
 
 
-    Public Sub DO_NORMCREEN()
+    Public Sub DO_NORMSCREEN()
 
         Dim bErrored As Boolean
         Try

@@ -1,4 +1,4 @@
-' Stand-in for dc.exe, the display changer that DO_MAXSCREEN and DO_NORMCREEN run from SupportFiles:
+' Stand-in for dc.exe, the display changer that DO_MAXSCREEN and DO_NORMSCREEN run from SupportFiles:
 ' it takes -max (the display's highest resolution) or -width=W -height=H (that resolution), says the
 ' change it stands for, leaves the display as it is, and exits 0.
 Module dc
