@@ -60,8 +60,8 @@ Module ModMain
     Public MEGALINK As String
     Public bIs3QtrSize As Boolean
     Public sDomain As String = "Mysite.com"
-    Public theSreenWidth As String = Screen.PrimaryScreen.Bounds.Width
-    Public theSreenHeight As String = Screen.PrimaryScreen.Bounds.Height
+    Public theScreenWidth As String = Screen.PrimaryScreen.Bounds.Width
+    Public theScreenHeight As String = Screen.PrimaryScreen.Bounds.Height
     Public bMAXEDSCREEN As Boolean = False
     Public sSearch As String = "Search for Video"
     Public ConATTR As String = ""
@@ -566,8 +566,8 @@ Module ModMain
 
         Dim bErrored As Boolean
         Try
-            theSreenWidth = Screen.PrimaryScreen.Bounds.Width
-            theSreenHeight = Screen.PrimaryScreen.Bounds.Height
+            theScreenWidth = Screen.PrimaryScreen.Bounds.Width
+            theScreenHeight = Screen.PrimaryScreen.Bounds.Height
 
             Dim proc As Process = New Process()
             proc.StartInfo.FileName = DataPath() & "\SupportFiles\dc.exe"
@@ -598,7 +598,7 @@ Module ModMain
         Try
             Dim proc As Process = New Process()
             proc.StartInfo.FileName = DataPath() & "\SupportFiles\dc.exe"
-            proc.StartInfo.Arguments = "-width=" & theSreenWidth & " -height=" & theSreenHeight
+            proc.StartInfo.Arguments = "-width=" & theScreenWidth & " -height=" & theScreenHeight
             proc.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             proc.StartInfo.CreateNoWindow = True
             proc.Start()
