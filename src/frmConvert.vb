@@ -215,7 +215,7 @@ Public Class frmConvert
 
 
     ''' <summary>
-    ''' Runs every 1000 ms. MinuteCnt therefore counts seconds, e.g. 75 shows as "1:15". Seconds are
+    ''' Runs every 1000 ms. SecondCnt therefore counts seconds, e.g. 75 shows as "1:15". Seconds are
     ''' not zero-padded, so 65 shows as "1:5".
     ''' </summary>
     Private Sub timConvert_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timConvert.Tick
@@ -225,7 +225,7 @@ Public Class frmConvert
         ' file name, e.g. "clip.flv" gives "x.flv". It is relative, so it relies on the current
         ' directory being SupportFiles.
         Dim sWorkingName = "x" & Mid(sJustFilename, Len(sJustFilename) - 3, 4)
-        MinuteCnt += 1
+        SecondCnt += 1
         ' Static, so the batch index survives between ticks. It is reset to 0 only when a batch
         ' ends or is cancelled.
         Static ix As Integer
@@ -235,9 +235,9 @@ Public Class frmConvert
         timConvert.Enabled = False
 
         If bConvertFolder = True Then
-            TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(MinuteCnt / 60).ToString & ":" & (MinuteCnt - Int(MinuteCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix).ToString
+            TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(SecondCnt / 60).ToString & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix).ToString
         Else
-            TS_FILENAME_TO_CONVERT_label.Text = "Timer: " & (Int(MinuteCnt / 60)).ToString() & ":" & (MinuteCnt - Int(MinuteCnt / 60) * 60).ToString() & " - FILE: " & sJustFilename
+            TS_FILENAME_TO_CONVERT_label.Text = "Timer: " & (Int(SecondCnt / 60)).ToString() & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString() & " - FILE: " & sJustFilename
         End If
 
         ' Sizes appear only once ffmpeg has created the output file.
@@ -282,7 +282,7 @@ Public Class frmConvert
                     ChDir(DataPath)
                     sJustFilename = sDirInfo(ix).Name
                     sFileWithPathname = FolderBrowser.SelectedPath & "\" & sJustFilename
-                    TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(MinuteCnt / 60).ToString & ":" & (MinuteCnt - Int(MinuteCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix).ToString
+                    TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(SecondCnt / 60).ToString & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix).ToString
                     If Not bUserClickedCancel Then
                         convert()
                     Else
@@ -356,7 +356,7 @@ Public Class frmConvert
                 ' conversion is in progress.
                 sConvertedMedia = sWorkingName & "_out." & ConEXT
 
-                MinuteCnt = 1
+                SecondCnt = 1
                 timConvert.Enabled = True
             Catch
                 MsgBox("CONVERSION ERROR: " & Err.Description & vbNewLine & vbNewLine & "Converter cannot continue - Please clear the cause of the error or try another file.", MsgBoxStyle.Critical, "ERROR CONVERTING")

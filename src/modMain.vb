@@ -16,7 +16,7 @@ Module ModMain
     Public sQueueLink As String
     Public sQueueFileName As String
     Public sSelectedHost As String
-    Public MinuteCnt As Integer
+    Public SecondCnt As Integer
     Public bConvertFolder As Boolean
     Public sDirInfo As Array
     Public Mscroll_loc As Integer
