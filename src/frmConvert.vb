@@ -104,10 +104,10 @@ Public Class frmConvert
             FolderBrowser.ShowNewFolderButton = False
             Dim result As DialogResult = FolderBrowser.ShowDialog()
             If result = Windows.Forms.DialogResult.OK And FolderBrowser.SelectedPath <> "" Then
-                sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(FolderBrowser.SelectedPath).GetFiles().ToArray()
-                ' An empty folder makes sDirInfo(0) throw, which lands in the Catch below. UBound
+                aDirFiles = My.Computer.FileSystem.GetDirectoryInfo(FolderBrowser.SelectedPath).GetFiles().ToArray()
+                ' An empty folder makes aDirFiles(0) throw, which lands in the Catch below. UBound
                 ' + 1 is the file count, e.g. 5 files give "1 of 5".
-                TS_FILENAME_TO_CONVERT_label.Text = "1 of " & (UBound(sDirInfo, 1) + 1).ToString & " " & sDirInfo(0).ToString
+                TS_FILENAME_TO_CONVERT_label.Text = "1 of " & (UBound(aDirFiles, 1) + 1).ToString & " " & aDirFiles(0).ToString
             End If
         Catch
             MsgBox("Error opening folder: " & FolderBrowser.SelectedPath, , "File Conversion")
@@ -162,7 +162,7 @@ Public Class frmConvert
             ' Batch mode always starts at index 0. The timer's Static ix walks the rest of the
             ' list.
             If bConvertFolder = True Then
-                sJustFilename = sDirInfo(0).Name
+                sJustFilename = aDirFiles(0).Name
                 sFileWithPathname = FolderBrowser.SelectedPath & "\" & sJustFilename
                 TS_FILENAME_TO_CONVERT_label.Text = sJustFilename
                 convert()
@@ -235,7 +235,7 @@ Public Class frmConvert
         timConvert.Enabled = False
 
         If bConvertFolder = True Then
-            TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(SecondCnt / 60).ToString & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix).ToString
+            TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(aDirFiles, 1) + 1).ToString & " - Timer: " & Int(SecondCnt / 60).ToString & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString & " - FILE: " & aDirFiles(ix).ToString
         Else
             TS_FILENAME_TO_CONVERT_label.Text = "Timer: " & (Int(SecondCnt / 60)).ToString() & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString() & " - FILE: " & sJustFilename
         End If
@@ -277,12 +277,12 @@ Public Class frmConvert
             If IsDisposed Then Exit Sub
 
             If bConvertFolder Then
-                If ix < UBound(sDirInfo, 1) Then
+                If ix < UBound(aDirFiles, 1) Then
                     ix += 1
                     ChDir(DataPath)
-                    sJustFilename = sDirInfo(ix).Name
+                    sJustFilename = aDirFiles(ix).Name
                     sFileWithPathname = FolderBrowser.SelectedPath & "\" & sJustFilename
-                    TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(sDirInfo, 1) + 1).ToString & " - Timer: " & Int(SecondCnt / 60).ToString & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString & " - FILE: " & sDirInfo(ix).ToString
+                    TS_FILENAME_TO_CONVERT_label.Text = (ix + 1).ToString & " of " & (UBound(aDirFiles, 1) + 1).ToString & " - Timer: " & Int(SecondCnt / 60).ToString & ":" & (SecondCnt - Int(SecondCnt / 60) * 60).ToString & " - FILE: " & aDirFiles(ix).ToString
                     If Not bUserClickedCancel Then
                         convert()
                     Else

@@ -101,12 +101,12 @@ Partial Public Class frmMain
         ' With Resume Next, one failed delete does not stop the loop.
         On Error Resume Next
         If My.Computer.FileSystem.DirectoryExists(TmpPath) Then
-            sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(TmpPath).GetFiles.ToArray()
+            aDirFiles = My.Computer.FileSystem.GetDirectoryInfo(TmpPath).GetFiles.ToArray()
 
-            If sDirInfo.Length > 0 Then
+            If aDirFiles.Length > 0 Then
                 Dim i As Integer, fName As String
-                For i = LBound(sDirInfo) To UBound(sDirInfo)
-                    fName = sDirInfo(i).Name
+                For i = LBound(aDirFiles) To UBound(aDirFiles)
+                    fName = aDirFiles(i).Name
                          If fName = "VQ_TVScriptInfo.htm" Or fName = "VQ_MovieScriptInfo.htm" Then
                              ' Keep these files
                          Else

@@ -18,7 +18,7 @@ Module ModMain
     Public sSelectedHost As String
     Public SecondCnt As Integer
     Public bConvertFolder As Boolean
-    Public sDirInfo As Array
+    Public aDirFiles As Array
     Public Mscroll_loc As Integer
     Public TVScroll_loc As Integer
     Public bScroll As Boolean
@@ -336,26 +336,26 @@ Module ModMain
                 eval("SUCCESS: Copied braneDor Utilities directory to Roaming location for DataPath.")
                 Exit Try
             End If
-            sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\Content").GetFiles.ToArray
-            If sDirInfo.Length > 0 Then
-                For iLoop = LBound(sDirInfo) To UBound(sDirInfo)
-                    fileName = sDirInfo(iLoop).Name
+            aDirFiles = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\Content").GetFiles.ToArray
+            If aDirFiles.Length > 0 Then
+                For iLoop = LBound(aDirFiles) To UBound(aDirFiles)
+                    fileName = aDirFiles(iLoop).Name
                     My.Computer.FileSystem.CopyFile(sSourceDISKPathname & "\Content\" & fileName, sTargetDiskPathname & "\Content\" & fileName, True)
                 Next
             End If
 
-            sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\BackGround").GetFiles.ToArray
-            If sDirInfo.Length > 0 Then
-                For iLoop = LBound(sDirInfo) To UBound(sDirInfo)
-                    fileName = sDirInfo(iLoop).Name
+            aDirFiles = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\BackGround").GetFiles.ToArray
+            If aDirFiles.Length > 0 Then
+                For iLoop = LBound(aDirFiles) To UBound(aDirFiles)
+                    fileName = aDirFiles(iLoop).Name
                     My.Computer.FileSystem.CopyFile(sSourceDISKPathname & "\BackGround\" & fileName, sTargetDiskPathname & "\BackGround\" & fileName, True)
                 Next
             End If
 
-            sDirInfo = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\SupportFiles").GetFiles.ToArray
-            If sDirInfo.Length > 0 Then
-                For iLoop = LBound(sDirInfo) To UBound(sDirInfo)
-                    fileName = sDirInfo(iLoop).Name
+            aDirFiles = My.Computer.FileSystem.GetDirectoryInfo(sSourceDISKPathname & "\SupportFiles").GetFiles.ToArray
+            If aDirFiles.Length > 0 Then
+                For iLoop = LBound(aDirFiles) To UBound(aDirFiles)
+                    fileName = aDirFiles(iLoop).Name
                     If fileName = "l" Then GoTo 60
 
 
