@@ -115,7 +115,7 @@ Public Class frmStreamer
     Private Sub lblRecStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblRecStatus.Click
 
         ' The same literal decides whether the Start and Help items are shown. Keep it in step
-        ' with the designer text and the check at 749.
+        ' with the designer text and the check in btnStartRecording_Click.
         If lblRecStatus.Text = "CLICK HERE TO ATTEMPT TO RECORD AN ACTIVE VIDEO STREAM" Then
             btnRecordingHelp.Visible = True
             btnStartRecording.Visible = True
@@ -630,7 +630,7 @@ Public Class frmStreamer
             End If
         End If
 
-        ' When a URL matches both this test and the one at 1085, this block runs last. It
+        ' When a URL matches both this test and the viooz.ac test above, this block runs last. It
         ' overwrites the upper-cased name with a mixed-case name built from the title.
         If InStr(theBrowserURL, "viooz.ac/movies") > 0 And InStr(theBrowserURL, ".html") > 0 Then
             If bAutoRecord Then
