@@ -1,17 +1,3 @@
-Imports <xmlns:MSH="urn:schemas-microsoft-com:mshelp">
-Imports <xmlns:ns="urn:schemas-microsoft-com:office:office">
-
-Imports System
-Imports System.IO.Compression
-Imports System.IO
-Imports System.Runtime.InteropServices
-Imports System.ComponentModel
-Imports System.Configuration.ApplicationSettingsBase
-
-Imports System.Drawing
-Imports System.Windows.Forms
-
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

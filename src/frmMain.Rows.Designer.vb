@@ -1,9 +1,3 @@
-Imports System.Threading
-Imports System.ComponentModel
-
-Imports System.Security
-Imports System.Security.Permissions
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
