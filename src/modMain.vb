@@ -632,7 +632,6 @@ Module ModMain
         ShowCancelNav("Loading Content")
         sHTML = GetStringResponse(sRedditPage, 10000)
 
-
         Dim sRedditFilename As String = TmpPath & "\RedditLinks.htm"
         srw = New StreamWriter(sRedditFilename)
         srw.WriteLine("<html><head><title>Enter a Page or File Name</title></head><body oncontextmenu=" & Chr(34) & "return false;" & Chr(34) & " style=" & Chr(34) & "background-color:black;font:bold 12px arial, verdana;color:white;" & Chr(34) & " background=" & Chr(34) & "http://www.vidhost.example/images/t1.png" & Chr(34) & " >")
